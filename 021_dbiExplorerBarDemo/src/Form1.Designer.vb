@@ -1,0 +1,66 @@
+Imports Dbi.WinControl.ExplorerBar
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents btnFeatures As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents optExpSidebar As System.Windows.Forms.RadioButton
+    Friend WithEvents optExplNav As System.Windows.Forms.RadioButton
+    Friend WithEvents optExplTool As System.Windows.Forms.RadioButton
+    Friend WithEvents optExpOlice As System.Windows.Forms.RadioButton
+    Friend WithEvents optExpBlue As System.Windows.Forms.RadioButton
+    Friend WithEvents imgItemsSmall As System.Windows.Forms.ImageList
+    Friend WithEvents imgItemsLarge As System.Windows.Forms.ImageList
+    Friend WithEvents imgListLarge As System.Windows.Forms.ImageList
+    Friend WithEvents imgListSmall As System.Windows.Forms.ImageList
+    Friend WithEvents imgEmpty As System.Windows.Forms.ImageList
+    Friend WithEvents DbiExplorerBarStyles As dbiExplorerBar
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents DbiExplorerBarFrames As dbiExplorerBar
+    Friend WithEvents DbiExplorerList1 As dbiExplorerList
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DbiExplorerList2 As dbiExplorerList
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents DbiExplorerBarMCDO As dbiExplorerBar
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ImageListMCDO As System.Windows.Forms.ImageList
+    Friend WithEvents ImageListMask As System.Windows.Forms.ImageList
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents picTop As System.Windows.Forms.PictureBox
+    Friend WithEvents DbiExplorerBarMasking As dbiExplorerBar
+    Friend WithEvents picPiece4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picPiece3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picPiece2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picPiece1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picBot As System.Windows.Forms.PictureBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents DbiExplorerBarIntroCP As dbiExplorerBar
+    Friend WithEvents DbiExplorerList3 As dbiExplorerList
+    Friend WithEvents DbiExplorerList4 As dbiExplorerList
+    Friend WithEvents ImageListControlPanelL As System.Windows.Forms.ImageList
+    Friend WithEvents ImageListControlPanelS As System.Windows.Forms.ImageList
+    Friend WithEvents DbiExplorerBarIntroOL As dbiExplorerBar
+    Friend WithEvents DbiExplorerListMail As dbiExplorerList
+    Friend WithEvents DbiExplorerListCalendar As dbiExplorerList
+End Class
