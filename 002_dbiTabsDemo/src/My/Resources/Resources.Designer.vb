@@ -147,9 +147,9 @@ Namespace My.Resources
         '''<summary>
         '''  نگاشت بازیابی تصویر محلی‌سازی شده
         '''</summary>
-        Friend ReadOnly Property ValroRelLogo2() As System.Drawing.Bitmap
+        Friend ReadOnly Property SCNetLogo2() As System.Drawing.Bitmap
             Get
-                Dim obj As Object = ResourceManager.GetObject("ValroRelLogo2", resourceCulture)
+                Dim obj As Object = ResourceManager.GetObject("SCNetLogo2", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
