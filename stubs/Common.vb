@@ -97,19 +97,19 @@ Namespace Dbi
         [BackwardDiagonalGradientFillType] = 0
         [Circle] = 1
         [CircleAboutCenter] = 2
-        [dbiCircle] = 3
-        [dbiDiagonal] = 4
-        [dbiDiamond] = 5
-        [dbiEllipse] = 6
-        [dbiHorizontal] = 7
-        [dbiHorizontalBump] = 8
-        [dbiHorizontalEdge] = 9
-        [dbiPyramid] = 10
-        [dbiReverseDiagonal] = 11
-        [dbiSolid] = 12
-        [dbiVertical] = 13
-        [dbiVerticalBump] = 14
-        [dbiVerticalEdge] = 15
+        [dbiCircle] = 9
+        [dbiDiagonal] = 3
+        [dbiDiamond] = 7
+        [dbiEllipse] = 10
+        [dbiHorizontal] = 1
+        [dbiHorizontalBump] = 5
+        [dbiHorizontalEdge] = 11
+        [dbiPyramid] = 8
+        [dbiReverseDiagonal] = 4
+        [dbiSolid] = 0
+        [dbiVertical] = 2
+        [dbiVerticalBump] = 6
+        [dbiVerticalEdge] = 12
         [Diaginal] = 16
         [Diagonal] = 17
         [DiagonalLeftToRight] = 18
@@ -183,20 +183,20 @@ Namespace Dbi
     End Enum
 
     Public Enum enumArrowDirection
-        [dbiDown] = 0
-        [dbiLeft] = 1
-        [dbiRight] = 2
-        [dbiUp] = 3
+        [dbiDown] = 1
+        [dbiLeft] = 2
+        [dbiRight] = 3
+        [dbiUp] = 0
     End Enum
 
     Public Enum enumArrowType
         [arBarLeftRightRounded] = 0
         [arDown] = 1
         [ArrowDoubleDown] = 2
-        [dbiLineTypeOne] = 3
-        [dbiLineTypeTwo] = 4
-        [dbiNone] = 5
-        [dbiSolidArrow] = 6
+        [dbiLineTypeOne] = 2
+        [dbiLineTypeTwo] = 3
+        [dbiNone] = 0
+        [dbiSolidArrow] = 1
         [Filled] = 7
     End Enum
 
