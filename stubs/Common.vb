@@ -94,9 +94,9 @@ Namespace Dbi
     End Enum
 
     Public Enum enumFillType
-        [BackwardDiagonalGradientFillType] = 0
-        [Circle] = 1
-        [CircleAboutCenter] = 2
+        [BackwardDiagonalGradientFillType] = 13
+        [Circle] = 14
+        [CircleAboutCenter] = 15
         [dbiCircle] = 9
         [dbiDiagonal] = 3
         [dbiDiamond] = 7
@@ -190,9 +190,9 @@ Namespace Dbi
     End Enum
 
     Public Enum enumArrowType
-        [arBarLeftRightRounded] = 0
-        [arDown] = 1
-        [ArrowDoubleDown] = 2
+        [arBarLeftRightRounded] = 8
+        [arDown] = 9
+        [ArrowDoubleDown] = 10
         [dbiLineTypeOne] = 2
         [dbiLineTypeTwo] = 3
         [dbiNone] = 0
