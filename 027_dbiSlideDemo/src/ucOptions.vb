@@ -14,7 +14,7 @@ Public Class ucOptions
     ''' Text written back to the host's lblDesc each time the pointer leaves a control that shows
     ''' help; every MouseLeave handler below shares it.
     ''' </summary>
-    Private strDescriptionInstructions As String
+    Private strDescriptionInstructions As String = "Place mouse over outer, thumb style, orientation or inner option item to see a description of the property ... "
     ''' <summary>
     ''' Host form whose lblDesc receives help text. Every MouseEnter and MouseLeave handler
     ''' dereferences it, so a Nothing host would make them throw NullReferenceException.
