@@ -435,7 +435,9 @@ Namespace Dbi.WinControl.Slide
                 Dim area As Rectangle = If(Vertical, New Rectangle(r.X, band.Y, r.Width, band.Height), New Rectangle(band.X, r.Y, band.Width, r.Height))
                 RaiseEvent UserDrawnTrack(Me, New UserDrawnTrackEventArgs(g, area))
             ElseIf _trackImage IsNot Nothing Then
-                DrawMasked(g, _trackImage, If(Vertical, New Rectangle(r.X + 2, band.Y, r.Width - 4, band.Height), New Rectangle(band.X, r.Y + 2, band.Width, r.Height - 4)), _maskColor)
+                Dim area As Rectangle = If(Vertical, New Rectangle(r.X + 2, band.Y, r.Width - 4, band.Height), New Rectangle(band.X, r.Y + 2, band.Width, r.Height - 4))
+                DrawMasked(g, _trackImage, area, _maskColor)
+                DrawBorder(g, area, "regular", _borderColor) ' shows where the picture lies
             Else
                 Dim fill As String = If(_trackType = enumTrackType.ColorGradient AndAlso _innerFillType = Dbi.enumFillType.Solid, If(Vertical, "vertical", "horizontal"), _innerFillType.ToString())
                 FillBack(g, band, _innerColor, _innerColorTo, fill)
@@ -486,7 +488,9 @@ Namespace Dbi.WinControl.Slide
             End If
             If _thumbImage IsNot Nothing Then
                 Dim w As Integer = Math.Min(_thumbImage.Width, Width), h As Integer = Math.Min(_thumbImage.Height, Height)
-                DrawMasked(g, _thumbImage, New Rectangle(c.X - w \ 2, c.Y - h \ 2, w, h), _maskColor)
+                Dim area As New Rectangle(c.X - w \ 2, c.Y - h \ 2, w, h)
+                DrawMasked(g, _thumbImage, area, _maskColor)
+                DrawBorder(g, area, "regular", _barColor)
                 Return
             End If
             ' along the track the thumb is 12 wide; across it 22 long, pointed at one end for Down/Up

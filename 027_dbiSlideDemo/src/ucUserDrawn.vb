@@ -36,7 +36,7 @@ Public Class ucUserDrawn
             Dim f As New System.Drawing.Font("Calibri", 20, FontStyle.Bold)
 
             e.Graphics.FillRectangle(Brushes.White, e.Rect)
-            e.Graphics.DrawEllipse(Pens.Blue, e.Rect.X, e.Rect.Y, e.Rect.X + 38, e.Rect.Y + 38)
+            e.Graphics.DrawEllipse(Pens.Blue, e.Rect.X, e.Rect.Y, 38, 38)
             e.Graphics.FillEllipse(Brushes.Blue, e.Rect)
 
             Dim iStart As Integer
