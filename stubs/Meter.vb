@@ -516,6 +516,8 @@ Namespace Dbi.WinControl.Meter
             g.SetClip(full)
             DrawMasked(g, _imageAfter, inner, _maskColor)
             g.Restore(state)
+            ' the full part framed, so the value shows whatever the pictures are
+            If full.Width > 1 AndAlso full.Height > 1 Then DrawBorder(g, full, "regular", _blockColor)
         End Sub
 
         ''' <summary>Paints the circular meter; returns the centre's bounds for the text.</summary>
