@@ -187,11 +187,15 @@ Namespace Dbi.WinControl.Tips
         Private Sub ShowAt(ByVal tip As dbiTipsObject, ByVal location As Point, ByVal control As Control)
             If tip Is Nothing Then Return
             _popTimer.Stop()
+            If _ownerForm IsNot Nothing AndAlso _ownerForm.IsDisposed Then _ownerForm = Nothing
             Dim owner As Form = If(control IsNot Nothing, control.FindForm(), Nothing)
             If owner Is Nothing Then owner = _ownerForm
+            If owner Is Nothing Then owner = _texts.Keys.Select(Function(c) c.FindForm()).FirstOrDefault(Function(x) x IsNot Nothing)
             If owner Is Nothing Then owner = Form.ActiveForm
+            If owner Is Nothing Then owner = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Visible AndAlso TypeOf x IsNot TipWindow)
             If _window Is Nothing OrElse _window.IsDisposed Then _window = New TipWindow(Me)
-            If owner IsNot Nothing AndAlso Not owner.IsDisposed AndAlso _window.Owner IsNot owner Then
+            If owner IsNot Nothing AndAlso owner.IsDisposed Then owner = Nothing
+            If owner IsNot Nothing AndAlso _window.Owner IsNot owner Then
                 _ownerForm = owner
                 _window.Owner = owner
                 AddHandler owner.FormClosed, Sub(s, e) Hide()

@@ -1,0 +1,194 @@
+Imports System.Reflection
+Imports Dbi.WinControl.Tips
+Imports dbiTipsGeneral
+
+Public Class P051Tests
+
+    ''' <summary>The visible tip windows (the stand-in's tip windows are titled "dbiTips").</summary>
+    Friend Shared Function ShownTips() As List(Of Form)
+        Application.DoEvents()
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Text = "dbiTips" AndAlso w.Visible).ToList()
+    End Function
+
+    ''' <summary>Opens the form with the mouse pointer away from it, so only the test's own actions raise tips.</summary>
+    Friend Shared Function OpenForm() As FormMain
+        Cursor.Position = New Point(0, 0)
+        Return Open(Of FormMain)()
+    End Function
+
+    Friend Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        Dim m As MethodInfo = c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic)
+        m.Invoke(c, New Object() {e})
+    End Sub
+
+    Friend Shared Sub Wait(ByVal ms As Integer)
+        Dim t As DateTime = DateTime.Now.AddMilliseconds(ms)
+        While DateTime.Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    <Fact>
+    Public Sub ControlStyleReadsBackIntoThePanels()
+        Dim f = OpenForm()
+        f.ComboBoxControlStyle.SelectedItem = enumControlStyle.Dark
+        Assert.Equal(enumControlStyle.Dark, f.DbiTips1.ControlStyle)
+        Assert.Equal(f.DbiTips1.BackColor, f.PanelBackColor.BackColor)
+        Assert.Equal(f.DbiTips1.BackColorTo, f.PanelBackColorTo.BackColor)
+        Assert.Equal(Color.White, f.PanelBodyForeColor.BackColor)
+        Assert.Equal(f.DbiTips1.HeaderForeColor, f.PanelHeaderForeColor.BackColor)
+        Assert.Equal(f.DbiTips1.FooterForeColor, f.PanelFooterForeColor.BackColor)
+        Assert.Equal(Dbi.enumFillType.Vertical, f.ComboBoxFillType.SelectedValue)
+        f.ComboBoxControlStyle.SelectedItem = enumControlStyle.Classic
+        Assert.Equal(enumBorderStyle.BS_Rectangle, f.ComboBoxBorderStyle.SelectedValue)
+        Assert.False(f.CheckBoxShadowbox.Checked)
+        Assert.False(f.DbiTips1.ShadowBox)
+        Assert.Equal(f.DbiTips1.BorderColor, f.PanelBorderColor.BackColor)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GeneralFillBorderAndShadowReachTheTips()
+        Dim f = OpenForm()
+        Assert.Equal(Dbi.enumFillType.Solid, f.DbiTips1.FillType)
+        Assert.Equal(enumBorderStyle.Regular, f.DbiTips1.BorderStyle)
+        f.ComboBoxFillType.SelectedItem = Dbi.enumFillType.Diagonal
+        Assert.Equal(Dbi.enumFillType.Diagonal, f.DbiTips1.FillType)
+        f.ComboBoxBorderStyle.SelectedItem = enumBorderStyle.None
+        Assert.Equal(enumBorderStyle.None, f.DbiTips1.BorderStyle)
+        f.CheckBoxShadowbox.Checked = False
+        Assert.False(f.DbiTips1.ShadowBox)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HeaderSettingsReachTheTips()
+        Dim f = OpenForm()
+        Assert.Null(f.DbiTips1.HeaderImage)
+        f.CheckBoxHeaderVisible.Checked = False
+        Assert.False(f.DbiTips1.HeaderVisible)
+        f.TextBoxHeaderText.Text = "New header"
+        Assert.Equal("New header", f.DbiTips1.HeaderText)
+        f.RadioButtonImage3.Checked = True
+        Assert.NotNull(f.DbiTips1.HeaderImage)
+        f.RadioButtonImageNone.Checked = True
+        Assert.Null(f.DbiTips1.HeaderImage)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FooterSettingsReachTheTips()
+        Dim f = OpenForm()
+        Assert.NotNull(f.DbiTips1.FooterImage)
+        f.CheckBoxFooterVisible.Checked = False
+        Assert.False(f.DbiTips1.FooterVisible)
+        f.TextBoxFooterText.Text = "See the help"
+        Assert.Equal("See the help", f.DbiTips1.FooterText)
+        f.RadioButtonFImageNone.Checked = True
+        Assert.Null(f.DbiTips1.FooterImage)
+        f.RadioButtonFImage8.Checked = True
+        Assert.NotNull(f.DbiTips1.FooterImage)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HoverOnTheSampleButtonShowsTheSnapshotTip()
+        Dim f = OpenForm()
+        Raise(f.buttonTipObject, "OnMouseHover", EventArgs.Empty)
+        Dim tips = ShownTips()
+        Assert.Single(tips)
+        Dim tip = CType(tips(0).Tag, dbiTipsObject)
+        Assert.NotNull(tip.BodyImage)
+        Assert.Equal(f.buttonTipObject.Size, tip.BodyImage.Size)
+        Assert.StartsWith("This is an example of creating a tooltip", tip.BodyText)
+        Assert.Equal(10000, tip.AutoPopDelay)
+        Raise(f.buttonTipObject, "OnMouseLeave", EventArgs.Empty)
+        Assert.Empty(ShownTips())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UserDrawnTipPaintsTheBodyInBlue()
+        Dim f = OpenForm()
+        f.CheckBoxUserDrawnTip.Checked = True
+        Raise(f.buttonTipObject, "OnMouseHover", EventArgs.Empty)
+        Dim tips = ShownTips()
+        Assert.Single(tips)
+        Dim w As Form = tips(0)
+        Assert.StartsWith("This is an example of using the User Drawn Body", CType(w.Tag, dbiTipsObject).BodyText)
+        Dim blue As Integer = 0
+        Using bmp As New Bitmap(w.Width, w.Height)
+            w.DrawToBitmap(bmp, New Rectangle(0, 0, w.Width, w.Height))
+            For x As Integer = 0 To bmp.Width - 1
+                For y As Integer = 0 To bmp.Height - 1
+                    Dim c = bmp.GetPixel(x, y)
+                    If c.B > 200 AndAlso c.R < 80 AndAlso c.G < 80 Then blue += 1
+                Next
+            Next
+        End Using
+        Assert.True(blue > 20, "blue pixels: " & blue)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClickShowsTheCodeImageThatOutlivesTheNextLeave()
+        Dim f = OpenForm()
+        f.buttonTipObject.PerformClick()
+        Dim tips = ShownTips()
+        Assert.Single(tips)
+        Dim tip = CType(tips(0).Tag, dbiTipsObject)
+        Assert.True(tip.ImageOnly)
+        Assert.Equal(New Point(f.Location.X + 40, f.Location.Y + 100), tips(0).Location)
+        Raise(f.buttonTipObject, "OnMouseLeave", EventArgs.Empty)
+        Assert.Single(ShownTips())
+        Raise(f.buttonTipObject, "OnMouseLeave", EventArgs.Empty)
+        Assert.Empty(ShownTips())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HoverTipOnAControlShowsItsTextAndHidesOnLeave()
+        Dim f = OpenForm()
+        Raise(f.ButtonExit, "OnMouseEnter", EventArgs.Empty)
+        Assert.Empty(ShownTips())
+        Wait(f.DbiTips1.InitialDelay + 300)
+        Dim tips = ShownTips()
+        Assert.Single(tips)
+        Assert.Equal("Click to exit the dbiTips General Demo.", CType(tips(0).Tag, dbiTipsObject).BodyText)
+        Raise(f.ButtonExit, "OnMouseLeave", EventArgs.Empty)
+        Assert.Empty(ShownTips())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PropertyInspectorTogglesAndCloseCloses()
+        Dim f = OpenForm()
+        Dim link = f.LinkLabeldbiTipsProperties
+        Assert.False(f.PropertyGrid1.Visible)
+        Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+        Assert.True(f.PropertyGrid1.Visible)
+        Assert.Same(f.DbiTips1, f.PropertyGrid1.SelectedObject)
+        Assert.Equal("Hide dbiTips Property Inspector", link.Text)
+        Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+        Assert.False(f.PropertyGrid1.Visible)
+        f.ButtonExit.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    ''' <summary>hookFormObjects (the 120-DPI rule) brings every control's font to 96/120 of its size, once.</summary>
+    <Fact>
+    Public Sub HookFormObjectsScalesEachFontOnce()
+        Dim f = OpenForm()
+        Dim label As Single = f.Label8.Font.SizeInPoints
+        Dim text As Single = f.TextBoxHeaderText.Font.SizeInPoints
+        Dim form As Single = f.Font.SizeInPoints
+        dbiTipsGeneral._96120DPI.hookFormObjects(f, 1, 2)
+        Assert.Equal(label * 0.8F, f.Label8.Font.SizeInPoints, 2)
+        Assert.Equal(text * 0.8F, f.TextBoxHeaderText.Font.SizeInPoints, 2)
+        Assert.Equal(form * 0.8F, f.Font.SizeInPoints, 2)
+        Assert.Equal(96, dbiTipsGeneral._96120DPI.testDPISetting(f))
+        f.Close()
+    End Sub
+
+End Class
