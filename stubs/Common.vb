@@ -203,6 +203,7 @@ Namespace Dbi
     Public Enum enumCheckBox
         [Square] = 0
         [Toggle] = 1
+        [y_n_Initcap_Val] = 2
     End Enum
 
     Public Enum enumSelectType
