@@ -158,24 +158,24 @@ Namespace Dbi.WinControl.Tips
         ''' <summary>Shows the tip below the mouse pointer.</summary>
         Public Sub Show(ByVal tip As dbiTipsObject)
             Dim p As Point = Cursor.Position
-            ShowAt(tip, New Point(p.X, p.Y + 20), Nothing)
+            ShowAt(tip, New Point(p.X, p.Y + 20), Nothing, True)
         End Sub
 
         ''' <summary>Shows the tip at the screen point.</summary>
         Public Sub Show(ByVal tip As dbiTipsObject, ByVal x As Integer, ByVal y As Integer)
-            ShowAt(tip, New Point(x, y), Nothing)
+            ShowAt(tip, New Point(x, y), Nothing, False)
         End Sub
 
         ''' <summary>Shows the tip at the screen point for the control.</summary>
         Public Sub Show(ByVal tip As dbiTipsObject, ByVal x As Integer, ByVal y As Integer, ByVal control As Control)
-            ShowAt(tip, New Point(x, y), control)
+            ShowAt(tip, New Point(x, y), control, False)
         End Sub
 
         ''' <summary>Shows the tip inside the control, at the pointer's height (kept within the control).</summary>
         Public Sub Show(ByVal tip As dbiTipsObject, ByVal control As Control)
             Dim r As Rectangle = control.RectangleToScreen(control.ClientRectangle)
             Dim y As Integer = Math.Max(r.Top, Math.Min(Cursor.Position.Y + 12, r.Bottom - 20))
-            ShowAt(tip, New Point(r.Left + 12, y), control)
+            ShowAt(tip, New Point(r.Left + 12, y), control, False)
         End Sub
 
         ''' <summary>Hides the tip that is showing, if any.</summary>
@@ -184,7 +184,8 @@ Namespace Dbi.WinControl.Tips
             If _window IsNot Nothing AndAlso Not _window.IsDisposed Then _window.Hide()
         End Sub
 
-        Private Sub ShowAt(ByVal tip As dbiTipsObject, ByVal location As Point, ByVal control As Control)
+        ''' <summary>Shows the tip at the screen point; a tip placed at the pointer (clamp) is kept on the screen.</summary>
+        Private Sub ShowAt(ByVal tip As dbiTipsObject, ByVal location As Point, ByVal control As Control, ByVal clamp As Boolean)
             If tip Is Nothing Then Return
             _popTimer.Stop()
             If _ownerForm IsNot Nothing AndAlso _ownerForm.IsDisposed Then _ownerForm = Nothing
@@ -213,6 +214,10 @@ Namespace Dbi.WinControl.Tips
             Using g As Graphics = _window.CreateGraphics()
                 size = Measure(g, tip)
             End Using
+            If clamp Then
+                Dim area As Rectangle = Screen.FromPoint(location).Bounds
+                location = New Point(Math.Max(area.Left, Math.Min(location.X, area.Right - size.Width)), Math.Max(area.Top, Math.Min(location.Y, area.Bottom - size.Height)))
+            End If
             _window.Bounds = New Rectangle(location, size)
             If Not _window.Visible Then _window.Show()
             _window.Invalidate()
@@ -365,7 +370,7 @@ Namespace Dbi.WinControl.Tips
             _hoverTimer.Stop()
             Dim c As Control = _hoverControl
             If c Is Nothing OrElse c.IsDisposed OrElse Not c.Visible Then Return
-            Show(New dbiTipsObject(_texts(c)), Cursor.Position.X, Cursor.Position.Y + 20, c)
+            ShowAt(New dbiTipsObject(_texts(c)), New Point(Cursor.Position.X, Cursor.Position.Y + 20), c, True)
             _hoverShown = True
         End Sub
 
@@ -400,6 +405,12 @@ Namespace Dbi.WinControl.Tips
                 Return True
             End Get
         End Property
+
+        ''' <summary>A click on the tip puts it away, as the pointer moves on to what it covered.</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            _owner.Hide()
+        End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             If Tip IsNot Nothing Then _owner.Paint(e.Graphics, ClientRectangle, Tip)
