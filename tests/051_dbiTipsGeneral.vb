@@ -92,6 +92,49 @@ Public Class P051Tests
         f.Close()
     End Sub
 
+    ''' <summary>Presses OK on the modal dialog that the action opens (the dialog's own window, found once it shows).</summary>
+    Friend Shared Sub AnswerOk(ByVal action As Action)
+        Dim t As New Timer With {.Interval = 200}
+        Dim ticks As Integer = 0
+        AddHandler t.Tick, Sub()
+                               ticks += 1
+                               For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   Dim ok = FindOk(w)
+                                   If w.Modal AndAlso ok IsNot Nothing Then t.Stop() : ok.PerformClick() : Return
+                                   ' Never leave a test waiting: after 10 s the dialog is closed unanswered.
+                                   If w.Modal AndAlso ticks > 50 Then t.Stop() : w.Close() : Return
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Dispose()
+    End Sub
+
+    Private Shared Function FindOk(ByVal c As Control) As Button
+        For Each child As Control In c.Controls
+            If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = "OK" Then Return CType(child, Button)
+            Dim b = FindOk(child)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub ColourAndFontDialogsReachTheTips()
+        Dim f = OpenForm()
+        f.PanelBackColor.BackColor = Color.Red
+        AnswerOk(Sub() f.ButtonBackColorSelect.PerformClick())
+        Assert.Equal(Color.Red.ToArgb(), f.DbiTips1.BackColor.ToArgb())
+        f.PanelBodyForeColor.BackColor = Color.Green
+        AnswerOk(Sub() f.ButtonBodyForeColorSelect.PerformClick())
+        Assert.Equal(Color.Green.ToArgb(), f.DbiTips1.BodyForeColor.ToArgb())
+        f.DbiTips1.HeaderFont = New Font(FontFamily.GenericSerif, 14.0F)
+        AnswerOk(Sub() f.ButtonHeaderFont.PerformClick())
+        Assert.Equal(14.0F, f.DbiTips1.HeaderFont.SizeInPoints, 1)
+        Assert.Same(f.FontDialog1.Font, f.DbiTips1.HeaderFont)
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub HoverOnTheSampleButtonShowsTheSnapshotTip()
         Dim f = OpenForm()
