@@ -207,7 +207,9 @@ Namespace Dbi.WinControl.Tips
             Dim mask As Color = If(tip.MaskColor.IsEmpty, MaskColor, tip.MaskColor)
             Dim back As Color = If(tip.BackColor.IsEmpty, BackColor, tip.BackColor)
             ' A tip with a mask colour (image only) or a see-through background shows the form behind it where the windowing allows.
-            Dim key As Color = If(isImage AndAlso Not mask.IsEmpty, mask, If(Not isImage AndAlso back.A = 0, Color.FromArgb(255, 1, 255), Color.Empty))
+            ' A see-through background takes the owner form's colour, where the windowing cannot make it transparent.
+            Dim formBack As Color = If(owner IsNot Nothing, owner.BackColor, SystemColors.Control)
+            Dim key As Color = If(isImage AndAlso Not mask.IsEmpty, mask, If(Not isImage AndAlso back.A = 0, formBack, Color.Empty))
             _window.BackColor = If(key.IsEmpty, Color.White, key)
             _window.TransparencyKey = key
             Dim size As Size
@@ -231,8 +233,10 @@ Namespace Dbi.WinControl.Tips
 
         ' ---- layout and painting ----
 
-        Private Shared Function TextSize(ByVal g As Graphics, ByVal text As String, ByVal font As Font) As Size
+        ''' <summary>Text wraps at 360 pixels, except where a UserDrawnBody handler paints the body: it gets the text's own lines.</summary>
+        Private Function TextSize(ByVal g As Graphics, ByVal text As String, ByVal font As Font) As Size
             If String.IsNullOrEmpty(text) Then Return Size.Empty
+            If UserDrawnBodyEvent IsNot Nothing Then Return Size.Ceiling(g.MeasureString(text, font))
             Return Size.Ceiling(g.MeasureString(text, font, 360))
         End Function
 
@@ -244,7 +248,7 @@ Namespace Dbi.WinControl.Tips
             Return FooterVisible AndAlso (Not String.IsNullOrEmpty(FooterText) OrElse FooterImage IsNot Nothing)
         End Function
 
-        Private Shared Function LineSize(ByVal g As Graphics, ByVal img As Image, ByVal text As String, ByVal font As Font, ByVal gap As Integer) As Size
+        Private Function LineSize(ByVal g As Graphics, ByVal img As Image, ByVal text As String, ByVal font As Font, ByVal gap As Integer) As Size
             Dim t As Size = TextSize(g, text, font)
             Dim w As Integer = t.Width, h As Integer = t.Height
             If img IsNot Nothing Then
@@ -275,7 +279,7 @@ Namespace Dbi.WinControl.Tips
             Return New Size(Math.Max(w, 24) + 2 * Pad + extra, h + extra)
         End Function
 
-        Private Shared Sub DrawLine(ByVal g As Graphics, ByVal x As Integer, ByVal y As Integer, ByVal img As Image, ByVal text As String, ByVal font As Font, ByVal color As Color, ByVal gap As Integer, ByVal mask As Color)
+        Private Sub DrawLine(ByVal g As Graphics, ByVal x As Integer, ByVal y As Integer, ByVal img As Image, ByVal text As String, ByVal font As Font, ByVal color As Color, ByVal gap As Integer, ByVal mask As Color)
             Dim t As Size = TextSize(g, text, font)
             Dim h As Integer = Math.Max(t.Height, If(img Is Nothing, 0, img.Height))
             If img IsNot Nothing Then
@@ -370,6 +374,8 @@ Namespace Dbi.WinControl.Tips
             _hoverTimer.Stop()
             Dim c As Control = _hoverControl
             If c Is Nothing OrElse c.IsDisposed OrElse Not c.Visible Then Return
+            ' A container's tip is not shown while the pointer rests on one of its child controls.
+            If c.GetChildAtPoint(c.PointToClient(Cursor.Position)) IsNot Nothing Then Return
             ShowAt(New dbiTipsObject(_texts(c)), New Point(Cursor.Position.X, Cursor.Position.Y + 20), c, True)
             _hoverShown = True
         End Sub
