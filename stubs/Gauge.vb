@@ -70,7 +70,6 @@ Namespace Dbi.WinControl.Gauge
     End Class
 
     ''' <summary>One gauge: ring, ticks, value text, needle and pin around a centre.</summary>
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class dbiGaugeObject
 
         Friend Owner As dbiGauge
