@@ -969,7 +969,6 @@ Namespace Dbi.WinControl.Gauge
             Next
             If Not AnyMoving() Then _timer.Stop()
             Invalidate()
-            Update() ' every step is drawn, so each value passed on the way shows (and reaches UserDrawnText)
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

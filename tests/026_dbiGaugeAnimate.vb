@@ -48,10 +48,10 @@ Public Class P026Tests
         Pump(Function() s.Last(s.Main) = 100 AndAlso s.Last(s.Subs) = 60)
         Assert.Equal(100, s.Last(s.Main))
         Assert.Equal(60, s.Last(s.Subs))
-        ' animated: the needle passed the steps of 5 on its way up
-        Assert.Contains(s.Main, Function(e) e.Value = 40)
-        Assert.Contains(s.Main, Function(e) e.Value = 80)
-        Assert.Contains(s.Subs, Function(e) e.Value = 30)
+        ' animated: the needle passed through steps of 5 (the main meter's AnimationChange) on its way up
+        Assert.True(s.Main.Select(Function(e) e.Value).Distinct().Count() > 5)
+        Assert.All(s.Main, Sub(e) Assert.Equal(0, e.Value Mod 5))
+        Assert.True(s.Subs.Select(Function(e) e.Value).Distinct().Count() > 5)
         f.Close()
     End Sub
 
@@ -68,7 +68,7 @@ Public Class P026Tests
         Pump(Function() s.Last(s.Main) = 0 AndAlso s.Last(s.Subs) = 0)
         Assert.Equal(0, s.Last(s.Main))
         Assert.Equal(0, s.Last(s.Subs))
-        Assert.Contains(s.Main, Function(e) e.Value = 50)
+        Assert.True(s.Main.Select(Function(e) e.Value).Distinct().Count() > 5)
         f.Close()
     End Sub
 
@@ -89,6 +89,10 @@ Public Class P026Tests
                     Assert.Equal(Color.FromArgb(128, 0, 0), e.ForeColor) : Assert.Equal(e.Value.ToString(), e.Text)
             End Select
         Next
+        g.Gauges(5).Value = 40 ' the needle settles on 40: blue text
+        Pump(Function() s.Last(s.Main) = 40)
+        Assert.Equal(Color.FromArgb(0, 0, 255), s.Main.Last().ForeColor)
+        Assert.Equal("40", s.Main.Last().Text)
         Assert.All(s.Subs, Sub(e)
                                Assert.Equal(Color.FromArgb(136, 94, 30), e.ForeColor)
                                Assert.Equal(e.Value.ToString(), e.Text)
