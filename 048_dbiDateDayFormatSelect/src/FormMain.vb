@@ -394,6 +394,7 @@ Public Class FormMain
     For Each selectDate In DbiDate1.SelectedDates
       ListBoxSelectedDates.Items.Add(selectDate.ToLongDateString)
     Next
+    If DbiDate1.SelectedDates.Count > 0 Then GroupBoxDayFormats.Enabled = True
   End Sub
 
   ''' <summary>
