@@ -175,11 +175,11 @@ Namespace Dbi
     End Enum
 
     Public Enum enumSelectedMode
-        [Day] = 0
-        [Multiple] = 1
-        [None] = 2
-        [NoSelection] = 3
-        [Single] = 4
+        [NoSelection] = 0
+        [Single] = 1
+        [Multiple] = 2
+        [Day] = 3
+        [None] = 4
     End Enum
 
     Public Enum enumArrowDirection

@@ -34,7 +34,7 @@ Partial Class FormMain
         Me.LinkLabelCTNETWebsite = New System.Windows.Forms.LinkLabel()
         Me.PropertyGrid1 = New System.Windows.Forms.PropertyGrid()
         Me.DbiCalendar1 = New Dbi.WinControl.Calendar.dbiCalendar()
-        Me.calendarDemoDB = New dbiCalendarDataBinding.CalendarDemo()
+        Me.calendarDemoDB = New dbiCalendarDataBinding.DayViewDemo()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.GroupBoxOne = New System.Windows.Forms.GroupBox()
@@ -377,7 +377,7 @@ Partial Class FormMain
     Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Private WithEvents calendarDemoDB As dbiCalendarDataBinding.CalendarDemo
+    Private WithEvents calendarDemoDB As dbiCalendarDataBinding.DayViewDemo
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents DbiCalendar1 As Dbi.WinControl.Calendar.dbiCalendar
