@@ -436,7 +436,7 @@ Namespace Dbi.WinControl.Calendar
                     RaiseEvent FirstDraw(Me, EventArgs.Empty)
                 Catch ex As Exception
                     ' A handler's failure must not stop the control from painting.
-                    Diagnostics.Trace.WriteLine(ex.ToString())
+                    Console.Error.WriteLine(ex.ToString())
                 End Try
                 _layout = Nothing
             End If
@@ -604,7 +604,7 @@ Namespace Dbi.WinControl.Calendar
                     SetSelection(New Date() {c.D})
                     _dragAnchor = c.D
                 End If
-                _dragging = IsMultiple() : _dragChanged = False
+                _dragging = IsMultiple() : _dragChanged = False : _lastOver = c.D
                 RaiseDateChange(c.D)
             End If
             RaiseDateClick(c.D, e.Button)
