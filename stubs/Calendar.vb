@@ -745,9 +745,9 @@ Namespace Dbi.WinControl.Calendar
             Dim w As Integer = width, h As Integer = height
             Dim all As Boolean = width < 0 OrElse height < 0
             Dim r As Date() = PrintRange()
-            If width = 0 OrElse height = 0 Then w = Math.Max(1, Width) : h = Math.Max(1, Height)
+            If width = 0 OrElse height = 0 Then w = Math.Max(1, Me.Width) : h = Math.Max(1, Me.Height)
             If all Then
-                w = Math.Max(200, Width)
+                w = Math.Max(200, Me.Width)
                 h = Math.Max(1, HeaderHeight) + CInt(Math.Ceiling(((r(1) - WeekStart(r(0))).TotalDays + 1) / 7)) * 100
             End If
             Using bmp As New Bitmap(w, h), g As Graphics = Graphics.FromImage(bmp)
