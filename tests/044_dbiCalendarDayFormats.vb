@@ -1,0 +1,89 @@
+Imports System.Reflection
+Imports dbiCalendarDayFormats
+Imports Dbi.WinControl.Calendar
+
+Public Class P044Tests
+
+    Private Shared Sub Drag(ByVal c As CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
+        For Each s In {New KeyValuePair(Of String, Date)("Down", d1), New KeyValuePair(Of String, Date)("Move", d2), New KeyValuePair(Of String, Date)("Up", d2)}
+            Dim r As Rectangle = c.DateBounds(s.Value)
+            GetType(Control).GetMethod("OnMouse" & s.Key, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 4, 0)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub FirstDrawAddsThreeSampleFormats()
+        Dim f = Open(Of FormMain)()
+        Dim c = f.DbiCalendar1
+        Assert.Equal(3, c.DayFormats.Count)
+        Assert.Equal(c.DateStart.AddDays(7), c.DayFormats(0).Start)
+        Assert.Equal(c.DayFormats(1).Start.ToString("dddd") & " Text", c.DayFormats(1).Text)
+        Assert.Equal(7, c.DayFormats(2).Image)
+        Assert.Equal(ContentAlignment.MiddleLeft, c.TextPosition)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ComposedFormatGoesOnTheSelectedDatesThenClears()
+        Dim f = Open(Of FormMain)()
+        Dim c = f.DbiCalendar1
+        f.PanelBackColor.BackColor = Color.Red
+        f.ComboBoxFillType.SelectedItem = Dbi.enumFillType.Diagonal
+        f.TextBoxFormatText.Text = "Trip"
+        f.CheckBoxDayFormatEnabled.Checked = False
+        f.RadioButtonImage3.Checked = True
+        Drag(c, c.DateStart.AddDays(1), c.DateStart.AddDays(3))
+        f.ButtonAddToDayFormats.PerformClick()
+        Dim df As Dbi.dbiDayFormat = c.DayFormats(3)
+        Assert.Equal(c.DateStart.AddDays(1), df.Start)
+        Assert.Equal(c.DateStart.AddDays(3), df.End)
+        Assert.Equal(Color.Red, df.BackColor)
+        Assert.Equal(Dbi.enumFillType.Diagonal, df.FillType)
+        Assert.Equal("Trip", df.Text)
+        Assert.Equal(3, df.Image)
+        Assert.False(df.Enabled)
+        Assert.Equal(c.DateStart.AddDays(4), c.Date)
+        ' a gap gives one format per date
+        c.SelectDates(New DateTimeCollection From {c.DateStart.AddDays(10), c.DateStart.AddDays(12)})
+        f.ButtonAddToDayFormats.PerformClick()
+        Assert.Equal(6, c.DayFormats.Count)
+        Assert.Equal(c.DayFormats(5).Start, c.DayFormats(5).End)
+        ' a disabled date cannot be clicked
+        Drag(c, c.DateStart.AddDays(2), c.DateStart.AddDays(2))
+        Assert.DoesNotContain(c.DateStart.AddDays(2), c.SelectedDates)
+        f.ButtonClearDayFormats.PerformClick()
+        Assert.Equal(0, c.DayFormats.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AlignmentViewAndWeekSummaryOptions()
+        Dim f = Open(Of FormMain)()
+        Dim c = f.DbiCalendar1
+        f.ComboBoxTextAlignment.SelectedItem = ContentAlignment.BottomRight
+        Assert.Equal(ContentAlignment.BottomRight, c.TextPosition)
+        f.ComboBoxImageAlignment.SelectedItem = ContentAlignment.MiddleCenter
+        Assert.Equal(ContentAlignment.MiddleCenter, c.ImageAlign)
+        f.RadioButtonViewTypeWeekly.Checked = True
+        Assert.Equal(enumViewType.Weekly, c.ViewType)
+        f.RadioButtonViewTypeMonthly.Checked = True
+        f.RadioButtonWeekHeaderOff.Checked = True
+        Assert.False(c.WeekSummary)
+        Dim texts As New List(Of String)
+        AddHandler c.UserDrawnWeekSummary, Sub(s, e) texts.Add(e.Text)
+        f.RadioButtonWeekHeaderUserDrawn.Checked = True
+        Assert.True(c.WeekSummary)
+        c.Refresh()
+        Assert.NotEmpty(texts)
+        Assert.All(texts, Sub(t) Assert.Matches("^ *[A-Z][a-z]{2} \d\d-\d\d$", t))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CloseButtonClosesTheForm()
+        Dim f = Open(Of FormMain)()
+        f.ButtonExit.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
+End Class
