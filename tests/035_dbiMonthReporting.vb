@@ -1,0 +1,100 @@
+Imports dbiMonthReporting
+Imports Dbi.WinControl.Month
+
+Friend Module P035Help
+    ''' <summary>Closes every modal window but the main form while the code waits (print dialog, preview).</summary>
+    Public Function DismissDialogs(ByVal main As Form) As Timer
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f IsNot main AndAlso f.Modal Then f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+    ''' <summary>Clicks; opening the file afterwards needs a desktop opener (xdg-open), which a bare machine lacks.</summary>
+    Public Sub ClickOpening(ByVal b As Button)
+        Try
+            b.PerformClick()
+        Catch ex As System.ComponentModel.Win32Exception
+        End Try
+    End Sub
+End Module
+
+Public Class P035Tests
+
+    <Fact>
+    Public Sub PrintRangeReachesTheMonth()
+        Dim f = Open(Of FormMain)()
+        Dim c = f.DbiMonth1
+        Dim first As Date = Date.Today.AddDays(1 - Date.Today.Day)
+        Assert.Equal(first, c.PrintDateStart)
+        f.DateTimePickerEndDate.Value = first.AddDays(40)
+        Assert.Equal(first.AddDays(40), c.PrintDateEnd)
+        f.DateTimePickerStartDate.Value = first.AddDays(45)   ' past the end: the end moves to 28 days later
+        Assert.Equal(first.AddDays(45 + 28), c.PrintDateEnd)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintAndPreviewSetTheTitles()
+        Dim f = Open(Of FormMain)()
+        Dim c = f.DbiMonth1
+        Dim t = DismissDialogs(f)
+        For Each useDefault As Boolean In {True, False}
+            f.CheckBoxUseDefaultPrinter.Checked = useDefault
+            f.ButtonPreview.PerformClick()
+            f.ButtonPrint.PerformClick()
+        Next
+        t.Stop()
+        Assert.Equal("dbiMonth Reporting Demo", c.PrintPageTitleText)
+        Assert.Equal("Report From " & c.PrintDateStart.ToLongDateString & " to " & c.PrintDateEnd.ToLongDateString, c.PrintPageSubTitleText)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CreateImageWritesEachTypeAndSize()
+        Dim f = Open(Of FormMain)()
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "p009img")
+        IO.Directory.CreateDirectory(dir)
+        Dim old As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = dir
+        Try
+            f.RadioButtonFixedSizeImage.Checked = True
+            Assert.True(f.NumericUpDownImageWidth.Enabled)
+            f.NumericUpDownImageWidth.Value = 300 : f.NumericUpDownImageHeight.Value = 200
+            f.ComboBoxImageType.SelectedItem = enumImageType.Gif
+            ClickOpening(f.ButtonCreateImage)
+            Using img = Image.FromFile(IO.Path.Combine(dir, "dbiMonthImage.Gif"))
+                Assert.Equal(New Size(300, 200), img.Size)
+                Assert.Equal(Imaging.ImageFormat.Gif.Guid, img.RawFormat.Guid)
+            End Using
+            f.RadioButtonActualSizeImage.Checked = True
+            Assert.False(f.NumericUpDownImageWidth.Enabled)
+            f.ComboBoxImageType.SelectedItem = enumImageType.Bmp
+            ClickOpening(f.ButtonCreateImage)
+            Using img = Image.FromFile(IO.Path.Combine(dir, "dbiMonthImage.Bmp"))
+                Assert.Equal(f.DbiMonth1.Size, img.Size)
+            End Using
+            f.RadioButtonFullSizeImage.Checked = True
+            f.ComboBoxImageType.SelectedItem = enumImageType.Jpg
+            ClickOpening(f.ButtonCreateImage)
+            Using img = Image.FromFile(IO.Path.Combine(dir, "dbiMonthImage.Jpg"))
+                Assert.Equal(Imaging.ImageFormat.Jpeg.Guid, img.RawFormat.Guid)
+                Assert.True(img.Height > 400)
+            End Using
+        Finally
+            Environment.CurrentDirectory = old
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CloseButtonClosesTheForm()
+        Dim f = Open(Of FormMain)()
+        f.ButtonExit.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
+End Class
