@@ -1,37 +1,38 @@
+Imports Tests.P008Mouse
 Imports System.Reflection
 Imports dbiCalendarGeneral
 Imports Dbi.WinControl.Calendar
 
 ''' <summary>Mouse actions on the calendar through its own mouse handlers, and closing of modal boxes.</summary>
-Friend Module P008Mouse
-    Public Sub Mouse(ByVal c As Control, ByVal kind As String, ByVal p As Point, Optional ByVal b As MouseButtons = MouseButtons.Left, Optional ByVal clicks As Integer = 1)
+Friend NotInheritable Class P008Mouse
+    Public Shared Sub Mouse(ByVal c As Control, ByVal kind As String, ByVal p As Point, Optional ByVal b As MouseButtons = MouseButtons.Left, Optional ByVal clicks As Integer = 1)
         GetType(Control).GetMethod("OnMouse" & kind, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(b, clicks, p.X, p.Y, 0)})
     End Sub
     ''' <summary>A point in the date's header strip (above its appointments).</summary>
-    Public Function DatePoint(ByVal c As CalendarGridBase, ByVal d As Date) As Point
+    Public Shared Function DatePoint(ByVal c As CalendarGridBase, ByVal d As Date) As Point
         Dim r As Rectangle = c.DateBounds(d)
         Return New Point(r.X + r.Width \ 2, r.Y + 4)
     End Function
-    Public Sub ClickDate(ByVal c As CalendarGridBase, ByVal d As Date, Optional ByVal b As MouseButtons = MouseButtons.Left)
+    Public Shared Sub ClickDate(ByVal c As CalendarGridBase, ByVal d As Date, Optional ByVal b As MouseButtons = MouseButtons.Left)
         Mouse(c, "Down", DatePoint(c, d), b) : Mouse(c, "Up", DatePoint(c, d), b)
     End Sub
-    Public Sub DragDates(ByVal c As CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
+    Public Shared Sub DragDates(ByVal c As CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
         Mouse(c, "Down", DatePoint(c, d1)) : Mouse(c, "Move", DatePoint(c, d2)) : Mouse(c, "Up", DatePoint(c, d2))
     End Sub
     ''' <summary>The point of the first appointment drawn in the date's cell.</summary>
-    Public Function ApptPoint(ByVal c As CalendarGridBase, ByVal d As Date) As Point
+    Public Shared Function ApptPoint(ByVal c As CalendarGridBase, ByVal d As Date) As Point
         Dim r As Rectangle = c.DateBounds(d)
         For y As Integer = r.Y To r.Bottom - 1
             If c.AppointmentAt(r.X + 10, y) >= 0 Then Return New Point(r.X + 10, y + 2)
         Next
         Return Point.Empty
     End Function
-    Public Function ArrowPoint(ByVal c As CalendarGridBase, ByVal d As Date) As Point
+    Public Shared Function ArrowPoint(ByVal c As CalendarGridBase, ByVal d As Date) As Point
         Dim r As Rectangle = c.DateBounds(d)
         Return New Point(r.Right - 7, r.Bottom - 7)
     End Function
     ''' <summary>Closes every modal window but the main form while the code waits (MessageBox and the like).</summary>
-    Public Function DismissDialogs(ByVal main As Form) As Timer
+    Public Shared Function DismissDialogs(ByVal main As Form) As Timer
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -41,20 +42,20 @@ Friend Module P008Mouse
         t.Start()
         Return t
     End Function
-    Public Sub Pump(ByVal ms As Integer)
+    Public Shared Sub Pump(ByVal ms As Integer)
         Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
         While sw.ElapsedMilliseconds < ms
             Application.DoEvents() : Threading.Thread.Sleep(10)
         End While
     End Sub
-End Module
+End Class
 
 Public Class P008Tests
 
     Private Shared ReadOnly First As Date = Date.Today.AddDays(1 - Date.Today.Day)
 
     <Fact>
-    Public Sub SampleMonthIsLoadedOnFirstDraw()
+    Public Shared Sub SampleMonthIsLoadedOnFirstDraw()
         Dim f = Open(Of FormMain)()
         Assert.Equal(First, f.DbiCalendar1.DateStart)
         Assert.Equal(First.AddMonths(1).AddDays(-1), f.DbiCalendar1.DateEnd)
@@ -64,7 +65,7 @@ Public Class P008Tests
     End Sub
 
     <Fact>
-    Public Sub AppointmentAndArrowClicksFillTheTooltips()
+    Public Shared Sub AppointmentAndArrowClicksFillTheTooltips()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiCalendar1
         Dim d As Date = c.Appointments(0).Start.Date
@@ -76,7 +77,7 @@ Public Class P008Tests
     End Sub
 
     <Fact>
-    Public Sub PresentationControlsReachTheCalendar()
+    Public Shared Sub PresentationControlsReachTheCalendar()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiCalendar1
         f.DateTimePickerStartDate.Value = First.AddDays(2)
@@ -107,7 +108,7 @@ Public Class P008Tests
     End Sub
 
     <Fact>
-    Public Sub SelectModesSetTheButtonAndTheClicks()
+    Public Shared Sub SelectModesSetTheButtonAndTheClicks()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiCalendar1
         f.ComboBoxSelectMode.SelectedItem = Dbi.enumSelectedMode.Single
@@ -127,7 +128,7 @@ Public Class P008Tests
     End Sub
 
     <Fact>
-    Public Sub SelectionOverTheMaximumIsTrimmed()
+    Public Shared Sub SelectionOverTheMaximumIsTrimmed()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiCalendar1
         f.CheckBoxSelectWeek.Checked = False
@@ -141,7 +142,7 @@ Public Class P008Tests
     End Sub
 
     <Fact>
-    Public Sub WeekSummaryClickSelectsTheWeek()
+    Public Shared Sub WeekSummaryClickSelectsTheWeek()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiCalendar1
         Dim r As Rectangle = c.DateBounds(First.AddDays(14))
@@ -153,7 +154,7 @@ Public Class P008Tests
     End Sub
 
     <Fact>
-    Public Sub AddAppointmentSpansConsecutiveDaysAndSplitsGaps()
+    Public Shared Sub AddAppointmentSpansConsecutiveDaysAndSplitsGaps()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiCalendar1
         Dim n As Integer = c.Appointments.Count
@@ -174,7 +175,7 @@ Public Class P008Tests
     End Sub
 
     <Fact>
-    Public Sub CloseButtonClosesTheForm()
+    Public Shared Sub CloseButtonClosesTheForm()
         Dim f = Open(Of FormMain)()
         f.ButtonExit.PerformClick()
         Assert.True(f.IsDisposed)

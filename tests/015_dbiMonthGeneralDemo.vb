@@ -1,36 +1,37 @@
+Imports Tests.P015Mouse
 Imports System.Reflection
 Imports dbiMonthGeneralDemo
 Imports Dbi.WinControl.Month
 
-Friend Module P015Mouse
-    Public Sub Mouse(ByVal c As Control, ByVal kind As String, ByVal p As Point, Optional ByVal b As MouseButtons = MouseButtons.Left, Optional ByVal clicks As Integer = 1)
+Friend NotInheritable Class P015Mouse
+    Public Shared Sub Mouse(ByVal c As Control, ByVal kind As String, ByVal p As Point, Optional ByVal b As MouseButtons = MouseButtons.Left, Optional ByVal clicks As Integer = 1)
         GetType(Control).GetMethod("OnMouse" & kind, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(b, clicks, p.X, p.Y, 0)})
     End Sub
     ''' <summary>A point in the date's header strip (above its appointments).</summary>
-    Public Function DatePoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
+    Public Shared Function DatePoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
         Dim r As Rectangle = c.DateBounds(d)
         Return New Point(r.X + r.Width \ 2, r.Y + 4)
     End Function
-    Public Sub ClickDate(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date, Optional ByVal b As MouseButtons = MouseButtons.Left)
+    Public Shared Sub ClickDate(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date, Optional ByVal b As MouseButtons = MouseButtons.Left)
         Mouse(c, "Down", DatePoint(c, d), b) : Mouse(c, "Up", DatePoint(c, d), b)
     End Sub
-    Public Sub DragDates(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
+    Public Shared Sub DragDates(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
         Mouse(c, "Down", DatePoint(c, d1)) : Mouse(c, "Move", DatePoint(c, d2)) : Mouse(c, "Up", DatePoint(c, d2))
     End Sub
     ''' <summary>The point of the first appointment drawn in the date's cell.</summary>
-    Public Function ApptPoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
+    Public Shared Function ApptPoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
         Dim r As Rectangle = c.DateBounds(d)
         For y As Integer = r.Y To r.Bottom - 1
             If c.AppointmentAt(r.X + 10, y) >= 0 Then Return New Point(r.X + 10, y + 2)
         Next
         Return Point.Empty
     End Function
-    Public Function ArrowPoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
+    Public Shared Function ArrowPoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
         Dim r As Rectangle = c.DateBounds(d)
         Return New Point(r.Right - 7, r.Bottom - 7)
     End Function
     ''' <summary>Closes every modal window but the main form while the code waits (MessageBox and the like).</summary>
-    Public Function DismissDialogs(ByVal main As Form) As Timer
+    Public Shared Function DismissDialogs(ByVal main As Form) As Timer
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -40,20 +41,20 @@ Friend Module P015Mouse
         t.Start()
         Return t
     End Function
-    Public Sub Pump(ByVal ms As Integer)
+    Public Shared Sub Pump(ByVal ms As Integer)
         Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
         While sw.ElapsedMilliseconds < ms
             Application.DoEvents() : Threading.Thread.Sleep(10)
         End While
     End Sub
-End Module
+End Class
 
 Public Class P015Tests
 
     Private Shared ReadOnly First As Date = Date.Today.AddDays(1 - Date.Today.Day)
 
     <Fact>
-    Public Sub SampleAppointmentsAndTooltips()
+    Public Shared Sub SampleAppointmentsAndTooltips()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiMonth1
         Assert.Equal(13, c.Appointments.Count)
@@ -73,7 +74,7 @@ Public Class P015Tests
     End Sub
 
     <Fact>
-    Public Sub PresentationControlsReachTheMonth()
+    Public Shared Sub PresentationControlsReachTheMonth()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiMonth1
         f.RadioButtonFullTitle.Checked = True
@@ -103,7 +104,7 @@ Public Class P015Tests
     End Sub
 
     <Fact>
-    Public Sub SelectModesMaximumAndWeekSelect()
+    Public Shared Sub SelectModesMaximumAndWeekSelect()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiMonth1
         f.ComboBoxSelectMode.SelectedItem = Dbi.enumSelectedMode.Day
@@ -127,7 +128,7 @@ Public Class P015Tests
     End Sub
 
     <Fact>
-    Public Sub AddAppointmentSpansConsecutiveDays()
+    Public Shared Sub AddAppointmentSpansConsecutiveDays()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiMonth1
         Dim n As Integer = c.Appointments.Count
@@ -143,7 +144,7 @@ Public Class P015Tests
     End Sub
 
     <Fact>
-    Public Sub CloseButtonClosesTheForm()
+    Public Shared Sub CloseButtonClosesTheForm()
         Dim f = Open(Of FormMain)()
         f.ButtonExit.PerformClick()
         Assert.True(f.IsDisposed)

@@ -1,9 +1,10 @@
+Imports Tests.P035Help
 Imports dbiMonthReporting
 Imports Dbi.WinControl.Month
 
-Friend Module P035Help
+Friend NotInheritable Class P035Help
     ''' <summary>Closes every modal window but the main form while the code waits (print dialog, preview).</summary>
-    Public Function DismissDialogs(ByVal main As Form) As Timer
+    Public Shared Function DismissDialogs(ByVal main As Form) As Timer
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -14,18 +15,18 @@ Friend Module P035Help
         Return t
     End Function
     ''' <summary>Clicks; opening the file afterwards needs a desktop opener (xdg-open), which a bare machine lacks.</summary>
-    Public Sub ClickOpening(ByVal b As Button)
+    Public Shared Sub ClickOpening(ByVal b As Button)
         Try
             b.PerformClick()
         Catch ex As System.ComponentModel.Win32Exception
         End Try
     End Sub
-End Module
+End Class
 
 Public Class P035Tests
 
     <Fact>
-    Public Sub PrintRangeReachesTheMonth()
+    Public Shared Sub PrintRangeReachesTheMonth()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiMonth1
         Dim first As Date = Date.Today.AddDays(1 - Date.Today.Day)
@@ -38,7 +39,7 @@ Public Class P035Tests
     End Sub
 
     <Fact>
-    Public Sub PrintAndPreviewSetTheTitles()
+    Public Shared Sub PrintAndPreviewSetTheTitles()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiMonth1
         Dim t = DismissDialogs(f)
@@ -54,7 +55,7 @@ Public Class P035Tests
     End Sub
 
     <Fact>
-    Public Sub CreateImageWritesEachTypeAndSize()
+    Public Shared Sub CreateImageWritesEachTypeAndSize()
         Dim f = Open(Of FormMain)()
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "p009img")
         IO.Directory.CreateDirectory(dir)
@@ -91,7 +92,7 @@ Public Class P035Tests
     End Sub
 
     <Fact>
-    Public Sub CloseButtonClosesTheForm()
+    Public Shared Sub CloseButtonClosesTheForm()
         Dim f = Open(Of FormMain)()
         f.ButtonExit.PerformClick()
         Assert.True(f.IsDisposed)
