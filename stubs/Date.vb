@@ -1177,7 +1177,7 @@ Namespace Dbi.WinControl.[Date]
             End If
             ' weeks
             Dim start As DateTime = GridStart(first)
-            Dim cal As Calendar = CultureInfo.CurrentCulture.Calendar
+            Dim cal As Global.System.Globalization.Calendar = CultureInfo.CurrentCulture.Calendar
             For wk As Integer = 0 To 5
                 Dim weekStart As DateTime = start.AddDays(wk * 7)
                 If weekStart > first.AddMonths(1).AddDays(-1) Then Exit For

@@ -15,10 +15,11 @@ Public Class P019Tests
     ''' <summary>Runs the action while a timer closes each message box it raises, and returns their captions.</summary>
     Private Shared Function ClosingMessages(ByVal owner As Form, ByVal act As Action) As List(Of String)
         Dim seen As New List(Of String)
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
         Using t As New Timer() With {.Interval = 100}
             AddHandler t.Tick, Sub()
                                    For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If fm IsNot owner Then seen.Add(fm.Text) : fm.Close()
+                                       If Not before.Contains(fm) Then seen.Add(fm.Text) : fm.Close()
                                    Next
                                End Sub
             t.Start()
