@@ -624,10 +624,16 @@ Namespace Dbi.WinControl.List
                 g.DrawLine(Pens.Black, pm.X + 2, pm.Y + 4, pm.Right - 2, pm.Y + 4)
                 If Not n.Expanded Then g.DrawLine(Pens.Black, pm.X + 4, pm.Y + 2, pm.X + 4, pm.Bottom - 2)
             End If
-            If n.Header Then
-                ' A header row shows its text across the row.
+            If n.Header OrElse _columns.Count = 0 Then
+                ' A header row (and a row of a list without columns) shows its text across the row.
+                Dim tx As Integer = indent + 4 - _scrollX
+                If Not n.Header AndAlso n.ImageIndex >= 0 AndAlso ImageList IsNot Nothing AndAlso n.ImageIndex < ImageList.Images.Count Then
+                    Dim img = ImageList.Images(n.ImageIndex)
+                    g.DrawImage(img, tx, rr.Y + (baseH - img.Height) \ 2, img.Width, img.Height)
+                    tx += img.Width + 3
+                End If
                 Using b As New SolidBrush(fore), sf = Format(ContentAlignment.MiddleLeft)
-                    g.DrawString(n.GetCellText(0), font, b, New Rectangle(indent + 4 - _scrollX, rr.Y, rr.Width - indent, baseH), sf)
+                    g.DrawString(n.GetCellText(0), font, b, New Rectangle(tx, rr.Y, rr.Width - tx, baseH), sf)
                 End Using
             Else
                 Dim firstImage As Boolean = n.ImageIndex >= 0 AndAlso ImageList IsNot Nothing AndAlso n.ImageIndex < ImageList.Images.Count
@@ -653,7 +659,7 @@ Namespace Dbi.WinControl.List
                     If col.IsCheck Then
                         Dim box As New Rectangle(cr.X + (cr.Width - 13) \ 2, cr.Y + (baseH - 13) \ 2, 13, 13)
                         ControlPaint.DrawCheckBox(g, box, If(n.GetCellChecked(c), ButtonState.Checked, ButtonState.Normal) Or ButtonState.Flat)
-                    ElseIf col.DataType = enumDataType.Image Then
+                    ElseIf col.DataType = enumDataType.Image OrElse col.DataType = enumDataType.Note Then
                         Dim k As Integer
                         If Integer.TryParse(text, k) AndAlso ImageList IsNot Nothing AndAlso k >= 0 AndAlso k < ImageList.Images.Count Then
                             Dim img = ImageList.Images(k)
@@ -911,7 +917,7 @@ Namespace Dbi.WinControl.List
             If _editNode IsNot Nothing Then EndEdit(True, Keys.None)
             If node Is Nothing OrElse column < 0 OrElse column >= _columns.Count Then Return False
             Dim col = _columns(column)
-            If col.ReadOnly OrElse col.IsCheck OrElse col.DataType = enumDataType.Image Then Return False
+            If col.ReadOnly OrElse col.IsCheck OrElse col.DataType = enumDataType.Image OrElse col.DataType = enumDataType.Note Then Return False
             Dim ie As New InitializeCellEditEventArgs With {.NodeItem = node, .ColumnIndex = column}
             RaiseEvent InitializeCellEdit(Me, ie)
             If navigating AndAlso Not ie.AllowEdit Then Return False
