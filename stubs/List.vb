@@ -431,6 +431,13 @@ Namespace Dbi.WinControl.List
             Return New Rectangle(ColumnLeft(column) - _scrollX, RowTop(rows, i), _columns(column).Width, BaseRowHeight())
         End Function
 
+        ''' <summary>The rectangle of a column's header in client coordinates.</summary>
+        Public Function GetColumnHeaderRect(ByVal column As Integer) As Rectangle
+            Dim h = HeaderRect
+            If column < 0 OrElse column >= _columns.Count Then Return Rectangle.Empty
+            Return New Rectangle(ColumnLeft(column) - _scrollX, h.Y, _columns(column).Width, h.Height)
+        End Function
+
         ''' <summary>The area under a row's cells where its body text goes.</summary>
         Private Function BodyRect(ByVal row As Rectangle) As Rectangle
             Dim startCol As Integer = Math.Max(0, Math.Min(_bodyStart, Math.Max(0, _columns.Count - 1)))
