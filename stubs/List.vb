@@ -63,7 +63,7 @@ Namespace Dbi.WinControl.List
             BackColor = Color.White
             _vbar.Dock = DockStyle.Right : _vbar.Visible = False
             _hbar.Dock = DockStyle.Bottom : _hbar.Visible = False
-            _textBox.Visible = False : _textBox.Owner = Me
+            _textBox.Visible = False : _textBox.Owner = Me : _textBox.AutoSize = False
             _comboBox.Visible = False
             Controls.Add(_vbar) : Controls.Add(_hbar) : Controls.Add(_textBox) : Controls.Add(_comboBox)
             AddHandler _vbar.ValueChanged, Sub()
@@ -1011,9 +1011,8 @@ Namespace Dbi.WinControl.List
                 If c < 0 Then c = _columns.Count - 1 : r -= 1
                 If r < 0 OrElse r >= rows.Count Then Return
                 If rows(r).Header OrElse Not _columns(c).Visible Then Continue Do
+                ' a cell that is read-only or refused (InitializeCellEdit) is passed over
                 If BeginEdit(rows(r), c, True) Then Return
-                If _columns(c).ReadOnly OrElse _columns(c).IsCheck OrElse _columns(c).DataType = enumDataType.Image Then Continue Do
-                Return
             Loop
         End Sub
 
