@@ -388,7 +388,7 @@ Namespace Dbi.WinControl.List
             Return ClientSize.Width - If(_vbar.Visible, _vbar.Width, 0)
         End Function
 
-        Friend ReadOnly Property RowsArea() As Rectangle
+        Public ReadOnly Property RowsArea() As Rectangle
             Get
                 Dim h = HeaderRect
                 Return New Rectangle(0, h.Bottom, RowsAreaWidth(), Math.Max(0, ClientSize.Height - h.Bottom - If(_hbar.Visible, _hbar.Height, 0)))
@@ -399,7 +399,7 @@ Namespace Dbi.WinControl.List
             Return Font.Height + 6 + _itemHeightOffset
         End Function
 
-        Friend Function RowHeight(ByVal node As dbiNodeItem) As Integer
+        Public Function RowHeight(ByVal node As dbiNodeItem) As Integer
             Return BaseRowHeight() + node.HeightOffset
         End Function
 
