@@ -152,7 +152,7 @@ Public Class Form1
                 datePicker.Value = tDate
             ElseIf e.ColumnIndex = 2 Then
                 ' Seeds the picker from the cell before DisplayUserControl shows it.
-                timePicker.Text = e.Text
+                timePicker.Value = Date.Today.Add(CDate(e.Text).TimeOfDay)
             End If
         Else
             e.AllowEdit = False
