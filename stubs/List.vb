@@ -63,7 +63,7 @@ Namespace Dbi.WinControl.List
             BackColor = Color.White
             _vbar.Dock = DockStyle.Right : _vbar.Visible = False
             _hbar.Dock = DockStyle.Bottom : _hbar.Visible = False
-            _textBox.Visible = False : _textBox.Owner = Me
+            _textBox.Visible = False : _textBox.Owner = Me : _textBox.AutoSize = False
             _comboBox.Visible = False
             Controls.Add(_vbar) : Controls.Add(_hbar) : Controls.Add(_textBox) : Controls.Add(_comboBox)
             AddHandler _vbar.ValueChanged, Sub()
@@ -388,7 +388,7 @@ Namespace Dbi.WinControl.List
             Return ClientSize.Width - If(_vbar.Visible, _vbar.Width, 0)
         End Function
 
-        Friend ReadOnly Property RowsArea() As Rectangle
+        Public ReadOnly Property RowsArea() As Rectangle
             Get
                 Dim h = HeaderRect
                 Return New Rectangle(0, h.Bottom, RowsAreaWidth(), Math.Max(0, ClientSize.Height - h.Bottom - If(_hbar.Visible, _hbar.Height, 0)))
@@ -399,7 +399,7 @@ Namespace Dbi.WinControl.List
             Return Font.Height + 6 + _itemHeightOffset
         End Function
 
-        Friend Function RowHeight(ByVal node As dbiNodeItem) As Integer
+        Public Function RowHeight(ByVal node As dbiNodeItem) As Integer
             Return BaseRowHeight() + node.HeightOffset
         End Function
 
@@ -429,6 +429,13 @@ Namespace Dbi.WinControl.List
             Dim i As Integer = rows.IndexOf(node)
             If i < _top OrElse column < 0 OrElse column >= _columns.Count Then Return Rectangle.Empty
             Return New Rectangle(ColumnLeft(column) - _scrollX, RowTop(rows, i), _columns(column).Width, BaseRowHeight())
+        End Function
+
+        ''' <summary>The rectangle of a column's header in client coordinates.</summary>
+        Public Function GetColumnHeaderRect(ByVal column As Integer) As Rectangle
+            Dim h = HeaderRect
+            If column < 0 OrElse column >= _columns.Count Then Return Rectangle.Empty
+            Return New Rectangle(ColumnLeft(column) - _scrollX, h.Y, _columns(column).Width, h.Height)
         End Function
 
         ''' <summary>The area under a row's cells where its body text goes.</summary>
@@ -624,10 +631,16 @@ Namespace Dbi.WinControl.List
                 g.DrawLine(Pens.Black, pm.X + 2, pm.Y + 4, pm.Right - 2, pm.Y + 4)
                 If Not n.Expanded Then g.DrawLine(Pens.Black, pm.X + 4, pm.Y + 2, pm.X + 4, pm.Bottom - 2)
             End If
-            If n.Header Then
-                ' A header row shows its text across the row.
+            If n.Header OrElse _columns.Count = 0 Then
+                ' A header row (and a row of a list without columns) shows its text across the row.
+                Dim tx As Integer = indent + 4 - _scrollX
+                If Not n.Header AndAlso n.ImageIndex >= 0 AndAlso ImageList IsNot Nothing AndAlso n.ImageIndex < ImageList.Images.Count Then
+                    Dim img = ImageList.Images(n.ImageIndex)
+                    g.DrawImage(img, tx, rr.Y + (baseH - img.Height) \ 2, img.Width, img.Height)
+                    tx += img.Width + 3
+                End If
                 Using b As New SolidBrush(fore), sf = Format(ContentAlignment.MiddleLeft)
-                    g.DrawString(n.GetCellText(0), font, b, New Rectangle(indent + 4 - _scrollX, rr.Y, rr.Width - indent, baseH), sf)
+                    g.DrawString(n.GetCellText(0), font, b, New Rectangle(tx, rr.Y, rr.Width - tx, baseH), sf)
                 End Using
             Else
                 Dim firstImage As Boolean = n.ImageIndex >= 0 AndAlso ImageList IsNot Nothing AndAlso n.ImageIndex < ImageList.Images.Count
@@ -653,7 +666,7 @@ Namespace Dbi.WinControl.List
                     If col.IsCheck Then
                         Dim box As New Rectangle(cr.X + (cr.Width - 13) \ 2, cr.Y + (baseH - 13) \ 2, 13, 13)
                         ControlPaint.DrawCheckBox(g, box, If(n.GetCellChecked(c), ButtonState.Checked, ButtonState.Normal) Or ButtonState.Flat)
-                    ElseIf col.DataType = enumDataType.Image Then
+                    ElseIf col.DataType = enumDataType.Image OrElse col.DataType = enumDataType.Note Then
                         Dim k As Integer
                         If Integer.TryParse(text, k) AndAlso ImageList IsNot Nothing AndAlso k >= 0 AndAlso k < ImageList.Images.Count Then
                             Dim img = ImageList.Images(k)
@@ -911,7 +924,7 @@ Namespace Dbi.WinControl.List
             If _editNode IsNot Nothing Then EndEdit(True, Keys.None)
             If node Is Nothing OrElse column < 0 OrElse column >= _columns.Count Then Return False
             Dim col = _columns(column)
-            If col.ReadOnly OrElse col.IsCheck OrElse col.DataType = enumDataType.Image Then Return False
+            If col.ReadOnly OrElse col.IsCheck OrElse col.DataType = enumDataType.Image OrElse col.DataType = enumDataType.Note Then Return False
             Dim ie As New InitializeCellEditEventArgs With {.NodeItem = node, .ColumnIndex = column}
             RaiseEvent InitializeCellEdit(Me, ie)
             If navigating AndAlso Not ie.AllowEdit Then Return False
@@ -998,9 +1011,8 @@ Namespace Dbi.WinControl.List
                 If c < 0 Then c = _columns.Count - 1 : r -= 1
                 If r < 0 OrElse r >= rows.Count Then Return
                 If rows(r).Header OrElse Not _columns(c).Visible Then Continue Do
+                ' a cell that is read-only or refused (InitializeCellEdit) is passed over
                 If BeginEdit(rows(r), c, True) Then Return
-                If _columns(c).ReadOnly OrElse _columns(c).IsCheck OrElse _columns(c).DataType = enumDataType.Image Then Continue Do
-                Return
             Loop
         End Sub
 
