@@ -83,7 +83,7 @@ Public Class P017Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = Open(Of Form1)()
-        DirectCast(f.GetType().GetProperty("button1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing), Button).PerformClick()
+        DirectCast(f.GetType().GetProperty("button1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing), System.Windows.Forms.Button).PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

@@ -125,7 +125,7 @@ Public Class P025Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = OpenForm()
-        DirectCast(f.GetType().GetProperty("button1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing), Button).PerformClick()
+        DirectCast(f.GetType().GetProperty("button1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing), System.Windows.Forms.Button).PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

@@ -106,7 +106,7 @@ Public Class P029Tests
     Public Sub Close_ClosesTheForm()
         Dim l As Dbi.WinControl.List.dbiList = Nothing
         Dim f = OpenForm(l)
-        DirectCast(W(f, "button1"), Button).PerformClick()
+        DirectCast(W(f, "button1"), System.Windows.Forms.Button).PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

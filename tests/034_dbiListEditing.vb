@@ -103,12 +103,12 @@ Public Class P034Tests
     Public Sub ScrollButtons_ShowFirstAndLastCell()
         Dim f = Open(Of Form1)()
         Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
-        DirectCast(W(f, "button2"), Button).PerformClick()
+        DirectCast(W(f, "button2"), System.Windows.Forms.Button).PerformClick()
         Dim last = l.Items(l.Items.Count - 1)
         Dim r = l.GetCellRect(last, 5)
         Assert.False(r.IsEmpty)
         Assert.True(r.Right <= l.ClientSize.Width AndAlso r.Bottom <= l.ClientSize.Height)
-        DirectCast(W(f, "button1"), Button).PerformClick()
+        DirectCast(W(f, "button1"), System.Windows.Forms.Button).PerformClick()
         r = l.GetCellRect(l.Items(0), 0)
         Assert.Equal(0, r.X)
         f.Close()
@@ -117,7 +117,7 @@ Public Class P034Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = Open(Of Form1)()
-        DirectCast(W(f, "button3"), Button).PerformClick()
+        DirectCast(W(f, "button3"), System.Windows.Forms.Button).PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

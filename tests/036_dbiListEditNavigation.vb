@@ -77,7 +77,7 @@ Public Class P036Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = Open(Of Form1)()
-        DirectCast(W(f, "button1"), Button).PerformClick()
+        DirectCast(W(f, "button1"), System.Windows.Forms.Button).PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 
