@@ -11,7 +11,11 @@ if command -v cupsd >/dev/null && command -v lpadmin >/dev/null; then
   lpadmin -d PDF 2>/dev/null || true
 fi
 dotnet build dbi.sln -nologo -v:q "$@"
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+# The runner is copied into the build output, so that the data the parts read beside the program
+# (Application.StartupPath) goes there and not into the package cache.
+mkdir -p tests/bin/runner
+cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.* tests/bin/runner/
+runner=tests/bin/runner/xunit.console.exe
 set +e
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/net48/Tests.dll -noshadow -parallel none | tee /tmp/xunit.out
 rc=${PIPESTATUS[0]}

@@ -1,6 +1,7 @@
 ' Shared by the parts that call it: each such part compiles this file into itself.
-' A form designed at 96 DPI has its fonts drawn larger on a 120-DPI screen; testDPISetting reports the
-' screen's DPI, and hookFormObjects brings the form's fonts back to the sizes of the designer there.
+' The parts' forms are laid out at 96 DPI with AutoScaleMode None. On a 120-DPI screen their fonts are drawn
+' larger while the framework keeps the designed pixel sizes; testDPISetting reports the screen's DPI, and
+' hookFormObjects scales the form up so that its layout fits the larger fonts.
 
 Public Module _96120DPI
 
@@ -18,22 +19,10 @@ Public Module _96120DPI
     End Function
 
     ''' <summary>
-    ''' For a 120-DPI screen: scales the font of the form and of each control on it by 96/120, so that
-    ''' the text keeps the size and the controls the layout of the 96-DPI designer.
+    ''' For a 120-DPI screen: scales the form and every control on it, sizes and locations, by 120/96.
     ''' </summary>
     Public Sub hookFormObjects(ByVal frm As Form, ByVal smallFont As LargeFontSize, ByVal largeFont As LargeFontSize)
-        Dim fonts As New List(Of KeyValuePair(Of Control, Font))
-        CollectFonts(frm, fonts)
-        For Each pair As KeyValuePair(Of Control, Font) In fonts
-            pair.Key.Font = New Font(pair.Value.FontFamily, pair.Value.SizeInPoints * 96.0F / 120.0F, pair.Value.Style, GraphicsUnit.Point)
-        Next
-    End Sub
-
-    Private Sub CollectFonts(ByVal parent As Control, ByVal fonts As List(Of KeyValuePair(Of Control, Font)))
-        fonts.Add(New KeyValuePair(Of Control, Font)(parent, parent.Font))
-        For Each child As Control In parent.Controls
-            CollectFonts(child, fonts)
-        Next
+        frm.Scale(New SizeF(120.0F / 96.0F, 120.0F / 96.0F))
     End Sub
 
 End Module

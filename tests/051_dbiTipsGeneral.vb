@@ -219,17 +219,16 @@ Public Class P051Tests
         Assert.True(f.IsDisposed)
     End Sub
 
-    ''' <summary>hookFormObjects (the 120-DPI rule) brings every control's font to 96/120 of its size, once.</summary>
+    ''' <summary>hookFormObjects (the 120-DPI rule) scales the form and its controls, sizes and locations, by 120/96.</summary>
     <Fact>
-    Public Sub HookFormObjectsScalesEachFontOnce()
+    Public Sub HookFormObjectsScalesTheLayoutUp()
         Dim f = OpenForm()
-        Dim label As Single = f.Label8.Font.SizeInPoints
-        Dim text As Single = f.TextBoxHeaderText.Font.SizeInPoints
-        Dim form As Single = f.Font.SizeInPoints
+        Dim box As Rectangle = f.TextBoxHeaderText.Bounds
+        Dim width As Integer = f.Width
         dbiTipsGeneral._96120DPI.hookFormObjects(f, 1, 2)
-        Assert.Equal(label * 0.8F, f.Label8.Font.SizeInPoints, 2)
-        Assert.Equal(text * 0.8F, f.TextBoxHeaderText.Font.SizeInPoints, 2)
-        Assert.Equal(form * 0.8F, f.Font.SizeInPoints, 2)
+        Assert.InRange(f.TextBoxHeaderText.Left, CInt(box.X * 1.25) - 1, CInt(box.X * 1.25) + 1)
+        Assert.InRange(f.TextBoxHeaderText.Width, CInt(box.Width * 1.25) - 1, CInt(box.Width * 1.25) + 1)
+        Assert.InRange(f.Width, CInt(width * 1.25) - 2, CInt(width * 1.25) + 2)
         Assert.Equal(96, dbiTipsGeneral._96120DPI.testDPISetting(f))
         f.Close()
     End Sub

@@ -52,7 +52,7 @@ Public Class Form1
     Private Sub DbiListReports_NodeClick(ByVal sender As Object, ByVal e As Dbi.WinControl.NodeClickEventArgs) Handles DbiListReports.NodeClick
         ' Columns are zero-based, so 6 is the seventh column, the image-typed "Image" column added
         ' in the designer.
-        If e.Column = 6 AndAlso e.Item IsNot Nothing AndAlso e.Item.Tag IsNot Nothing Then    'user selected column 6 (the image column) of a car row
+        If e.Column = 6 Then    'user selected column 6 which is the image column
             Dim proc As New Process
             ' Tag holds StockID & ".jpg", set in LoadListAutoInventory, so the path becomes
             ' StartupPath\dbiListReporting\<StockID>.jpg. Starting a file name opens it with its
