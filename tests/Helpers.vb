@@ -9,9 +9,17 @@ Public Module Helpers
         Return f
     End Function
 
-    ''' <summary>A control the designer declares Private, by its name.</summary>
+    ''' <summary>A control the designer declares Private (or another private field of the form), by its name.</summary>
     Public Function Ctl(Of T)(ByVal owner As Object, ByVal name As String) As T
-        Return CType(owner.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(owner), T)
+        Return CType(Ctl(owner, name), T)
+    End Function
+
+    ''' <summary>The same, untyped, for late-bound use.</summary>
+    Public Function Ctl(ByVal owner As Object, ByVal name As String) As Object
+        Const b As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim p = owner.GetType().GetProperty(name, b)
+        If p IsNot Nothing Then Return p.GetValue(owner)
+        Return owner.GetType().GetField(name, b).GetValue(owner)
     End Function
 
     ''' <summary>Calls a control's protected On... method, as the user's mouse or keyboard would (e.g. "OnMouseEnter").</summary>
@@ -39,13 +47,152 @@ Public Module Helpers
         t.Stop()
     End Sub
 
-    Private Function FindButton(ByVal parent As Control, ByVal text As String) As Button
+    ''' <summary>The button with the given text (less its "&amp;") in parent or any control inside it.</summary>
+    Public Function FindButton(ByVal parent As Control, ByVal text As String) As Button
         For Each c As Control In parent.Controls
             If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = text Then Return CType(c, Button)
             Dim inner As Button = FindButton(c, text)
             If inner IsNot Nothing Then Return inner
         Next
         Return Nothing
+    End Function
+
+    ''' <summary>Presses OK on the next modal window but owner once it shows, as the user would; notes its title in seen.</summary>
+    Public Sub AcceptNextDialog(ByVal owner As Form, Optional ByVal seen As List(Of String) = Nothing)
+        Dim t As New Timer() With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each frm As Form In Application.OpenForms
+                                   If frm IsNot owner AndAlso frm.Visible AndAlso frm.Modal Then
+                                       Dim ok = FindButton(frm, "OK")
+                                       If ok IsNot Nothing Then
+                                           t.Stop() : t.Dispose()
+                                           If seen IsNot Nothing Then seen.Add(frm.Text)
+                                           ok.PerformClick() : Return
+                                       End If
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>Runs act and closes each window it opens (with the answer, where one is given); returns their titles.</summary>
+    Public Function DialogsShownBy(ByVal act As Action, Optional ByVal answer As DialogResult = DialogResult.None) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim main = Application.OpenForms.Cast(Of Form).ToList()
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If main.Contains(frm) Then Continue For
+                                   seen.Add(frm.Text)
+                                   If answer <> DialogResult.None Then frm.DialogResult = answer
+                                   frm.Close()
+                               Next
+                           End Sub
+        t.Start()
+        act()
+        t.Stop() : t.Dispose()
+        Return seen
+    End Function
+
+    ''' <summary>Closes every modal window but the main form while the code waits (MessageBox, print dialog, preview).</summary>
+    Public Function DismissDialogs(ByVal main As Form, Optional ByVal interval As Integer = 200) As Timer
+        Dim t As New Timer With {.Interval = interval}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f IsNot main AndAlso f.Modal Then f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Clicks; opening the file afterwards needs a desktop opener (xdg-open), which a bare machine lacks.</summary>
+    Public Sub ClickOpening(ByVal b As Button)
+        Try
+            b.PerformClick()
+        Catch ex As System.ComponentModel.Win32Exception
+        End Try
+    End Sub
+
+    ''' <summary>Lets the forms run (timers, painting) for ms milliseconds.</summary>
+    Public Sub Wait(ByVal ms As Integer)
+        Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        While sw.ElapsedMilliseconds < ms
+            Application.DoEvents() : Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>Raises the timer's Tick, as its interval passing would, the given number of times.</summary>
+    Public Sub Tick(ByVal t As Timer, Optional ByVal times As Integer = 1)
+        For i = 1 To times
+            Raise(t, "OnTick")
+        Next
+    End Sub
+
+    ''' <summary>Moves the track bar as the user would: sets the value and raises Scroll.</summary>
+    Public Sub Slide(ByVal tb As TrackBar, ByVal v As Integer)
+        tb.Value = v
+        Raise(tb, "OnScroll")
+    End Sub
+
+    ''' <summary>The visible tip windows (the stand-in's tip windows are titled "dbiTips").</summary>
+    Public Function ShownTips() As List(Of Form)
+        Application.DoEvents()
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Text = "dbiTips" AndAlso w.Visible).ToList()
+    End Function
+
+    ''' <summary>The top of the node's row in the list.</summary>
+    Public Function RowY(ByVal l As Dbi.WinControl.List.dbiList, ByVal n As Dbi.WinControl.dbiNodeItem) As Integer
+        Dim rows = l.VisibleNodes()
+        Dim y = l.RowsArea.Top
+        For i As Integer = 0 To rows.IndexOf(n) - 1 : y += l.RowHeight(rows(i)) : Next
+        Return y
+    End Function
+
+    Public Sub DoubleClickCell(ByVal l As Dbi.WinControl.List.dbiList, ByVal row As Integer, ByVal col As Integer)
+        Dim r = l.GetCellRect(l.Items(row), col)
+        Raise(l, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, r.X + 5, r.Y + 5, 0))
+    End Sub
+
+    ''' <summary>Calls the control's own mouse handler OnMouse{kind} (Down, Move, Up) at p.</summary>
+    Public Sub Mouse(ByVal c As Control, ByVal kind As String, ByVal p As Point, Optional ByVal b As MouseButtons = MouseButtons.Left, Optional ByVal clicks As Integer = 1)
+        Raise(c, "OnMouse" & kind, New MouseEventArgs(b, clicks, p.X, p.Y, 0))
+    End Sub
+
+    ''' <summary>A point in the date's header strip (above its appointments) in a calendar or month.</summary>
+    Public Function DatePoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
+        Dim r As Rectangle = c.DateBounds(d)
+        Return New Point(r.X + r.Width \ 2, r.Y + 4)
+    End Function
+
+    Public Sub ClickDate(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date, Optional ByVal b As MouseButtons = MouseButtons.Left)
+        Mouse(c, "Down", DatePoint(c, d), b) : Mouse(c, "Up", DatePoint(c, d), b)
+    End Sub
+
+    Public Sub DragDates(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
+        Mouse(c, "Down", DatePoint(c, d1)) : Mouse(c, "Move", DatePoint(c, d2)) : Mouse(c, "Up", DatePoint(c, d2))
+    End Sub
+
+    ''' <summary>Drags from near the left end of d1's header strip to d2's.</summary>
+    Public Sub Drag(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
+        For Each s In {New KeyValuePair(Of String, Date)("Down", d1), New KeyValuePair(Of String, Date)("Move", d2), New KeyValuePair(Of String, Date)("Up", d2)}
+            Dim r As Rectangle = c.DateBounds(s.Value)
+            Mouse(c, s.Key, New Point(r.X + 5, r.Y + 4))
+        Next
+    End Sub
+
+    ''' <summary>The point of the first appointment drawn in the date's cell.</summary>
+    Public Function ApptPoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
+        Dim r As Rectangle = c.DateBounds(d)
+        For y As Integer = r.Y To r.Bottom - 1
+            If c.AppointmentAt(r.X + 10, y) >= 0 Then Return New Point(r.X + 10, y + 2)
+        Next
+        Return Point.Empty
+    End Function
+
+    Public Function ArrowPoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
+        Dim r As Rectangle = c.DateBounds(d)
+        Return New Point(r.Right - 7, r.Bottom - 7)
     End Function
 
 End Module
