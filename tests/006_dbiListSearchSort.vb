@@ -4,21 +4,8 @@ Imports dbiListSearchSort
 
 Public Class P006Tests
 
-    ''' <summary>Runs the control's own handler for a user action (OnMouseDown, ...).</summary>
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
-    ''' <summary>A control of the form by its designer name (some are Private there).</summary>
-    Private Shared Function W(ByVal f As Object, ByVal name As String) As Object
-        Const b As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase
-        Dim p = f.GetType().GetProperty(name, b)
-        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
-        Return f.GetType().GetField(name, b).GetValue(f)
-    End Function
-
     Private Shared Function Lst(ByVal f As Form1) As Dbi.WinControl.List.dbiList
-        Return W(f, "DbiListSearchSort")
+        Return Ctl(f, "DbiListSearchSort")
     End Function
 
     Private Shared Function OpenForm() As Form1
@@ -57,10 +44,10 @@ Public Class P006Tests
     <Fact>
     Public Sub SearchByText_SelectsFirstRowAtOrAfter_IgnoringCase()
         Dim f = OpenForm()
-        W(f, "TextBoxSearchText").Text = "ma"
+        Ctl(f, "TextBoxSearchText").Text = "ma"
         Assert.Equal(0, Lst(f).SortColumn)
         Assert.Equal("Mango", Selected(f).GetCellText(0))
-        W(f, "TextBoxSearchText").Text = "zz"
+        Ctl(f, "TextBoxSearchText").Text = "zz"
         Assert.Same(Lst(f).Items(19), Selected(f))
         f.Close()
     End Sub
@@ -68,12 +55,12 @@ Public Class P006Tests
     <Fact>
     Public Sub SearchByNumber_SelectsFirstRowAtOrAbove()
         Dim f = OpenForm()
-        W(f, "NumericUpDownSearchNumber").Value = 5000
+        Ctl(f, "NumericUpDownSearchNumber").Value = 5000
         Dim nums = Cells(f, 1).Select(Function(s) Val(s)).ToList()
         Assert.Equal(nums.OrderBy(Function(d) d).ToList(), nums)
         Dim i As Integer = Lst(f).Items.IndexOf(Selected(f))
         Assert.True(nums(i) >= 5000 AndAlso nums(i - 1) < 5000)
-        W(f, "NumericUpDownSearchNumber").Value = 9999
+        Ctl(f, "NumericUpDownSearchNumber").Value = 9999
         Assert.Same(Lst(f).Items(19), Selected(f))
         f.Close()
     End Sub
@@ -81,8 +68,8 @@ Public Class P006Tests
     <Fact>
     Public Sub SearchByDate_SelectsFirstRowOnOrAfter()
         Dim f = OpenForm()
-        W(f, "TextBoxSearchText").Text = "a"
-        W(f, "DateTimePickerSearchDate").Value = New Date(2019, 6, 1, 15, 0, 0)
+        Ctl(f, "TextBoxSearchText").Text = "a"
+        Ctl(f, "DateTimePickerSearchDate").Value = New Date(2019, 6, 1, 15, 0, 0)
         Assert.Equal(2, Lst(f).SortColumn)
         Dim i As Integer = Lst(f).Items.IndexOf(Selected(f))
         Assert.True(CDate(Selected(f).GetCellText(2)) >= #6/1/2019#)
@@ -96,15 +83,15 @@ Public Class P006Tests
         Dim l = Lst(f)
         Dim r = l.GetColumnHeaderRect(1)
         Dim click As New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0)
-        UserDo(l, "OnMouseDown", click)
+        Raise(l, "OnMouseDown", click)
         Dim nums = Cells(f, 1).Select(Function(s) Val(s)).ToList()
         Assert.Equal(nums.OrderBy(Function(d) d).ToList(), nums)
-        UserDo(l, "OnMouseDown", click)
+        Raise(l, "OnMouseDown", click)
         Assert.Equal(enumSortDirection.Descending, l.SortDirection)
         nums = Cells(f, 1).Select(Function(s) Val(s)).ToList()
         Assert.Equal(nums.OrderByDescending(Function(d) d).ToList(), nums)
         ' a search on the same column turns the list back to ascending before scanning
-        W(f, "NumericUpDownSearchNumber").Value = 1
+        Ctl(f, "NumericUpDownSearchNumber").Value = 1
         Assert.Equal(enumSortDirection.Ascending, l.SortDirection)
         Assert.Same(l.Items(0), Selected(f))
         f.Close()
@@ -130,7 +117,7 @@ Public Class P006Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = OpenForm()
-        W(f, "ButtonExit").PerformClick()
+        Ctl(f, "ButtonExit").PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

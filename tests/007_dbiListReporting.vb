@@ -4,17 +4,6 @@ Imports dbiListReporting
 
 Public Class P007Tests
 
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
-    Private Shared Function W(ByVal f As Object, ByVal name As String) As Object
-        Const b As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase
-        Dim p = f.GetType().GetProperty(name, b)
-        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
-        Return f.GetType().GetField(name, b).GetValue(f)
-    End Function
-
     ''' <summary>Copies the data beside the program (Application.StartupPath), as the build puts it beside the part.</summary>
     Private Shared Sub CopyBesideProgram(ByVal rel As String)
         Dim src As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(P007Tests).Assembly.Location), rel)
@@ -24,7 +13,7 @@ Public Class P007Tests
     End Sub
 
     Private Shared Function Lst(ByVal f As Form1) As Dbi.WinControl.List.dbiList
-        Return W(f, "DbiListReports")
+        Return Ctl(f, "DbiListReports")
     End Function
 
     Private Shared Function OpenForm() As Form1
@@ -83,7 +72,7 @@ Public Class P007Tests
         Dim r = l.GetCellRect(car, 6)
         Dim opened As String = Nothing
         Try
-            UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+            Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
             opened = "started"
         Catch ex As TargetInvocationException
             ' no program here opens a .jpg; the start was tried on the photo's path
@@ -98,12 +87,12 @@ Public Class P007Tests
     <Fact>
     Public Sub NotesOptionsButton_TogglesPanels()
         Dim f = OpenForm()
-        Dim grp As GroupBox = W(f, "groupBoxPrintOptions")
-        W(f, "ButtonNotesOptions").PerformClick()
+        Dim grp As GroupBox = Ctl(f, "groupBoxPrintOptions")
+        Ctl(f, "ButtonNotesOptions").PerformClick()
         Assert.True(grp.Visible)
         Assert.False(f.TextBoxNotes.Visible)
-        Assert.Equal("Report Notes", W(f, "ButtonNotesOptions").Text)
-        W(f, "ButtonNotesOptions").PerformClick()
+        Assert.Equal("Report Notes", Ctl(f, "ButtonNotesOptions").Text)
+        Ctl(f, "ButtonNotesOptions").PerformClick()
         Assert.False(grp.Visible)
         Assert.True(f.TextBoxNotes.Visible)
         f.Close()
@@ -113,7 +102,7 @@ Public Class P007Tests
     Public Sub PrintReport_UsesMarginsBorderAndReportType()
         Dim f = OpenForm()
         Dim l = Lst(f)
-        W(f, "ButtonNotesOptions").PerformClick()
+        Ctl(f, "ButtonNotesOptions").PerformClick()
         f.CheckBoxPrintPreview.Checked = False
         f.NumericUpDownPMTop.Value = 60
         f.ComboBoxPrintPageBorder.SelectedIndex = 3
@@ -136,7 +125,7 @@ Public Class P007Tests
     Public Sub PrintPreview_ShowsThePages()
         Dim f = OpenForm()
         Dim l = Lst(f)
-        W(f, "ButtonNotesOptions").PerformClick()
+        Ctl(f, "ButtonNotesOptions").PerformClick()
         f.CheckBoxPrintPreview.Checked = True
         Dim t As New Timer With {.Interval = 1500}
         AddHandler t.Tick, Sub()
@@ -154,7 +143,7 @@ Public Class P007Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = OpenForm()
-        W(f, "button1").PerformClick()
+        Ctl(f, "button1").PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

@@ -1,17 +1,7 @@
-Imports System.Reflection
 Imports Dbi.WinControl
 Imports dbiListCustomControls
 
 Public Class P017Tests
-
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
-    Private Shared Sub DoubleClickCell(ByVal l As Dbi.WinControl.List.dbiList, ByVal row As Integer, ByVal col As Integer)
-        Dim r = l.GetCellRect(l.Items(row), col)
-        UserDo(l, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, r.X + 5, r.Y + 5, 0))
-    End Sub
 
     <Fact>
     Public Sub DateCell_EditedWithPickerOverTheCell_TabWritesBackAndMoves()
@@ -24,7 +14,7 @@ Public Class P017Tests
         Assert.Equal(CDate(l.Items(0).GetCellText(2)), f.dateTimePicker1.Value.Date)
         Dim picked As New Date(2030, 3, 4)
         f.dateTimePicker1.Value = picked
-        UserDo(f.dateTimePicker1, "OnKeyDown", New KeyEventArgs(Keys.Tab))
+        Raise(f.dateTimePicker1, "OnKeyDown", New KeyEventArgs(Keys.Tab))
         Assert.Equal(picked.ToLongDateString(), l.Items(0).GetCellText(2))
         Assert.False(f.dateTimePicker1.Visible)
         Assert.Equal(3, l.Columns.IndexOf(l.EditColumn))
@@ -38,12 +28,12 @@ Public Class P017Tests
         Dim l = f.DbiList1
         DoubleClickCell(l, 1, 2)
         f.dateTimePicker1.Value = New Date(2031, 1, 2)
-        UserDo(f.dateTimePicker1, "OnKeyDown", New KeyEventArgs(Keys.Tab Or Keys.Shift))
+        Raise(f.dateTimePicker1, "OnKeyDown", New KeyEventArgs(Keys.Tab Or Keys.Shift))
         Assert.Equal(New Date(2031, 1, 2).ToLongDateString(), l.Items(1).GetCellText(2))
         Assert.Equal(1, l.Columns.IndexOf(l.EditColumn))
         DoubleClickCell(l, 2, 2)
         f.dateTimePicker1.Value = New Date(2032, 5, 6)
-        UserDo(f.dateTimePicker1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(f.dateTimePicker1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal(New Date(2032, 5, 6).ToLongDateString(), l.Items(2).GetCellText(2))
         Assert.Equal(3, l.Columns.IndexOf(l.EditColumn))
         f.Close()
@@ -56,7 +46,7 @@ Public Class P017Tests
         Dim before = l.Items(3).GetCellText(2)
         DoubleClickCell(l, 3, 2)
         f.dateTimePicker1.Value = New Date(2033, 7, 8)
-        UserDo(f.dateTimePicker1, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+        Raise(f.dateTimePicker1, "OnKeyDown", New KeyEventArgs(Keys.Escape))
         Assert.Equal(before, l.Items(3).GetCellText(2))
         Assert.False(f.dateTimePicker1.Visible)
         Assert.Null(l.EditNode)
@@ -69,12 +59,12 @@ Public Class P017Tests
         Dim l = f.DbiList1
         DoubleClickCell(l, 4, 0)
         l.TextBox.Text = "Renamed"
-        UserDo(l.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Tab))
+        Raise(l.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Tab))
         Assert.Equal("Renamed", l.Items(4).GetCellText(0))
         DoubleClickCell(l, 5, 2)
         f.dateTimePicker1.Value = New Date(2034, 9, 10)
         Dim r = l.GetCellRect(l.Items(6), 0)
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
         Assert.Equal(New Date(2034, 9, 10).ToLongDateString(), l.Items(5).GetCellText(2))
         Assert.False(f.dateTimePicker1.Visible)
         f.Close()
@@ -83,7 +73,7 @@ Public Class P017Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = Open(Of Form1)()
-        DirectCast(f.GetType().GetProperty("button1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing), System.Windows.Forms.Button).PerformClick()
+        Ctl(Of System.Windows.Forms.Button)(f, "button1").PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

@@ -5,24 +5,13 @@ Imports dbiListDataBinding
 
 Public Class P018Tests
 
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
-    Private Shared Function W(ByVal f As Object, ByVal name As String) As Object
-        Const b As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
-        Dim p = f.GetType().GetProperty(name, b)
-        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
-        Return f.GetType().GetField(name, b).GetValue(f)
-    End Function
-
     Private Shared ReadOnly DataFile As String = IO.Path.Combine(Application.StartupPath, "dbiListDataBindingDB.xml")
 
     ''' <summary>Puts a fresh copy of the data beside the program (Application.StartupPath) and opens the form.</summary>
     Private Shared Function OpenForm(ByRef contacts As dbiList, ByRef details As dbiList) As Form1
         IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(P018Tests).Assembly.Location), "dbiListDataBindingDB.xml"), DataFile, True)
         Dim f = Open(Of Form1)()
-        contacts = W(f, "dbiListContacts") : details = W(f, "dbiListDetails")
+        contacts = Ctl(f, "dbiListContacts") : details = Ctl(f, "dbiListDetails")
         contacts.Refresh() : details.Refresh()
         Application.DoEvents()
         Return f
@@ -31,30 +20,8 @@ Public Class P018Tests
     Private Shared Sub ClickCell(ByVal l As dbiList, ByVal n As dbiNodeItem, ByVal col As Integer, Optional ByVal double_ As Boolean = False)
         Dim r = l.GetCellRect(n, Math.Max(col, 0))
         If col < 0 Then r = New Rectangle(40, RowY(l, n), 10, 10)
-        UserDo(l, If(double_, "OnMouseDoubleClick", "OnMouseDown"), New MouseEventArgs(MouseButtons.Left, If(double_, 2, 1), r.X + 5, r.Y + 5, 0))
+        Raise(l, If(double_, "OnMouseDoubleClick", "OnMouseDown"), New MouseEventArgs(MouseButtons.Left, If(double_, 2, 1), r.X + 5, r.Y + 5, 0))
     End Sub
-
-    Private Shared Function RowY(ByVal l As dbiList, ByVal n As dbiNodeItem) As Integer
-        Dim rows = l.VisibleNodes()
-        Dim y = l.RowsArea.Top
-        For i As Integer = 0 To rows.IndexOf(n) - 1 : y += l.RowHeight(rows(i)) : Next
-        Return y
-    End Function
-
-    Private Shared Function DialogsShownBy(ByVal act As Action, ByVal answer As DialogResult) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim main = Application.OpenForms.Cast(Of Form).ToList()
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If Not main.Contains(frm) Then seen.Add(frm.Text) : frm.DialogResult = answer : frm.Close()
-                               Next
-                           End Sub
-        t.Start()
-        act()
-        t.Stop() : t.Dispose()
-        Return seen
-    End Function
 
     <Fact>
     Public Sub FirstPaint_ShowsCompanyTree_AndFirstContactsDetailsSorted()
@@ -87,7 +54,7 @@ Public Class P018Tests
         Dim n = d.Items(0)
         ClickCell(d, n, 0, True)
         d.TextBox.Text = "New subject"
-        UserDo(d.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(d.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal("New subject", DirectCast(n.Tag, DataRow)("Subject"))
         ClickCell(d, n, 3, True)
         Assert.True(d.ComboBox.Visible)
@@ -106,16 +73,16 @@ Public Class P018Tests
         Dim row As DataRow = n.Tag
         Dim time = CDate(row("ContactDateTime")).TimeOfDay
         ClickCell(d, n, 1, True)
-        Dim dp As DateTimePicker = W(f, "datePicker")
+        Dim dp As DateTimePicker = Ctl(f, "datePicker")
         Assert.True(dp.Visible)
         dp.Value = New Date(2021, 2, 3)
-        UserDo(dp, "OnKeyDown", New KeyEventArgs(Keys.Tab))
+        Raise(dp, "OnKeyDown", New KeyEventArgs(Keys.Tab))
         Assert.Equal(New Date(2021, 2, 3).Add(time), CDate(row("ContactDateTime")))
         Assert.Equal("02/03/2021", n.GetCellText(1))
-        Dim tp As DateTimePicker = W(f, "timePicker")
+        Dim tp As DateTimePicker = Ctl(f, "timePicker")
         Assert.True(tp.Visible) ' Tab moved on to the time cell
         tp.Value = New Date(2000, 1, 1, 16, 45, 0)
-        UserDo(tp, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(tp, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal(New Date(2021, 2, 3, 16, 45, 0), CDate(row("ContactDateTime")))
         f.Close()
     End Sub
@@ -138,21 +105,21 @@ Public Class P018Tests
     Public Sub NewAndDeleteDetail_ThenSavedOnClose()
         Dim c As dbiList = Nothing, d As dbiList = Nothing
         Dim f = OpenForm(c, d)
-        Dim menu As ContextMenuStrip = W(f, "ContextMenuContactDetails")
+        Dim menu As ContextMenuStrip = Ctl(f, "ContextMenuContactDetails")
         Dim r = d.GetCellRect(d.Items(0), 0)
-        UserDo(d, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, r.X + 5, r.Y + 5, 0))
+        Raise(d, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, r.X + 5, r.Y + 5, 0))
         Assert.True(menu.Visible AndAlso menu.Items(1).Enabled)
-        GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu, New Object() {New ToolStripItemClickedEventArgs(menu.Items(0))})
+        Raise(menu, "OnItemClicked", New ToolStripItemClickedEventArgs(menu.Items(0)))
         Assert.Equal(4, d.Items.Count)
         Dim added = d.Items(3)
         Assert.Same(added, d.EditNode)
         d.TextBox.Text = "Added by test"
-        UserDo(d.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(d.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         ' Delete key on the first row, answered OK
         ClickCell(d, d.Items(0), 0)
         Dim gone As DataRow = d.Items(0).Tag
         Dim subject = gone("Subject").ToString()
-        DialogsShownBy(Sub() UserDo(d, "OnKeyDown", New KeyEventArgs(Keys.Delete)), DialogResult.OK)
+        DialogsShownBy(Sub() Raise(d, "OnKeyDown", New KeyEventArgs(Keys.Delete)), DialogResult.OK)
         Assert.Equal(3, d.Items.Count)
         Assert.True(gone.RowState = DataRowState.Deleted OrElse gone.RowState = DataRowState.Detached)
         f.Close()

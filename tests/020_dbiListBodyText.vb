@@ -1,12 +1,7 @@
-Imports System.Reflection
 Imports Dbi.WinControl
 Imports dbiListBodyText
 
 Public Class P020Tests
-
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
 
     Private Shared Function OpenForm() As Form1
         Dim f = Open(Of Form1)()
@@ -56,9 +51,9 @@ Public Class P020Tests
         Dim before = n.HeightOffset
         Dim r = l.GetCellRect(n, 3)
         Dim bottom = r.Y + r.Height + n.HeightOffset - 1
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, bottom, 0))
-        UserDo(l, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, r.X + 5, bottom + 20, 0))
-        UserDo(l, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, bottom + 20, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, bottom, 0))
+        Raise(l, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, r.X + 5, bottom + 20, 0))
+        Raise(l, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, bottom + 20, 0))
         Assert.Equal(before + 20, n.HeightOffset)
         f.Close()
     End Sub
@@ -81,11 +76,11 @@ Public Class P020Tests
         Dim f = OpenForm()
         Dim l = f.DbiList1
         Dim r = l.GetColumnHeaderRect(3)
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
         Assert.Equal("Frank Miller", l.Items(0).GetCellText(3))
         Assert.Equal("testAccount@mailtest.example", l.Items(4).GetCellText(3))
         r = l.GetColumnHeaderRect(5)
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
         Assert.Equal("testAccount@mailtest.example", l.Items(0).GetCellText(3))
         Assert.Equal("Frank Miller", l.Items(4).GetCellText(3))
         f.Close()
@@ -94,7 +89,7 @@ Public Class P020Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = OpenForm()
-        DirectCast(f.GetType().GetProperty("button1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing), System.Windows.Forms.Button).PerformClick()
+        Ctl(Of System.Windows.Forms.Button)(f, "button1").PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

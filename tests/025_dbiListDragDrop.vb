@@ -1,13 +1,8 @@
-Imports System.Reflection
 Imports Dbi.WinControl
 Imports Dbi.WinControl.List
 Imports dbiListDragDrop
 
 Public Class P025Tests
-
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
 
     Private Shared Function OpenForm() As Form1
         Dim f = Open(Of Form1)()
@@ -24,9 +19,9 @@ Public Class P025Tests
     Private Shared Function DropOn(ByVal target As Control, ByVal data As Object, ByVal at As Point) As DragDropEffects
         Dim p = target.PointToScreen(at)
         Dim enter As New DragEventArgs(New DataObject(data), 0, p.X, p.Y, DragDropEffects.Copy Or DragDropEffects.Move, DragDropEffects.None)
-        UserDo(target, "OnDragEnter", enter)
+        Raise(target, "OnDragEnter", enter)
         If enter.Effect <> DragDropEffects.None Then
-            UserDo(target, "OnDragDrop", New DragEventArgs(New DataObject(data), 0, p.X, p.Y, DragDropEffects.Copy Or DragDropEffects.Move, enter.Effect))
+            Raise(target, "OnDragDrop", New DragEventArgs(New DataObject(data), 0, p.X, p.Y, DragDropEffects.Copy Or DragDropEffects.Move, enter.Effect))
         End If
         Return enter.Effect
     End Function
@@ -36,21 +31,6 @@ Public Class P025Tests
         Dim y = l.RowsArea.Top
         For i As Integer = 0 To rows.IndexOf(n) - 1 : y += l.RowHeight(rows(i)) : Next
         Return New Point(40, y + 5)
-    End Function
-
-    Private Shared Function DialogsShownBy(ByVal act As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim main = Application.OpenForms.Cast(Of Form).ToList()
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If Not main.Contains(frm) Then seen.Add(frm.Text) : frm.Close()
-                               Next
-                           End Sub
-        t.Start()
-        act()
-        t.Stop() : t.Dispose()
-        Return seen
     End Function
 
     <Fact>
@@ -88,7 +68,7 @@ Public Class P025Tests
         Assert.Equal({"Invalid drag operation"}, seen.ToArray())
         Assert.Equal(2, Node(l, "Movies").Items.Count)
         ' moving a media type between lists
-        UserDo(f.DbiList2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, RowPoint(f.DbiList2, Node(f.DbiList2, "Music")).Y, 0))
+        Raise(f.DbiList2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, RowPoint(f.DbiList2, Node(f.DbiList2, "Music")).Y, 0))
         seen = DialogsShownBy(Sub() DropOn(l, f.DbiList2, RowPoint(l, Node(l, "Music"))))
         Assert.Equal({"Invalid drag operation"}, seen.ToArray())
         Assert.Equal(Nothing, l.Tag)
@@ -99,7 +79,7 @@ Public Class P025Tests
     Public Sub DraggingANodeToTheOtherList_MovesIt()
         Dim f = OpenForm()
         Dim movie1 = Node(f.DbiList2, "Movie 1")
-        UserDo(f.DbiList2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, RowPoint(f.DbiList2, movie1).Y, 0))
+        Raise(f.DbiList2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, RowPoint(f.DbiList2, movie1).Y, 0))
         Assert.Same(movie1, f.DbiList2.SelectedItems(0))
         Assert.Equal(DragDropEffects.Move, DropOn(f.DbiList1, f.DbiList2, RowPoint(f.DbiList1, Node(f.DbiList1, "Movies"))))
         Assert.Equal("Moved ... Movie 1", Node(f.DbiList1, "Movies").Items(2).Text)
@@ -111,12 +91,12 @@ Public Class P025Tests
     Public Sub DroppingOnTheLabel_DeletesTheSelectedItem_NotAMediaType()
         Dim f = OpenForm()
         Dim l = f.DbiList1
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, RowPoint(l, Node(l, "Book 1")).Y, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, RowPoint(l, Node(l, "Book 1")).Y, 0))
         Assert.Equal(DragDropEffects.Move, DropOn(f.LabelDeleteNode, l, New Point(5, 5)))
         Assert.Equal(2, Node(l, "Books").Items.Count)
         Assert.DoesNotContain(l.VisibleNodes(), Function(n) n.Text = "Book 1")
         Assert.Equal(DragDropEffects.None, DropOn(f.LabelDeleteNode, f.PictureBoxBookDrag.Tag, New Point(5, 5)))
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, RowPoint(l, Node(l, "Books")).Y, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, RowPoint(l, Node(l, "Books")).Y, 0))
         Dim seen = DialogsShownBy(Sub() DropOn(f.LabelDeleteNode, l, New Point(5, 5)))
         Assert.Equal({"Invalid drag operation"}, seen.ToArray())
         f.Close()
@@ -125,7 +105,7 @@ Public Class P025Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = OpenForm()
-        DirectCast(f.GetType().GetProperty("button1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing), System.Windows.Forms.Button).PerformClick()
+        Ctl(Of System.Windows.Forms.Button)(f, "button1").PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

@@ -1,37 +1,18 @@
-Imports System.Reflection
 Imports Dbi.WinControl
 Imports dbiListUserDrawn
 
 Public Class P029Tests
 
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
-    Private Shared Function W(ByVal f As Object, ByVal name As String) As Object
-        Const b As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim p = f.GetType().GetProperty(name, b)
-        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
-        Return f.GetType().GetField(name, b).GetValue(f)
-    End Function
-
     Private Shared Function OpenForm(ByRef l As Dbi.WinControl.List.dbiList) As Form1
         Dim f = Open(Of Form1)()
-        l = W(f, "dbiList1")
+        l = Ctl(f, "dbiList1")
         l.Refresh()
         Return f
     End Function
 
     ''' <summary>The hot spots the form recorded while painting.</summary>
     Private Shared Function HotSpots(ByVal f As Form1) As Integer
-        Return DirectCast(W(f, "m_arrMyItems"), ICollection).Count
-    End Function
-
-    Private Shared Function RowY(ByVal l As Dbi.WinControl.List.dbiList, ByVal n As dbiNodeItem) As Integer
-        Dim rows = l.VisibleNodes()
-        Dim y = l.RowsArea.Top
-        For i As Integer = 0 To rows.IndexOf(n) - 1 : y += l.RowHeight(rows(i)) : Next
-        Return y
+        Return DirectCast(Ctl(f, "m_arrMyItems"), ICollection).Count
     End Function
 
     <Fact>
@@ -59,7 +40,7 @@ Public Class P029Tests
         l.Refresh()
         Assert.True(cells > 0 AndAlso headers = 1 AndAlso titles = 1 AndAlso nodes > 0)
         For Each n In {"checkBoxUDNodes", "checkBoxUDCells", "checkBoxUDColumnHeaders", "checkBoxUDTitle"}
-            DirectCast(W(f, n), CheckBox).Checked = False
+            DirectCast(Ctl(f, n), CheckBox).Checked = False
         Next
         cells = 0 : headers = 0 : titles = 0 : nodes = 0
         l.Refresh()
@@ -74,12 +55,12 @@ Public Class P029Tests
         Dim f = OpenForm(l)
         Dim n = l.Items(0)
         Dim y = RowY(l, n) + 8
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 45, y, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 45, y, 0))
         Assert.Equal(1, n.Data)
         Assert.False(n.Selected)
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 70, y, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 70, y, 0))
         Assert.Equal(3, n.Data)
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 45, y, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 45, y, 0))
         Assert.Equal(2, n.Data)
         f.Close()
     End Sub
@@ -89,12 +70,12 @@ Public Class P029Tests
         Dim l As Dbi.WinControl.List.dbiList = Nothing
         Dim f = OpenForm(l)
         Dim n = l.Items(1)
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 120, RowY(l, n) + 10, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 120, RowY(l, n) + 10, 0))
         Assert.Same(n, l.EditNode)
         Assert.Equal(92, l.TextBox.Left)
         Assert.Equal(11.0!, l.TextBox.Font.Size)
         l.TextBox.Text = "Renamed node"
-        UserDo(l.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Raise(l.TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
         Assert.Equal("Renamed node", n.Text)
         ' a child row has no text box: no edit
         l.EditCell(n.Items(0))
@@ -106,7 +87,7 @@ Public Class P029Tests
     Public Sub Close_ClosesTheForm()
         Dim l As Dbi.WinControl.List.dbiList = Nothing
         Dim f = OpenForm(l)
-        DirectCast(W(f, "button1"), System.Windows.Forms.Button).PerformClick()
+        DirectCast(Ctl(f, "button1"), System.Windows.Forms.Button).PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

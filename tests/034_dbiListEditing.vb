@@ -1,42 +1,18 @@
-Imports System.Reflection
 Imports Dbi.WinControl
 Imports dbiListEditing
 
 Public Class P034Tests
 
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
-    Private Shared Function W(ByVal f As Object, ByVal name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing)
-    End Function
-
     Private Shared Sub DoubleClickCell(ByVal l As Dbi.WinControl.List.dbiList, ByVal row As Integer, ByVal col As Integer)
         l.ScrollToCell(l.Items(row), l.Columns(col))
         Dim r = l.GetCellRect(l.Items(row), col)
-        UserDo(l, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, r.X + 5, r.Y + 5, 0))
+        Raise(l, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, r.X + 5, r.Y + 5, 0))
     End Sub
-
-    Private Shared Function DialogsShownBy(ByVal act As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim main = Application.OpenForms.Cast(Of Form).ToList()
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If Not main.Contains(frm) Then seen.Add(frm.Text) : frm.Close()
-                               Next
-                           End Sub
-        t.Start()
-        act()
-        t.Stop() : t.Dispose()
-        Return seen
-    End Function
 
     <Fact>
     Public Sub HeaderRow_IsRefused()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
         Dim seen = DialogsShownBy(Sub() DoubleClickCell(l, 0, 0))
         Assert.Equal({"Header Item"}, seen.ToArray())
         Assert.Null(l.EditNode)
@@ -46,13 +22,13 @@ Public Class P034Tests
     <Fact>
     Public Sub NumberColumn_TakesDigitsOnly_InGreen()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
         DoubleClickCell(l, 1, 1)
         Assert.Equal(1, l.Columns.IndexOf(l.EditColumn))
         Assert.Equal(Color.FromArgb(33, 115, 70).ToArgb(), l.TextBox.BackColor.ToArgb())
         Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("7"c)
-        UserDo(l.TextBox, "OnKeyPress", letter)
-        UserDo(l.TextBox, "OnKeyPress", digit)
+        Raise(l.TextBox, "OnKeyPress", letter)
+        Raise(l.TextBox, "OnKeyPress", digit)
         Assert.True(letter.Handled)
         Assert.False(digit.Handled)
         f.Close()
@@ -61,7 +37,7 @@ Public Class P034Tests
     <Fact>
     Public Sub ComboColumn_OffersItsItemsPlusTheAddedTwo_EachTime()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
         DoubleClickCell(l, 1, 2)
         Assert.True(l.ComboBox.Visible)
         Assert.Equal(7, l.ComboBox.Items.Count)
@@ -76,11 +52,11 @@ Public Class P034Tests
     <Fact>
     Public Sub BooleanColumnToggles_ReadOnlyColumnIsNotEdited()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
         Dim n = l.Items(1)
         Assert.True(n.GetCellChecked(3))
         Dim r = l.GetCellRect(n, 3)
-        UserDo(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
         Assert.False(n.GetCellChecked(3))
         DoubleClickCell(l, 1, 4)
         Assert.Null(l.EditNode)
@@ -90,8 +66,8 @@ Public Class P034Tests
     <Fact>
     Public Sub LabelEditOff_DoubleClickStillEdits()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
-        DirectCast(W(f, "chkLabelEdit"), CheckBox).Checked = False
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
+        DirectCast(Ctl(f, "chkLabelEdit"), CheckBox).Checked = False
         Assert.False(l.LabelEdit)
         DoubleClickCell(l, 2, 5)
         Assert.Same(l.Items(2), l.EditNode)
@@ -102,13 +78,13 @@ Public Class P034Tests
     <Fact>
     Public Sub ScrollButtons_ShowFirstAndLastCell()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
-        DirectCast(W(f, "button2"), System.Windows.Forms.Button).PerformClick()
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
+        DirectCast(Ctl(f, "button2"), System.Windows.Forms.Button).PerformClick()
         Dim last = l.Items(l.Items.Count - 1)
         Dim r = l.GetCellRect(last, 5)
         Assert.False(r.IsEmpty)
         Assert.True(r.Right <= l.ClientSize.Width AndAlso r.Bottom <= l.ClientSize.Height)
-        DirectCast(W(f, "button1"), System.Windows.Forms.Button).PerformClick()
+        DirectCast(Ctl(f, "button1"), System.Windows.Forms.Button).PerformClick()
         r = l.GetCellRect(l.Items(0), 0)
         Assert.Equal(0, r.X)
         f.Close()
@@ -117,7 +93,7 @@ Public Class P034Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = Open(Of Form1)()
-        DirectCast(W(f, "button3"), System.Windows.Forms.Button).PerformClick()
+        DirectCast(Ctl(f, "button3"), System.Windows.Forms.Button).PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 

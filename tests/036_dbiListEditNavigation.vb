@@ -1,24 +1,10 @@
-Imports System.Reflection
 Imports Dbi.WinControl
 Imports dbiListEditNavigation
 
 Public Class P036Tests
 
-    Private Shared Sub UserDo(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
-    Private Shared Function W(ByVal f As Object, ByVal name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f, Nothing)
-    End Function
-
-    Private Shared Sub DoubleClickCell(ByVal l As Dbi.WinControl.List.dbiList, ByVal row As Integer, ByVal col As Integer)
-        Dim r = l.GetCellRect(l.Items(row), col)
-        UserDo(l, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, r.X + 5, r.Y + 5, 0))
-    End Sub
-
     Private Shared Sub Key(ByVal l As Dbi.WinControl.List.dbiList, ByVal k As Keys)
-        UserDo(l.TextBox, "OnKeyDown", New KeyEventArgs(k))
+        Raise(l.TextBox, "OnKeyDown", New KeyEventArgs(k))
     End Sub
 
     Private Shared Sub AssertEditing(ByVal l As Dbi.WinControl.List.dbiList, ByVal row As Integer, ByVal col As Integer)
@@ -30,7 +16,7 @@ Public Class P036Tests
     <Fact>
     Public Sub UpDown_MoveTheEditBetweenRows_KeepingTheText()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
         DoubleClickCell(l, 0, 1)
         AssertEditing(l, 0, 1)
         l.TextBox.Text = "typed"
@@ -49,8 +35,8 @@ Public Class P036Tests
     <Fact>
     Public Sub Tab_WithoutOverride_MovesAlongTheRow()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
-        DirectCast(W(f, "chkOverride"), CheckBox).Checked = False
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
+        DirectCast(Ctl(f, "chkOverride"), CheckBox).Checked = False
         DoubleClickCell(l, 2, 2)
         Key(l, Keys.Tab)
         AssertEditing(l, 2, 3)
@@ -63,8 +49,8 @@ Public Class P036Tests
     <Fact>
     Public Sub Tab_WithOverride_MovesDownAndShiftTabUp()
         Dim f = Open(Of Form1)()
-        Dim l As Dbi.WinControl.List.dbiList = W(f, "dbiList1")
-        DirectCast(W(f, "chkOverride"), CheckBox).Checked = True
+        Dim l As Dbi.WinControl.List.dbiList = Ctl(f, "dbiList1")
+        DirectCast(Ctl(f, "chkOverride"), CheckBox).Checked = True
         DoubleClickCell(l, 2, 2)
         Key(l, Keys.Tab)
         AssertEditing(l, 3, 2)
@@ -77,7 +63,7 @@ Public Class P036Tests
     <Fact>
     Public Sub Close_ClosesTheForm()
         Dim f = Open(Of Form1)()
-        DirectCast(W(f, "button1"), System.Windows.Forms.Button).PerformClick()
+        DirectCast(Ctl(f, "button1"), System.Windows.Forms.Button).PerformClick()
         Assert.True(f.IsDisposed OrElse Not f.Visible)
     End Sub
 
