@@ -1,27 +1,5 @@
-Imports Tests.P009Help
 Imports dbiCalendarReporting
 Imports Dbi.WinControl.Calendar
-
-Friend NotInheritable Class P009Help
-    ''' <summary>Closes every modal window but the main form while the code waits (print dialog, preview).</summary>
-    Public Shared Function DismissDialogs(ByVal main As Form) As Timer
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f IsNot main AndAlso f.Modal Then f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-    ''' <summary>Clicks; opening the file afterwards needs a desktop opener (xdg-open), which a bare machine lacks.</summary>
-    Public Shared Sub ClickOpening(ByVal b As Button)
-        Try
-            b.PerformClick()
-        Catch ex As System.ComponentModel.Win32Exception
-        End Try
-    End Sub
-End Class
 
 Public Class P009Tests
 
@@ -47,7 +25,7 @@ Public Class P009Tests
     Public Shared Sub PrintAndPreviewSetTheTitles()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiCalendar1
-        Dim t = DismissDialogs(f)
+        Dim t = DismissDialogs(f, 300)
         For Each useDefault As Boolean In {True, False}
             f.CheckBoxUseDefaultPrinter.Checked = useDefault
             f.ButtonPreview.PerformClick()

@@ -1,53 +1,5 @@
-Imports Tests.P015Mouse
-Imports System.Reflection
 Imports dbiMonthGeneralDemo
 Imports Dbi.WinControl.Month
-
-Friend NotInheritable Class P015Mouse
-    Public Shared Sub Mouse(ByVal c As Control, ByVal kind As String, ByVal p As Point, Optional ByVal b As MouseButtons = MouseButtons.Left, Optional ByVal clicks As Integer = 1)
-        GetType(Control).GetMethod("OnMouse" & kind, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(b, clicks, p.X, p.Y, 0)})
-    End Sub
-    ''' <summary>A point in the date's header strip (above its appointments).</summary>
-    Public Shared Function DatePoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
-        Dim r As Rectangle = c.DateBounds(d)
-        Return New Point(r.X + r.Width \ 2, r.Y + 4)
-    End Function
-    Public Shared Sub ClickDate(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date, Optional ByVal b As MouseButtons = MouseButtons.Left)
-        Mouse(c, "Down", DatePoint(c, d), b) : Mouse(c, "Up", DatePoint(c, d), b)
-    End Sub
-    Public Shared Sub DragDates(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
-        Mouse(c, "Down", DatePoint(c, d1)) : Mouse(c, "Move", DatePoint(c, d2)) : Mouse(c, "Up", DatePoint(c, d2))
-    End Sub
-    ''' <summary>The point of the first appointment drawn in the date's cell.</summary>
-    Public Shared Function ApptPoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
-        Dim r As Rectangle = c.DateBounds(d)
-        For y As Integer = r.Y To r.Bottom - 1
-            If c.AppointmentAt(r.X + 10, y) >= 0 Then Return New Point(r.X + 10, y + 2)
-        Next
-        Return Point.Empty
-    End Function
-    Public Shared Function ArrowPoint(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d As Date) As Point
-        Dim r As Rectangle = c.DateBounds(d)
-        Return New Point(r.Right - 7, r.Bottom - 7)
-    End Function
-    ''' <summary>Closes every modal window but the main form while the code waits (MessageBox and the like).</summary>
-    Public Shared Function DismissDialogs(ByVal main As Form) As Timer
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f IsNot main AndAlso f.Modal Then f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-    Public Shared Sub Pump(ByVal ms As Integer)
-        Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
-        While sw.ElapsedMilliseconds < ms
-            Application.DoEvents() : Threading.Thread.Sleep(10)
-        End While
-    End Sub
-End Class
 
 Public Class P015Tests
 
@@ -121,7 +73,7 @@ Public Class P015Tests
         f.NumericUpDownMaxSelected.Value = 3
         Dim t = DismissDialogs(f)
         DragDates(c, First.AddDays(7), First.AddDays(12))
-        Pump(1500)
+        Wait(1500)
         t.Stop()
         Assert.Equal(New Date() {First.AddDays(7), First.AddDays(8), First.AddDays(9)}, c.SelectedDates.ToArray())
         f.Close()

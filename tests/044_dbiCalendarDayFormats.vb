@@ -1,15 +1,7 @@
-Imports System.Reflection
 Imports dbiCalendarDayFormats
 Imports Dbi.WinControl.Calendar
 
 Public Class P044Tests
-
-    Private Shared Sub Drag(ByVal c As CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
-        For Each s In {New KeyValuePair(Of String, Date)("Down", d1), New KeyValuePair(Of String, Date)("Move", d2), New KeyValuePair(Of String, Date)("Up", d2)}
-            Dim r As Rectangle = c.DateBounds(s.Value)
-            GetType(Control).GetMethod("OnMouse" & s.Key, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 4, 0)})
-        Next
-    End Sub
 
     <Fact>
     Public Sub FirstDrawAddsThreeSampleFormats()

@@ -1,17 +1,9 @@
-Imports System.Reflection
 Imports dbiMonthDayFormats
 Imports Dbi.WinControl.Month
 
 Public Class P050Tests
 
     Private Shared ReadOnly M0 As Date = Date.Today.AddDays(-Date.Today.Day)
-
-    Private Shared Sub Drag(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal d1 As Date, ByVal d2 As Date)
-        For Each s In {New KeyValuePair(Of String, Date)("Down", d1), New KeyValuePair(Of String, Date)("Move", d2), New KeyValuePair(Of String, Date)("Up", d2)}
-            Dim r As Rectangle = c.DateBounds(s.Value)
-            GetType(Control).GetMethod("OnMouse" & s.Key, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 4, 0)})
-        Next
-    End Sub
 
     <Fact>
     Public Sub FirstDrawAddsThreeSampleFormats()
