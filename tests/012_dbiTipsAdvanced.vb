@@ -4,23 +4,6 @@ Imports dbiTipsAdvanced
 
 Public Class P012Tests
 
-    Private Shared Function ShownTips() As List(Of Form)
-        Application.DoEvents()
-        Return Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Text = "dbiTips" AndAlso w.Visible).ToList()
-    End Function
-
-    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {e})
-    End Sub
-
-    Private Shared Sub Wait(ByVal ms As Integer)
-        Dim t As DateTime = DateTime.Now.AddMilliseconds(ms)
-        While DateTime.Now < t
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-    End Sub
-
     Private Shared Function OpenForm() As FormMain
         Cursor.Position = New Point(0, 0)
         Return Open(Of FormMain)()

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports dbiDialDemo
 Imports Dbi.WinControl.Dial
 
@@ -8,26 +7,9 @@ Public Class P019Tests
     Private Shared Sub Turn(ByVal d As dbiDial, ByVal x As Integer, ByVal y As Integer)
         Dim a As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
         For Each m In {"OnMouseDown", "OnMouseUp"}
-            GetType(Control).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {a})
+            Raise(d, m, a)
         Next
     End Sub
-
-    ''' <summary>Runs the action while a timer closes each message box it raises, and returns their captions.</summary>
-    Private Shared Function ClosingMessages(ByVal owner As Form, ByVal act As Action) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
-        Using t As New Timer() With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If Not before.Contains(fm) Then seen.Add(fm.Text) : fm.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            act()
-            t.Stop()
-        End Using
-        Return seen
-    End Function
 
     <Fact>
     Public Sub PageButtonsShowTheCachedPages()
@@ -73,11 +55,11 @@ Public Class P019Tests
     Public Sub OutOfRangeValueWarnsAndClamps()
         Dim f = Open(Of frmMain)()
         Dim p = CType(f.PanelPageHost.Controls(0), ucGeneral)
-        Dim shown = ClosingMessages(f, Sub() p.TextBoxDial1.Text = "200")
+        Dim shown = DialogsShownBy(Sub() p.TextBoxDial1.Text = "200")
         Assert.Equal({"Warning"}, shown)
         Assert.Equal(180, p.DbiDial1.Value)
         Assert.Equal("180", p.TextBoxDial1.Text)
-        shown = ClosingMessages(f, Sub() p.TextBoxDial2.Text = "-5")
+        shown = DialogsShownBy(Sub() p.TextBoxDial2.Text = "-5")
         Assert.Equal({"Warning"}, shown)
         Assert.Equal(0, p.DbiDial2.Value)
         f.Close()

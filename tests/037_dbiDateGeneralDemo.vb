@@ -4,29 +4,6 @@ Imports Dbi.WinControl.Date
 
 Public Class P037Tests
 
-    ''' <summary>Presses OK on the next modal dialog that opens (a colour or font dialog), as the user would.</summary>
-    Private Shared Sub AcceptNextDialog(ByVal owner As Form)
-        Dim t As New Timer() With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm IsNot owner AndAlso frm.Visible AndAlso frm.Modal Then
-                                       Dim ok = FindOk(frm)
-                                       If ok IsNot Nothing Then t.Stop() : t.Dispose() : ok.PerformClick() : Return
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
-    Private Shared Function FindOk(ByVal c As Control) As Button
-        For Each ch As Control In c.Controls
-            If TypeOf ch Is Button AndAlso ch.Text.Replace("&", "").Trim().ToUpperInvariant() = "OK" Then Return CType(ch, Button)
-            Dim b = FindOk(ch)
-            If b IsNot Nothing Then Return b
-        Next
-        Return Nothing
-    End Function
-
     <Fact>
     Public Sub StyleAndEnumCombosReachTheCalendar()
         Dim f = Open(Of FormMain)()

@@ -1,12 +1,7 @@
-Imports System.Reflection
 Imports Dbi.WinControl.Button
 Imports dbiButtonDemo
 
 Public Class P039Tests
-
-    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     Private Shared Function Page(Of T As Control)(ByVal f As Form1) As T
         Return DirectCast(f.PanelPageHost.Controls(0), T)
@@ -25,29 +20,6 @@ Public Class P039Tests
             c.DrawToBitmap(bmp, New Rectangle(0, 0, c.Width, c.Height))
             Return bmp.GetPixel(c.Width \ 2, c.Height \ 2).ToArgb()
         End Using
-    End Function
-
-    ''' <summary>Answers the next modal dialog with its OK button, as the user would.</summary>
-    Private Shared Sub AnswerOk()
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm.Modal Then
-                                       Dim ok As Button = FindOk(frm)
-                                       If ok IsNot Nothing Then t.Stop() : t.Dispose() : ok.PerformClick() : Return
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
-    Private Shared Function FindOk(ByVal c As Control) As Button
-        For Each k As Control In c.Controls
-            If TypeOf k Is Button AndAlso k.Text.Replace("&", "") = "OK" Then Return DirectCast(k, Button)
-            Dim b As Button = FindOk(k)
-            If b IsNot Nothing Then Return b
-        Next
-        Return Nothing
     End Function
 
     <Fact>
@@ -121,14 +93,14 @@ Public Class P039Tests
         Dim f As Form1 = Open(Of Form1)()
         Dim p As ucDefiningStyles = Page(Of ucDefiningStyles)(f)
         p.DbiButtonStandard.BackColorTo = Color.Red
-        AnswerOk()
+        AcceptNextDialog(f)
         p.ButtonGradTo.PerformClick()
         Assert.Equal(Color.Red.ToArgb(), p.DbiButtonStandard.BackColorTo.ToArgb())
         Assert.Equal(p.DbiButtonStandard.BackColorTo, p.LabelColorTo.BackColor)
         Assert.True(p.CheckBoxGCTTransparent.Enabled)
         Assert.False(p.CheckBoxGCTTransparent.Checked)
         p.DbiButtonStandard.BackColorFrom = Color.Lime
-        AnswerOk()
+        AcceptNextDialog(f)
         p.ButtonGradFrom.PerformClick()
         Assert.Equal(Color.Lime.ToArgb(), p.LabelColorFrom.BackColor.ToArgb())
         Assert.Equal("Transparent", p.DbiButtonStandard.BackColor.Name)

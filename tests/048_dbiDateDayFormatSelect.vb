@@ -3,31 +3,8 @@ Imports Dbi.WinControl.Date
 
 Public Class P048Tests
 
-    ''' <summary>Presses OK on the next modal window (the maximum-reached message), as the user would.</summary>
-    Private Shared Sub AcceptNextDialog(ByVal owner As Form)
-        Dim t As New Timer() With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm IsNot owner AndAlso frm.Visible AndAlso frm.Modal Then
-                                       Dim ok = FindOk(frm)
-                                       If ok IsNot Nothing Then t.Stop() : t.Dispose() : ok.PerformClick() : Return
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
-    Private Shared Function FindOk(ByVal c As Control) As Button
-        For Each ch As Control In c.Controls
-            If TypeOf ch Is Button AndAlso ch.Text.Replace("&", "").Trim().ToUpperInvariant() = "OK" Then Return CType(ch, Button)
-            Dim b = FindOk(ch)
-            If b IsNot Nothing Then Return b
-        Next
-        Return Nothing
-    End Function
-
     Private Shared Function DayFormatsGroup(ByVal f As FormMain) As GroupBox
-        Return CType(GetType(FormMain).GetProperty("GroupBoxDayFormats", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f, Nothing), GroupBox)
+        Return Ctl(Of GroupBox)(f, "GroupBoxDayFormats")
     End Function
 
     Private Shared Sub WaitFor(ByVal cond As Func(Of Boolean))

@@ -3,33 +3,6 @@ Imports Dbi.WinControl.Calc
 
 Public Class P049Tests
 
-    ''' <summary>Presses OK on the next modal window (the function key's message box), as the user would.</summary>
-    Private Shared Sub AcceptNextDialog(ByVal owner As Form, ByVal seen As List(Of String))
-        Dim t As New Timer() With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm IsNot owner AndAlso frm.Visible AndAlso frm.Modal Then
-                                       Dim ok = FindOk(frm)
-                                       If ok IsNot Nothing Then
-                                           t.Stop() : t.Dispose()
-                                           seen.Add(frm.Text)
-                                           ok.PerformClick() : Return
-                                       End If
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
-    Private Shared Function FindOk(ByVal c As Control) As Button
-        For Each ch As Control In c.Controls
-            If TypeOf ch Is Button AndAlso ch.Text.Replace("&", "").Trim().ToUpperInvariant() = "OK" Then Return CType(ch, Button)
-            Dim b = FindOk(ch)
-            If b IsNot Nothing Then Return b
-        Next
-        Return Nothing
-    End Function
-
     Private Shared Function Page(Of T As Control)(ByVal f As Form1) As T
         Return CType(f.PanelPageHost.Controls(0), T)
     End Function

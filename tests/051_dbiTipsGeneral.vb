@@ -1,33 +1,13 @@
-Imports System.Reflection
 Imports Dbi.WinControl.Tips
 Imports dbiTipsGeneral
 
 Public Class P051Tests
-
-    ''' <summary>The visible tip windows (the stand-in's tip windows are titled "dbiTips").</summary>
-    Friend Shared Function ShownTips() As List(Of Form)
-        Application.DoEvents()
-        Return Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Text = "dbiTips" AndAlso w.Visible).ToList()
-    End Function
 
     ''' <summary>Opens the form with the mouse pointer away from it, so only the test's own actions raise tips.</summary>
     Friend Shared Function OpenForm() As FormMain
         Cursor.Position = New Point(0, 0)
         Return Open(Of FormMain)()
     End Function
-
-    Friend Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        Dim m As MethodInfo = c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic)
-        m.Invoke(c, New Object() {e})
-    End Sub
-
-    Friend Shared Sub Wait(ByVal ms As Integer)
-        Dim t As DateTime = DateTime.Now.AddMilliseconds(ms)
-        While DateTime.Now < t
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
-    End Sub
 
     <Fact>
     Public Sub ControlStyleReadsBackIntoThePanels()
@@ -99,7 +79,7 @@ Public Class P051Tests
         AddHandler t.Tick, Sub()
                                ticks += 1
                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   Dim ok = FindOk(w)
+                                   Dim ok = FindButton(w, "OK")
                                    If w.Modal AndAlso ok IsNot Nothing Then t.Stop() : ok.PerformClick() : Return
                                    ' Never leave a test waiting: after 10 s the dialog is closed unanswered.
                                    If w.Modal AndAlso ticks > 50 Then t.Stop() : w.Close() : Return
@@ -109,15 +89,6 @@ Public Class P051Tests
         action()
         t.Dispose()
     End Sub
-
-    Private Shared Function FindOk(ByVal c As Control) As Button
-        For Each child As Control In c.Controls
-            If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = "OK" Then Return CType(child, Button)
-            Dim b = FindOk(child)
-            If b IsNot Nothing Then Return b
-        Next
-        Return Nothing
-    End Function
 
     <Fact>
     Public Sub ColourAndFontDialogsReachTheTips()
