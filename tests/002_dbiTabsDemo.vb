@@ -1,5 +1,4 @@
 Imports System.ComponentModel
-Imports System.Reflection
 Imports Dbi.WinControl.Tabs
 Imports dbiTabsDemo
 
@@ -7,7 +6,7 @@ Public Class P002Tests
 
     ''' <summary>A left click at a point of the control, through its own mouse handling.</summary>
     Private Shared Sub ClickAt(ByVal c As Control, ByVal x As Integer, ByVal y As Integer)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
     End Sub
 
     <Fact>

@@ -1,13 +1,7 @@
-Imports System.Reflection
 Imports dbiDateAnimation
 Imports Dbi.WinControl.Date
 
 Public Class P010Tests
-
-    ''' <summary>The form's designer controls are Private: reach them by name.</summary>
-    Private Shared Function Ctl(Of T)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(f, Nothing), T)
-    End Function
 
     Private Shared Function Cal(ByVal f As Form) As dbiDate
         Return Ctl(Of dbiDate)(f, "dbiDate1")

@@ -1,16 +1,10 @@
-Imports System.Reflection
 Imports Dbi.WinControl.Gauge
 
 Public Class P011Tests
 
-    Private Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
     ''' <summary>Moves the slider as the user does: new value, then its Scroll event.</summary>
     Private Shared Sub Slide(ByVal tb As TrackBar, ByVal v As Integer)
-        tb.Value = v
-        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tb, {EventArgs.Empty})
+        Helpers.Slide(tb, v)
         Application.DoEvents()
     End Sub
 

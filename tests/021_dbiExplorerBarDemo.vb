@@ -1,12 +1,7 @@
-Imports System.Reflection
 Imports Dbi.WinControl.ExplorerBar
 Imports dbiExplorerBarDemo
 
 Public Class P021Tests
-
-    Private Shared Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     Private Shared Function Mouse(ByVal x As Integer, ByVal y As Integer) As MouseEventArgs
         Return New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
@@ -48,7 +43,7 @@ Public Class P021Tests
         AddHandler bar.ItemOver, Sub(s, e) bars.Add(e.ListBarIndex)
         Raise(bar, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 60, bar.ClientSize.Height - 3 * 28 + 14, 0))
         Assert.Equal(4, bars.Last())
-        Assert.Equal(New Point(70, 450), GetType(Form1).GetField("tipAt", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+        Assert.Equal(New Point(70, 450), Ctl(f, "tipAt"))
         Raise(bar, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 60, 100, 0))
         Assert.Equal(-1, bars.Last())
         f.Close()

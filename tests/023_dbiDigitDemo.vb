@@ -1,13 +1,8 @@
 Imports System.ComponentModel
-Imports System.Reflection
 Imports dbiDigitDemo
 Imports Dbi.WinControl.Digit
 
 Public Class P023Tests
-
-    Private Shared Sub Tick(ByVal t As Timer)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
-    End Sub
 
     Private Shared Function Page(Of T As UserControl)(ByVal f As Form1) As T
         Application.DoEvents()

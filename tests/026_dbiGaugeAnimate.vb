@@ -2,10 +2,6 @@ Imports Dbi.WinControl.Gauge
 
 Public Class P026Tests
 
-    Private Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
     Private Shared Sub Pump(ByVal done As Func(Of Boolean))
         Dim sw = Stopwatch.StartNew()
         While Not done() AndAlso sw.ElapsedMilliseconds < 15000

@@ -1,15 +1,10 @@
 Imports System.ComponentModel
-Imports System.Reflection
 Imports dbiSlideDemo
 Imports Dbi.WinControl.Slide
 
 Public Class P027Tests
 
     ' Calls a control's protected On... method, as the user's action does.
-    Private Shared Sub Fire(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
     Private Shared Function Page(Of T As UserControl)(ByVal f As Form1) As T
         Application.DoEvents()
         Return CType(f.PanelPageHost.Controls(0), T)
@@ -99,8 +94,8 @@ Public Class P027Tests
         Assert.Equal(7, p.DbiSlideStandardHorz.Value)
         ' the user presses on the track's left end: the slider goes to 0 and the spinner follows
         Dim s = p.DbiSlideStandardHorz
-        Fire(s, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 2, s.Height \ 2, 0))
-        Fire(s, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 2, s.Height \ 2, 0))
+        Raise(s, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 2, s.Height \ 2, 0))
+        Raise(s, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 2, s.Height \ 2, 0))
         Assert.Equal(0, s.Value)
         Assert.Equal(0D, p.NumericUpDownSliderValue.Value)
         f.Close()
@@ -189,12 +184,12 @@ Public Class P027Tests
         Dim f = Open(Of Form1)()
         Dim p = Page(Of ucOptions)(f)
         Dim instructions = f.lblDesc.Text
-        Fire(p.LabelFillType, "OnMouseEnter", EventArgs.Empty)
+        Raise(p.LabelFillType, "OnMouseEnter", EventArgs.Empty)
         Assert.StartsWith("FillType:", f.lblDesc.Text)
-        Fire(p.LabelFillType, "OnMouseLeave", EventArgs.Empty)
+        Raise(p.LabelFillType, "OnMouseLeave", EventArgs.Empty)
         Assert.Equal(instructions, f.lblDesc.Text)
         p.RadVertical.Checked = True
-        Fire(p.radTopThumb, "OnMouseEnter", EventArgs.Empty)
+        Raise(p.radTopThumb, "OnMouseEnter", EventArgs.Empty)
         Assert.Contains("to the left of the track", f.lblDesc.Text)
         f.Close()
     End Sub

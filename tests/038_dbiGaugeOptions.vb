@@ -1,16 +1,6 @@
-Imports System.Reflection
 Imports Dbi.WinControl.Gauge
 
 Public Class P038Tests
-
-    Private Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
-    Private Shared Sub Slide(ByVal tb As TrackBar, ByVal v As Integer)
-        tb.Value = v
-        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tb, {EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub AngleRadiosSetStartAndEnd()

@@ -1,18 +1,10 @@
 Imports System.ComponentModel
-Imports System.Reflection
 Imports dbiMeter_General_Demo
 Imports Dbi.WinControl.Meter
 
 Public Class P041Tests
 
     ' One tick of a timer, as its interval elapsing gives it.
-    Private Shared Sub Tick(ByVal t As Timer, Optional ByVal times As Integer = 1)
-        Dim m = GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        For i = 1 To times
-            m.Invoke(t, {EventArgs.Empty})
-        Next
-    End Sub
-
     <Fact>
     Public Sub StartProcessButtonStartsAndStopsTheMonitor()
         Dim f = Open(Of Form1)()

@@ -1,12 +1,7 @@
-Imports System.Reflection
 Imports Dbi.WinControl.Gauge
 Imports dbiGauge_General_Demo
 
 Public Class P043Tests
-
-    Private Shared Sub Tick(ByVal t As Timer)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {EventArgs.Empty})
-    End Sub
 
     Private Shared Function Readings(ByVal f As Form1) As Integer()
         Return {f.DbiGaugeVU.Value, f.DbiGaugePressure.Value, f.DbiGaugeRPM.Value}
