@@ -5,8 +5,7 @@ Public Class P034Tests
 
     Private Shared Sub DoubleClickCell(ByVal l As Dbi.WinControl.List.dbiList, ByVal row As Integer, ByVal col As Integer)
         l.ScrollToCell(l.Items(row), l.Columns(col))
-        Dim r = l.GetCellRect(l.Items(row), col)
-        Raise(l, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, r.X + 5, r.Y + 5, 0))
+        Helpers.DoubleClickCell(l, row, col)
     End Sub
 
     <Fact>
