@@ -73,6 +73,10 @@ Namespace Dbi.PIM
         Public Sub New()
         End Sub
 
+        Public Sub New(start As Date, [end] As Date)
+            _start = start : _end = [end]
+        End Sub
+
         Public Sub New(start As Date, [end] As Date, text As String)
             _start = start : _end = [end] : _text = text
         End Sub
