@@ -616,7 +616,7 @@ Namespace Dbi.WinControl.DayView
         Private _timeIncrement As Integer = 30
         Private _timeStart As Integer = 0
         Private _timeEnd As Integer = 1440
-        Private _vertScroll As Integer = 16
+        Private _vertScroll As Integer = 0
         Private _appType As enumAppointmentType = enumAppointmentType.None
         Private _groupType As enumGroupType = enumGroupType.None
         Private _groupWithDate As Boolean = True

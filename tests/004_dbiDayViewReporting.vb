@@ -1,0 +1,142 @@
+Imports System.Drawing.Printing
+Imports Dbi.WinControl.DayView
+Imports dbiDayViewReporting
+
+Public Class P004Tests
+
+    Private Shared Function OpenDrawn() As FormMain
+        Dim f = Open(Of FormMain)()
+        f.DbiDayView1.Refresh()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub FirstDrawLoadsTheSampleSchedule()
+        Dim f = OpenDrawn()
+        Assert.Equal(9, f.DbiDayView1.Appointments.Count)
+        Assert.Equal(3, f.DbiDayView1.Contacts.Count)
+        Assert.Equal(Today, f.DbiDayView1.Date.Date)
+        Assert.Equal(CDec(f.DbiDayView1.DisplayColumns), f.NumericUpDownPrintColumns.Value)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ScopeRadiosSetReportTypeAndEnableTheTimes()
+        Dim f = OpenDrawn()
+        f.RadioButtonVisibleOnly.Checked = True
+        Assert.Equal(enumPrintReportType.VisibleColumnsOnly, f.DbiDayView1.PrintReportType)
+        Assert.False(f.DateTimePickerTimeStart.Enabled)
+        f.RadioButtonFull.Checked = True
+        Assert.Equal(enumPrintReportType.AllColumns, f.DbiDayView1.PrintReportType)
+        Assert.True(f.NumericUpDownPrintColumns.Enabled)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StartPickerPastEndPushesEndAnHourLater()
+        Dim f = OpenDrawn()
+        Dim d = f.DateTimePickerTimeEnd.Value.Date
+        f.DateTimePickerTimeEnd.Value = d.AddHours(18)
+        f.DateTimePickerTimeStart.Value = d.AddHours(19)
+        Assert.Equal(d.AddHours(20), f.DateTimePickerTimeEnd.Value)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrintWithDefaultPrinterPrintsOnePagePerColumnGroupWithTitles()
+        Dim f = OpenDrawn()
+        f.RadioButtonFull.Checked = True
+        f.NumericUpDownPrintColumns.Value = 1
+        f.CheckBoxUseDefaultPrinter.Checked = True
+        Dim pages As Integer = 0
+        f.DbiDayView1.PrintDocument.PrintController = New PreviewPrintController()
+        AddHandler f.DbiDayView1.PrintDocument.PrintPage, Sub(s, e) pages += 1
+        f.ButtonPrint.PerformClick()
+        Assert.Equal(3, pages)
+        Assert.Equal("dbiDayView Reporting Demo", f.DbiDayView1.PrintTitle)
+        Assert.StartsWith("Scope: Full - From ", f.DbiDayView1.PrintSubTitle)
+        Assert.Equal(CInt(f.DateTimePickerTimeStart.Value.TimeOfDay.TotalMinutes), f.DbiDayView1.PrintTimeStart)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PreviewOpensThePreviewOfTheVisiblePage()
+        Dim f = OpenDrawn()
+        f.RadioButtonVisibleOnly.Checked = True
+        f.CheckBoxUseDefaultPrinter.Checked = False
+        Dim pages As Integer = 0, sawPreview As Boolean = False
+        AddHandler f.DbiDayView1.PrintDocument.PrintPage, Sub(s, e) pages += 1
+        Dim t As New Timer With {.Interval = 1500}
+        AddHandler t.Tick, Sub()
+                               For Each frm As Form In Application.OpenForms
+                                   If TypeOf frm Is PrintPreviewDialog Then sawPreview = True : t.Stop() : frm.Close() : Exit For
+                               Next
+                           End Sub
+        t.Start()
+        f.ButtonPreview.PerformClick()
+        t.Dispose()
+        Assert.True(sawPreview)
+        Assert.Equal(1, pages)
+        Assert.Equal("Scope: Visible - One Page Only", f.DbiDayView1.PrintSubTitle)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CreateImageWritesEachTypeAndSize()
+        Dim f = OpenDrawn()
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "p004img")
+        IO.Directory.CreateDirectory(dir)
+        Dim old = Environment.CurrentDirectory
+        Environment.CurrentDirectory = dir
+        Try
+            f.RadioButtonFullSizeImage.Checked = True
+            f.ComboBoxImageType.SelectedItem = enumImageType.Gif
+            ClickIgnoringOpen(f.ButtonCreateImage)
+            Using img = Image.FromFile(IO.Path.Combine(dir, "dbiDayViewImage.Gif"))
+                Assert.True(img.Height > f.DbiDayView1.Height) ' all times
+                Assert.Equal(Imaging.ImageFormat.Gif.Guid, img.RawFormat.Guid)
+            End Using
+            f.RadioButtonFixedSizeImage.Checked = True
+            f.NumericUpDownImageWidth.Value = 300 : f.NumericUpDownImageHeight.Value = 200
+            f.ComboBoxImageType.SelectedItem = enumImageType.Jpg
+            ClickIgnoringOpen(f.ButtonCreateImage)
+            Using img = Image.FromFile(IO.Path.Combine(dir, "dbiDayViewImage.Jpg"))
+                Assert.Equal(New Size(300, 200), img.Size)
+            End Using
+            f.RadioButtonActualSizeImage.Checked = True
+            f.ComboBoxImageType.SelectedItem = enumImageType.Bmp
+            ClickIgnoringOpen(f.ButtonCreateImage)
+            Assert.True(IO.File.Exists(IO.Path.Combine(dir, "dbiDayViewImage.Bmp")))
+        Finally
+            Environment.CurrentDirectory = old
+        End Try
+        f.Close()
+    End Sub
+
+    ' The part opens the written file with its associated program; none may exist here.
+    Private Shared Sub ClickIgnoringOpen(b As Button)
+        Try
+            b.PerformClick()
+        Catch ex As ComponentModel.Win32Exception
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SizeSpinnersFollowTheControl()
+        Dim f = OpenDrawn()
+        f.DbiDayView1.Size = New Size(500, 400)
+        Assert.Equal(500D, f.NumericUpDownImageWidth.Value)
+        Assert.Equal(400D, f.NumericUpDownImageHeight.Value)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CloseButtonClosesTheForm()
+        Dim f = OpenDrawn()
+        f.ButtonExit.PerformClick()
+        Assert.False(f.Visible)
+        f.Dispose()
+    End Sub
+
+End Class
