@@ -1,0 +1,190 @@
+Imports System.Reflection
+Imports Dbi.WinControl.DayView
+Imports dbiDayViewDataBinding
+
+Public Class P016Tests
+
+    ' The part reads and rewrites its data file beside the running program.
+    Private Shared ReadOnly DataFile As String = IO.Path.Combine(Application.StartupPath, "dbiDayViewDataBindingDB.xml")
+
+    Private Shared Function OpenDrawn() As FormMain
+        Dim src = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(P016Tests).Assembly.Location), "..", "..", "..", "..", "016_dbiDayViewDataBinding", "src", "dbiDayViewDataBindingDB.xml")
+        IO.File.Copy(src, DataFile, True)
+        Dim f = Open(Of FormMain)()
+        f.DbiDayView1.Refresh()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Sub Finish(f As FormMain)
+        f.Close()
+        f.Dispose()
+        IO.File.Delete(DataFile)
+    End Sub
+
+    Private Shared Sub Raise(c As Control, name As String, arg As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {arg})
+    End Sub
+
+    Private Shared Sub Mouse(dv As Control, name As String, p As Point, Optional b As MouseButtons = MouseButtons.Left, Optional clicks As Integer = 1)
+        Raise(dv, name, New MouseEventArgs(b, clicks, p.X, p.Y, 0))
+    End Sub
+
+    Private Shared Function PointOf(dv As dbiDayView, i As Integer) As Point
+        For y As Integer = 0 To dv.Height - 1 Step 2
+            For x As Integer = 0 To dv.Width - 1 Step 4
+                If dv.AppointmentAt(x, y) = i AndAlso dv.AppointmentAt(x, y + 10) = i Then Return New Point(x + 4, y + 10)
+            Next
+        Next
+        Throw New Exception("appointment not shown")
+    End Function
+
+    Private Shared Function EmptyPoint(dv As dbiDayView) As Point
+        For y As Integer = dv.Height - 40 To 0 Step -4
+            Dim p As New Point(dv.TimeWidth + 10, y)
+            If dv.AppointmentAt(p) < 0 Then Return p
+        Next
+        Throw New Exception("no free cell")
+    End Function
+
+    ' Acts on the first dialog of type T that opens (the part shows it modally).
+    Private Shared Sub WhenOpen(Of T As Form)(act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 400}
+        AddHandler tm.Tick, Sub()
+                                For Each frm As Form In Application.OpenForms
+                                    If TypeOf frm Is T Then tm.Stop() : tm.Dispose() : act(CType(frm, T)) : Exit For
+                                Next
+                            End Sub
+        tm.Start()
+    End Sub
+
+    Private Shared Function Row(a As Dbi.PIM.dbiAppointmentItem) As DataRow
+        Return CType(a.Tag, DataRow)
+    End Function
+
+    <Fact>
+    Public Sub LoadsThisWeeksAppointmentsMovedToTheCurrentWeek()
+        Dim f = OpenDrawn()
+        Dim dv = f.DbiDayView1
+        Assert.Equal(7, dv.Appointments.Count)
+        Assert.Equal(DayOfWeek.Monday, dv.Date.DayOfWeek)
+        Assert.True(dv.Appointments(0).Start >= dv.Date AndAlso dv.Appointments(0).Start < dv.Date.AddDays(7))
+        Assert.Equal(3, dv.Contacts.Count)
+        Assert.Equal("Smith, Robert", dv.Contacts(0).Title)
+        Assert.Equal(dv.Date, dv.DateTimeAt(PointOf(dv, 0)).Date)
+        Finish(f)
+    End Sub
+
+    <Fact>
+    Public Sub TypedAppointmentBecomesARowAndTextEditWritesIt()
+        Dim f = OpenDrawn()
+        Dim dv = f.DbiDayView1
+        Dim rows = CType(f.DayViewDemoDB, DataSet).Tables("Appointments").Rows.Count
+        Dim p = EmptyPoint(dv)
+        Mouse(dv, "OnMouseDown", p) : Mouse(dv, "OnMouseUp", p)
+        Raise(dv, "OnKeyPress", New KeyPressEventArgs("L"c))
+        Assert.Equal(rows + 1, CType(f.DayViewDemoDB, DataSet).Tables("Appointments").Rows.Count)
+        Dim a = dv.Appointments(dv.Appointments.Count - 1)
+        Dim editor = dv.Controls.OfType(Of TextBox).First(Function(t) t.Visible)
+        editor.Text = "Lunch"
+        Raise(editor, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal("Lunch", a.Text)
+        Assert.Equal("Lunch", Row(a)("AppointmentText"))
+        Assert.Equal(a.Start, Row(a)("StartDateTime"))
+        Finish(f)
+    End Sub
+
+    <Fact>
+    Public Sub MovingAndResizingWriteTheRow()
+        Dim f = OpenDrawn()
+        Dim dv = f.DbiDayView1
+        Dim a = dv.Appointments(0)
+        Dim start = a.Start
+        Dim p = PointOf(dv, 0)
+        Mouse(dv, "OnMouseDown", p)
+        Mouse(dv, "OnMouseMove", New Point(p.X, p.Y + 25))
+        Mouse(dv, "OnMouseMove", New Point(p.X, p.Y + 45))
+        Mouse(dv, "OnMouseUp", New Point(p.X, p.Y + 45))
+        Assert.True(a.Start > start)
+        Assert.Equal(a.Start, Row(a)("StartDateTime"))
+        Assert.Equal(a.End, Row(a)("EndDateTime"))
+        Finish(f)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOpensTheDetailDialogWhichChecksAndSaves()
+        Dim f = OpenDrawn()
+        Dim dv = f.DbiDayView1
+        Dim a = dv.Appointments(0)
+        Dim sawMessage As Boolean = False
+        WhenOpen(Of dlgAppointmentDetail)(Sub(d)
+                                               Assert.Equal(a.Text, d.TextBoxSubject.Text)
+                                               d.TextBoxSubject.Text = " "
+                                               Dim closer As New Timer With {.Interval = 500}
+                                               AddHandler closer.Tick, Sub()
+                                                                           For Each frm As Form In Application.OpenForms
+                                                                               If Not (TypeOf frm Is dlgAppointmentDetail OrElse TypeOf frm Is FormMain) Then sawMessage = True : closer.Stop() : frm.Close() : Exit For
+                                                                           Next
+                                                                       End Sub
+                                               closer.Start()
+                                               d.buttonSave.PerformClick()   ' no subject: message, dialog stays
+                                               d.TextBoxSubject.Text = "Renamed"
+                                               d.buttonSave.PerformClick()
+                                           End Sub)
+        Mouse(dv, "OnMouseDoubleClick", PointOf(dv, 0), MouseButtons.Left, 2)
+        Assert.True(sawMessage)
+        Assert.Equal("Renamed", a.Text)
+        Assert.Equal("Renamed", Row(a)("AppointmentText"))
+        Assert.False(a.ReadOnly)
+        Assert.Equal(-1, dv.SelectedAppointment)
+        Finish(f)
+    End Sub
+
+    <Fact>
+    Public Sub ContextMenuNewEditAndDelete()
+        Dim f = OpenDrawn()
+        Dim dv = f.DbiDayView1
+        ' New, after a time selection
+        Dim p = EmptyPoint(dv)
+        Mouse(dv, "OnMouseDown", p, MouseButtons.Right)
+        WhenOpen(Of dlgAppointmentDetail)(Sub(d)
+                                               d.TextBoxSubject.Text = "From menu"
+                                               d.buttonSave.PerformClick()
+                                           End Sub)
+        f.NewToolStripMenuItem.PerformClick()
+        Dim added = dv.Appointments(dv.Appointments.Count - 1)
+        Assert.Equal("From menu", added.Text)
+        Assert.Equal(dv.DateTimeAt(p), added.Start)
+        Assert.Equal("From menu", Row(added)("AppointmentText"))
+        ' Edit, after a right click on an appointment
+        Dim a = dv.Appointments(1)
+        Mouse(dv, "OnMouseDown", PointOf(dv, 1), MouseButtons.Right)
+        Assert.Equal(1, dv.SelectedAppointment)
+        WhenOpen(Of dlgAppointmentDetail)(Sub(d)
+                                               d.TextBoxSubject.Text = "Edited"
+                                               d.buttonSave.PerformClick()
+                                           End Sub)
+        f.EditToolStripMenuItem.PerformClick()
+        Assert.Equal("Edited", a.Text)
+        ' Delete
+        Dim count = dv.Appointments.Count
+        Mouse(dv, "OnMouseDown", PointOf(dv, 1), MouseButtons.Right)
+        Dim r = Row(a)
+        f.DeleteToolStripMenuItem.PerformClick()
+        Assert.Equal(count - 1, dv.Appointments.Count)
+        Assert.True(r.RowState = DataRowState.Deleted OrElse r.RowState = DataRowState.Detached)
+        Finish(f)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingSavesTheData()
+        Dim f = OpenDrawn()
+        f.DbiDayView1.Appointments(0).Text = "x"
+        Dim r = Row(f.DbiDayView1.Appointments(0))
+        r("AppointmentText") = "Saved on close"
+        f.ButtonExit.PerformClick()
+        Assert.Contains("Saved on close", IO.File.ReadAllText(DataFile))
+        Finish(f)
+    End Sub
+
+End Class
