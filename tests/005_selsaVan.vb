@@ -21,19 +21,6 @@ Public Class P005Tests
         Return dv.DateTimeAt(New Point(dv.TimeWidth + 5, dv.Height - 30)).Date
     End Function
 
-    ' Closes the message box the part shows, so the test does not wait on it.
-    Private Shared Function CloseOtherFormsSoon(main As Form) As Func(Of Boolean)
-        Dim closed As Boolean = False
-        Dim t As New Timer With {.Interval = 800}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm IsNot main Then closed = True : t.Stop() : frm.Close() : Exit For
-                               Next
-                           End Sub
-        t.Start()
-        Return Function() closed
-    End Function
-
     <Fact>
     Public Sub FirstDrawListsAndBoldsTenWeekdayColumns()
         Dim f = OpenDrawn()
@@ -73,7 +60,7 @@ Public Class P005Tests
         Assert.Equal(Monday().AddDays(1), FirstColumnDate(f.DbiDayView1))
         Assert.DoesNotContain(Monday(), f.MonthCalendar1.BoldedDates)
         f.ListBoxColumns.SelectedIndex = -1
-        Dim shown = CloseOtherFormsSoon(f)
+        Dim shown = CloseNextWindowSoon()
         f.ButtonRemoveColumn.PerformClick()
         Assert.True(shown())
         Assert.Equal(9, f.DbiDayView1.ColumnTypes.Count)

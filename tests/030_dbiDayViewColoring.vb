@@ -28,24 +28,6 @@ Public Class P030Tests
         Throw New Exception("cell not shown")
     End Function
 
-    ' Answers the part's modal dialog (colour dialog or message box) as the user would.
-    Private Shared Function AnswerSoon(main As Form) As Func(Of Boolean)
-        Dim seen As Boolean = False
-        Dim t As New Timer With {.Interval = 600}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm IsNot main Then
-                                       seen = True : t.Stop()
-                                       frm.DialogResult = DialogResult.OK
-                                       frm.Close()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Return Function() seen
-    End Function
-
     <Fact>
     Public Sub PrimeAndNonPrimeColoursTransparentAndReset()
         Dim f = OpenDrawn()
@@ -107,7 +89,7 @@ Public Class P030Tests
         Assert.Equal(Color.Orange.ToArgb(), CellColor(dv, 0, day.AddHours(20)).ToArgb())
         ' From after To: message, nothing added
         f.DateTimePickerCustomAreaFromTime.Value = day.AddHours(22)
-        Dim shown = AnswerSoon(f)
+        Dim shown = CloseNextWindowSoon(DialogResult.OK)
         f.ButtonAddCustomArea.PerformClick()
         Assert.True(shown())
         Assert.Equal(count + 1, dv.CustomAreas.Count)

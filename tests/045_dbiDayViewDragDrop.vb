@@ -70,16 +70,9 @@ Public Class P045Tests
         ' a personal appointment is refused with a message
         Dim personal = src.Appointments(0)
         personal.Image1 = 2 : personal.Tag = src
-        Dim shown As Boolean = False
-        Dim t As New Timer With {.Interval = 600}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm IsNot f Then shown = True : t.Stop() : frm.Close() : Exit For
-                               Next
-                           End Sub
-        t.Start()
+        Dim shown = CloseNextWindowSoon()
         Drop(dst, personal, Slot(dst, 16))
-        Assert.True(shown)
+        Assert.True(shown())
         Assert.Equal(1, src.Appointments.Count)
         Assert.Equal(1, dst.Appointments.Count)
         f.Close()

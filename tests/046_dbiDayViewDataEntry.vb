@@ -44,18 +44,6 @@ Public Class P046Tests
         Throw New Exception("appointment not shown")
     End Function
 
-    Private Shared Function MessageSoon(main As Form) As Func(Of Boolean)
-        Dim seen As Boolean = False
-        Dim t As New Timer With {.Interval = 600}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm IsNot main Then seen = True : t.Stop() : frm.Close() : Exit For
-                               Next
-                           End Sub
-        t.Start()
-        Return Function() seen
-    End Function
-
     Private Shared Function WaitForEditor(dv As dbiDayView) As TextBox
         Dim until = Now.AddMilliseconds(1500)
         While Now < until
@@ -162,7 +150,7 @@ Public Class P046Tests
         Assert.Equal("3", dv.Appointments(3).LocationID)
         Assert.Equal(Today.AddMinutes(360 + 7 * 30), dv.Appointments(3).Start)
         ' pasting again onto the same tee time: already booked
-        Dim shown = MessageSoon(f)
+        Dim shown = CloseNextWindowSoon()
         f.PasteAppointmentMenuItem.PerformClick()
         Assert.True(shown())
         Assert.Equal(4, dv.Appointments.Count)

@@ -82,16 +82,9 @@ Public Class P047Tests
     Public Sub MessageWhenThereIsNoAppointment()
         Dim f = OpenDrawn()
         f.DbiDayView1.Appointments.Clear()
-        Dim shown As Boolean = False
-        Dim t As New Timer With {.Interval = 600}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms
-                                   If frm IsNot f Then shown = True : t.Stop() : frm.Close() : Exit For
-                               Next
-                           End Sub
-        t.Start()
+        Dim shown = CloseNextWindowSoon()
         f.ComboBoxFillType.SelectedIndex = 1
-        Assert.True(shown)
+        Assert.True(shown())
         f.Close()
     End Sub
 

@@ -94,6 +94,25 @@ Public Module Helpers
         Return seen
     End Function
 
+    ''' <summary>
+    ''' Closes the next window that opens from now on (a message box or dialog the code shows), giving it the answer
+    ''' where one is given; the function returned tells whether one was closed.
+    ''' </summary>
+    Public Function CloseNextWindowSoon(Optional ByVal answer As DialogResult = DialogResult.None, Optional ByVal interval As Integer = 600) As Func(Of Boolean)
+        Dim closed As Boolean = False
+        Dim before = Application.OpenForms.Cast(Of Form).ToList()
+        Dim t As New Timer With {.Interval = interval}
+        AddHandler t.Tick, Sub()
+                               Dim frm As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) Not before.Contains(o))
+                               If frm Is Nothing Then Return
+                               closed = True : t.Stop()
+                               If answer <> DialogResult.None Then frm.DialogResult = answer
+                               frm.Close()
+                           End Sub
+        t.Start()
+        Return Function() closed
+    End Function
+
     ''' <summary>Closes every modal window but the main form while the code waits (MessageBox, print dialog, preview).</summary>
     Public Function DismissDialogs(ByVal main As Form, Optional ByVal interval As Integer = 200) As Timer
         Dim t As New Timer With {.Interval = interval}
