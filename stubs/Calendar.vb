@@ -432,12 +432,7 @@ Namespace Dbi.WinControl.Calendar
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             If Not _firstDraw Then
                 _firstDraw = True
-                Try
-                    RaiseEvent FirstDraw(Me, EventArgs.Empty)
-                Catch ex As Exception
-                    ' A handler's failure must not stop the control from painting.
-                    Console.Error.WriteLine(ex.ToString())
-                End Try
+                RaiseEvent FirstDraw(Me, EventArgs.Empty)
                 _layout = Nothing
             End If
             _layout = Nothing

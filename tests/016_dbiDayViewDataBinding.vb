@@ -120,14 +120,9 @@ Public Class P016Tests
         WhenOpen(Of dlgAppointmentDetail)(Sub(d)
                                                Assert.Equal(a.Text, d.TextBoxSubject.Text)
                                                d.TextBoxSubject.Text = " "
-                                               Dim closer As New Timer With {.Interval = 500}
-                                               AddHandler closer.Tick, Sub()
-                                                                           For Each frm As Form In Application.OpenForms
-                                                                               If Not (TypeOf frm Is dlgAppointmentDetail OrElse TypeOf frm Is FormMain) Then sawMessage = True : closer.Stop() : frm.Close() : Exit For
-                                                                           Next
-                                                                       End Sub
-                                               closer.Start()
+                                               Dim closed = CloseNextWindowSoon(interval:=500)
                                                d.buttonSave.PerformClick()   ' no subject: message, dialog stays
+                                               sawMessage = closed()
                                                d.TextBoxSubject.Text = "Renamed"
                                                d.buttonSave.PerformClick()
                                            End Sub)

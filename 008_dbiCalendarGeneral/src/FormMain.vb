@@ -97,7 +97,7 @@ Public Class FormMain
 
         ' Selecting the control's current value raises SelectedValueChanged, which writes the same
         ' value back to AppointmentDetail.
-        ComboBoxAppointmentDetail.SelectedValue = DbiCalendar1.AppointmentDetail    ' Initialize combobox selected item
+        ComboBoxAppointmentDetail.SelectedItem = DbiCalendar1.AppointmentDetail    ' Initialize combobox selected item
 
         ' Set up DbiCalendar control selection mode. 
 
