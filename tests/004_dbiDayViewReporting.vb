@@ -4,16 +4,9 @@ Imports dbiDayViewReporting
 
 Public Class P004Tests
 
-    Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
-    End Function
-
     <Fact>
     Public Sub FirstDrawLoadsTheSampleSchedule()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Assert.Equal(9, f.DbiDayView1.Appointments.Count)
         Assert.Equal(3, f.DbiDayView1.Contacts.Count)
         Assert.Equal(Today, f.DbiDayView1.Date.Date)
@@ -23,7 +16,7 @@ Public Class P004Tests
 
     <Fact>
     Public Sub ScopeRadiosSetReportTypeAndEnableTheTimes()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.RadioButtonVisibleOnly.Checked = True
         Assert.Equal(enumPrintReportType.VisibleColumnsOnly, f.DbiDayView1.PrintReportType)
         Assert.False(f.DateTimePickerTimeStart.Enabled)
@@ -35,7 +28,7 @@ Public Class P004Tests
 
     <Fact>
     Public Sub StartPickerPastEndPushesEndAnHourLater()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim d = f.DateTimePickerTimeEnd.Value.Date
         f.DateTimePickerTimeEnd.Value = d.AddHours(18)
         f.DateTimePickerTimeStart.Value = d.AddHours(19)
@@ -45,7 +38,7 @@ Public Class P004Tests
 
     <Fact>
     Public Sub PrintWithDefaultPrinterPrintsOnePagePerColumnGroupWithTitles()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.RadioButtonFull.Checked = True
         f.NumericUpDownPrintColumns.Value = 1
         f.CheckBoxUseDefaultPrinter.Checked = True
@@ -62,7 +55,7 @@ Public Class P004Tests
 
     <Fact>
     Public Sub PreviewOpensThePreviewOfTheVisiblePage()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.RadioButtonVisibleOnly.Checked = True
         f.CheckBoxUseDefaultPrinter.Checked = False
         Dim pages As Integer = 0, sawPreview As Boolean = False
@@ -84,7 +77,7 @@ Public Class P004Tests
 
     <Fact>
     Public Sub CreateImageWritesEachTypeAndSize()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "p004img")
         IO.Directory.CreateDirectory(dir)
         Dim old = Environment.CurrentDirectory
@@ -92,7 +85,7 @@ Public Class P004Tests
         Try
             f.RadioButtonFullSizeImage.Checked = True
             f.ComboBoxImageType.SelectedItem = enumImageType.Gif
-            ClickIgnoringOpen(f.ButtonCreateImage)
+            ClickOpening(f.ButtonCreateImage)
             Using img = Image.FromFile(IO.Path.Combine(dir, "dbiDayViewImage.Gif"))
                 Assert.True(img.Height > f.DbiDayView1.Height) ' all times
                 Assert.Equal(Imaging.ImageFormat.Gif.Guid, img.RawFormat.Guid)
@@ -100,13 +93,13 @@ Public Class P004Tests
             f.RadioButtonFixedSizeImage.Checked = True
             f.NumericUpDownImageWidth.Value = 300 : f.NumericUpDownImageHeight.Value = 200
             f.ComboBoxImageType.SelectedItem = enumImageType.Jpg
-            ClickIgnoringOpen(f.ButtonCreateImage)
+            ClickOpening(f.ButtonCreateImage)
             Using img = Image.FromFile(IO.Path.Combine(dir, "dbiDayViewImage.Jpg"))
                 Assert.Equal(New Size(300, 200), img.Size)
             End Using
             f.RadioButtonActualSizeImage.Checked = True
             f.ComboBoxImageType.SelectedItem = enumImageType.Bmp
-            ClickIgnoringOpen(f.ButtonCreateImage)
+            ClickOpening(f.ButtonCreateImage)
             Assert.True(IO.File.Exists(IO.Path.Combine(dir, "dbiDayViewImage.Bmp")))
         Finally
             Environment.CurrentDirectory = old
@@ -114,17 +107,9 @@ Public Class P004Tests
         f.Close()
     End Sub
 
-    ' The part opens the written file with its associated program; none may exist here.
-    Private Shared Sub ClickIgnoringOpen(b As Button)
-        Try
-            b.PerformClick()
-        Catch ex As ComponentModel.Win32Exception
-        End Try
-    End Sub
-
     <Fact>
     Public Sub SizeSpinnersFollowTheControl()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.DbiDayView1.Size = New Size(500, 400)
         Assert.Equal(500D, f.NumericUpDownImageWidth.Value)
         Assert.Equal(400D, f.NumericUpDownImageHeight.Value)
@@ -133,7 +118,7 @@ Public Class P004Tests
 
     <Fact>
     Public Sub CloseButtonClosesTheForm()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.ButtonExit.PerformClick()
         Assert.False(f.Visible)
         f.Dispose()

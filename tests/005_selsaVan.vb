@@ -3,13 +3,6 @@ Imports selsaVan
 
 Public Class P005Tests
 
-    Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
-    End Function
-
     Private Shared Function Monday() As Date
         Dim d = Today
         While d.DayOfWeek <> DayOfWeek.Monday : d = d.AddDays(-1) : End While
@@ -23,7 +16,7 @@ Public Class P005Tests
 
     <Fact>
     Public Sub FirstDrawListsAndBoldsTenWeekdayColumns()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Assert.Equal(10, f.DbiDayView1.ColumnTypes.Count)
         Assert.Equal(10, f.ListBoxColumns.Items.Count)
         Assert.Equal(10, f.MonthCalendar1.BoldedDates.Length)
@@ -36,7 +29,7 @@ Public Class P005Tests
 
     <Fact>
     Public Sub AddColumnsFromCalendarInDateOrderWithoutDuplicates()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim m = Monday()
         ' the Saturday and Sunday before, plus the Monday already listed
         f.MonthCalendar1.SelectionStart = m.AddDays(-2)
@@ -52,7 +45,7 @@ Public Class P005Tests
 
     <Fact>
     Public Sub RemoveSelectedColumnAndMessageWhenNoneIsSelected()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.ListBoxColumns.SelectedIndex = 0
         f.ButtonRemoveColumn.PerformClick()
         Assert.Equal(9, f.DbiDayView1.ColumnTypes.Count)
@@ -69,7 +62,7 @@ Public Class P005Tests
 
     <Fact>
     Public Sub ClearColumnsFallsBackToTheStartDate()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.ButtonClearColumns.PerformClick()
         Assert.Equal(0, f.DbiDayView1.ColumnTypes.Count)
         Assert.Empty(f.MonthCalendar1.BoldedDates)
@@ -80,7 +73,7 @@ Public Class P005Tests
 
     <Fact>
     Public Sub TimeGuideBoxesSetTheGuides()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.CheckBoxTimeGuideOnMove.Checked = False
         f.CheckBoxTimeGuideOnSelect.Checked = False
         Assert.False(f.DbiDayView1.TimeGuideOnMove)

@@ -3,13 +3,6 @@ Imports dbiDayViewColoring
 
 Public Class P030Tests
 
-    Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
-    End Function
-
     ' The colour the control paints in the middle of the cell at that time of the column.
     Private Shared Function CellColor(dv As dbiDayView, col As Integer, t As Date) As Color
         dv.VertScrollValue = Math.Max(0, CInt(t.TimeOfDay.TotalMinutes) \ dv.TimeIncrement - 2)
@@ -17,8 +10,7 @@ Public Class P030Tests
             For x As Integer = dv.TimeWidth + 2 To dv.Width - 1 Step 3
                 Dim p As New Point(x, y)
                 If dv.ColumnAt(p) = col AndAlso dv.DateTimeAt(p) = t AndAlso dv.DayViewItemAt(p) = enumDayViewItem.Cell AndAlso dv.AppointmentAt(p) < 0 Then
-                    Using bmp As New Bitmap(dv.Width, dv.Height)
-                        dv.DrawToBitmap(bmp, New Rectangle(0, 0, dv.Width, dv.Height))
+                    Using bmp = Snapshot(dv)
                         Dim c = bmp.GetPixel(x + 1, y + 6)
                         Return Color.FromArgb(c.R, c.G, c.B)
                     End Using
@@ -30,7 +22,7 @@ Public Class P030Tests
 
     <Fact>
     Public Sub PrimeAndNonPrimeColoursTransparentAndReset()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Dim day = dv.Date.Date
         f.CheckBoxTransparentPrimeTimeColor.Checked = True
@@ -53,7 +45,7 @@ Public Class P030Tests
 
     <Fact>
     Public Sub AllDayColoursFillTypeAndReset()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         f.CheckBoxTransparentAllDayBackColor.Checked = True
         Assert.Equal(Color.Transparent, dv.AllDayBackColor)
@@ -71,7 +63,7 @@ Public Class P030Tests
 
     <Fact>
     Public Sub AddCustomAreaForAContactAndMessageOnWrongTimes()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Dim day = dv.Date.Date
         Dim count = dv.CustomAreas.Count

@@ -4,25 +4,14 @@ Imports dbiDayViewTimeLine
 Public Class P040Tests
 
     Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
+        Dim f = Helpers.OpenDrawn(Of FormMain)()
         f.CheckBoxDisplayCurrentTime.Checked = False ' the line moves with the clock
         Return f
     End Function
 
     ' The pixels of the time column as the control paints it, as one string to compare.
     Private Shared Function TimeColumn(dv As dbiDayView) As String
-        Using bmp As New Bitmap(dv.Width, dv.Height)
-            dv.DrawToBitmap(bmp, New Rectangle(0, 0, dv.Width, dv.Height))
-            Dim sb As New Text.StringBuilder()
-            For y As Integer = 0 To dv.Height - 1 Step 2
-                For x As Integer = 0 To Math.Min(dv.Width, dv.TimeWidth + 4) - 1 Step 2
-                    sb.Append(bmp.GetPixel(x, y).ToArgb().ToString("X"))
-                Next
-            Next
-            Return sb.ToString()
-        End Using
+        Return PixelsIn(dv, New Rectangle(0, 0, Math.Min(dv.Width, dv.TimeWidth + 4), dv.Height))
     End Function
 
     <Fact>

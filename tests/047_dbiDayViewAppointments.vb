@@ -3,14 +3,7 @@ Imports dbiDayViewAppointments
 
 Public Class P047Tests
 
-    Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
-    End Function
-
-    ' The box of appointment i as painted, and the picture of the control.
+    ' The box of appointment i as painted.
     Private Shared Function Box(dv As dbiDayView, i As Integer) As Rectangle
         Dim r As Rectangle = Rectangle.Empty
         For y As Integer = 0 To dv.Height - 1
@@ -21,33 +14,15 @@ Public Class P047Tests
         Return r
     End Function
 
-    Private Shared Function Picture(dv As dbiDayView) As Bitmap
-        Dim bmp As New Bitmap(dv.Width, dv.Height)
-        dv.DrawToBitmap(bmp, New Rectangle(0, 0, dv.Width, dv.Height))
-        Return bmp
-    End Function
-
     Private Shared Function Pixel(dv As dbiDayView, p As Point) As Integer
-        Using b = Picture(dv)
+        Using b = Snapshot(dv)
             Return b.GetPixel(p.X, p.Y).ToArgb() Or &HFF000000
-        End Using
-    End Function
-
-    Private Shared Function BoxPixels(dv As dbiDayView, r As Rectangle) As String
-        Using b = Picture(dv)
-            Dim sb As New Text.StringBuilder()
-            For y As Integer = r.Top To r.Bottom - 1 Step 2
-                For x As Integer = r.Left To r.Right - 1 Step 2
-                    sb.Append(b.GetPixel(x, y).ToArgb().ToString("X"))
-                Next
-            Next
-            Return sb.ToString()
         End Using
     End Function
 
     <Fact>
     Public Sub FirstAppointmentColoursFillTaskBarAndReset()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Dim a = dv.Appointments(0)
         Dim r = Box(dv, 0)
@@ -80,7 +55,7 @@ Public Class P047Tests
 
     <Fact>
     Public Sub MessageWhenThereIsNoAppointment()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.DbiDayView1.Appointments.Clear()
         Dim shown = CloseNextWindowSoon()
         f.ComboBoxFillType.SelectedIndex = 1
@@ -90,7 +65,7 @@ Public Class P047Tests
 
     <Fact>
     Public Sub ShadowAndTextDisplayBoxesRepaintTheAppointment()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Dim r = Box(dv, 0)
         Dim shadowAt As New Point(r.Right + 1, r.Bottom + 1)
@@ -99,10 +74,10 @@ Public Class P047Tests
         f.CheckBoxAppointmentShadow.Checked = False
         Assert.False(dv.AppointmentShadow)
         Assert.NotEqual(withShadow, Pixel(dv, shadowAt))
-        Dim seen As New List(Of String) From {BoxPixels(dv, r)}
+        Dim seen As New List(Of String) From {PixelsIn(dv, r)}
         For Each cb In {f.CheckBoxMergeInfo, f.CheckBoxAppTime, f.CheckBoxContactInfo, f.CheckBoxLocationInfo, f.CheckBoxTaskInfo}
             cb.Checked = Not cb.Checked
-            Dim img = BoxPixels(dv, r)
+            Dim img = PixelsIn(dv, r)
             Assert.False(seen.Contains(img), cb.Name & " left the appointment as it was")
             seen.Add(img)
         Next

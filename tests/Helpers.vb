@@ -214,4 +214,56 @@ Public Module Helpers
         Return New Point(r.Right - 7, r.Bottom - 7)
     End Function
 
+    ''' <summary>Opens the form as Open does and paints its day view DbiDayView1, so that the view's hit tests answer.</summary>
+    Public Function OpenDrawn(Of T As {Form, New})() As T
+        Dim f = Open(Of T)()
+        Ctl(Of Control)(f, "DbiDayView1").Refresh()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Presses and releases the mouse button at p on the control (its own OnMouseDown and OnMouseUp).</summary>
+    Public Sub MouseDownUp(ByVal c As Control, ByVal p As Point, Optional ByVal b As MouseButtons = MouseButtons.Left)
+        Mouse(c, "Down", p, b) : Mouse(c, "Up", p, b)
+    End Sub
+
+    ''' <summary>A point inside day view appointment i, depth pixels below the top of its first painted row.</summary>
+    Public Function PointInAppointment(ByVal dv As Dbi.WinControl.DayView.dbiDayView, ByVal i As Integer, Optional ByVal depth As Integer = 8) As Point
+        For y As Integer = 0 To dv.Height - 1 Step 2
+            For x As Integer = 0 To dv.Width - 1 Step 4
+                If dv.AppointmentAt(x, y) = i AndAlso dv.AppointmentAt(x, y + depth) = i Then Return New Point(x + 4, y + depth)
+            Next
+        Next
+        Throw New Exception("appointment not shown")
+    End Function
+
+    ''' <summary>A point of the day view's first column with no appointment, searched upwards from near the bottom.</summary>
+    Public Function EmptyCellPoint(ByVal dv As Dbi.WinControl.DayView.dbiDayView) As Point
+        For y As Integer = dv.Height - 40 To 0 Step -4
+            Dim p As New Point(dv.TimeWidth + 10, y)
+            If dv.AppointmentAt(p) < 0 Then Return p
+        Next
+        Throw New Exception("no free cell")
+    End Function
+
+    ''' <summary>The control as it paints itself, in a new bitmap (dispose it).</summary>
+    Public Function Snapshot(ByVal c As Control) As Bitmap
+        Dim bmp As New Bitmap(c.Width, c.Height)
+        c.DrawToBitmap(bmp, New Rectangle(0, 0, c.Width, c.Height))
+        Return bmp
+    End Function
+
+    ''' <summary>Every second pixel of r in the control's painting, as one string to compare.</summary>
+    Public Function PixelsIn(ByVal c As Control, ByVal r As Rectangle) As String
+        Using b = Snapshot(c)
+            Dim sb As New Text.StringBuilder()
+            For y As Integer = r.Top To r.Bottom - 1 Step 2
+                For x As Integer = r.Left To r.Right - 1 Step 2
+                    sb.Append(b.GetPixel(x, y).ToArgb().ToString("X"))
+                Next
+            Next
+            Return sb.ToString()
+        End Using
+    End Function
+
 End Module
