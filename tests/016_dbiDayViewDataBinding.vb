@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Dbi.WinControl.DayView
 Imports dbiDayViewDataBinding
 
@@ -10,10 +9,7 @@ Public Class P016Tests
     Private Shared Function OpenDrawn() As FormMain
         Dim src = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(P016Tests).Assembly.Location), "..", "..", "..", "..", "016_dbiDayViewDataBinding", "src", "dbiDayViewDataBindingDB.xml")
         IO.File.Copy(src, DataFile, True)
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
+        Return Helpers.OpenDrawn(Of FormMain)()
     End Function
 
     Private Shared Sub Finish(f As FormMain)
@@ -21,31 +17,6 @@ Public Class P016Tests
         f.Dispose()
         IO.File.Delete(DataFile)
     End Sub
-
-    Private Shared Sub Raise(c As Control, name As String, arg As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {arg})
-    End Sub
-
-    Private Shared Sub Mouse(dv As Control, name As String, p As Point, Optional b As MouseButtons = MouseButtons.Left, Optional clicks As Integer = 1)
-        Raise(dv, name, New MouseEventArgs(b, clicks, p.X, p.Y, 0))
-    End Sub
-
-    Private Shared Function PointOf(dv As dbiDayView, i As Integer) As Point
-        For y As Integer = 0 To dv.Height - 1 Step 2
-            For x As Integer = 0 To dv.Width - 1 Step 4
-                If dv.AppointmentAt(x, y) = i AndAlso dv.AppointmentAt(x, y + 10) = i Then Return New Point(x + 4, y + 10)
-            Next
-        Next
-        Throw New Exception("appointment not shown")
-    End Function
-
-    Private Shared Function EmptyPoint(dv As dbiDayView) As Point
-        For y As Integer = dv.Height - 40 To 0 Step -4
-            Dim p As New Point(dv.TimeWidth + 10, y)
-            If dv.AppointmentAt(p) < 0 Then Return p
-        Next
-        Throw New Exception("no free cell")
-    End Function
 
     ' Acts on the first dialog of type T that opens (the part shows it modally).
     Private Shared Sub WhenOpen(Of T As Form)(act As Action(Of T))
@@ -71,7 +42,7 @@ Public Class P016Tests
         Assert.True(dv.Appointments(0).Start >= dv.Date AndAlso dv.Appointments(0).Start < dv.Date.AddDays(7))
         Assert.Equal(3, dv.Contacts.Count)
         Assert.Equal("Smith, Robert", dv.Contacts(0).Title)
-        Assert.Equal(dv.Date, dv.DateTimeAt(PointOf(dv, 0)).Date)
+        Assert.Equal(dv.Date, dv.DateTimeAt(PointInAppointment(dv, 0, 10)).Date)
         Finish(f)
     End Sub
 
@@ -80,8 +51,8 @@ Public Class P016Tests
         Dim f = OpenDrawn()
         Dim dv = f.DbiDayView1
         Dim rows = CType(f.DayViewDemoDB, DataSet).Tables("Appointments").Rows.Count
-        Dim p = EmptyPoint(dv)
-        Mouse(dv, "OnMouseDown", p) : Mouse(dv, "OnMouseUp", p)
+        Dim p = EmptyCellPoint(dv)
+        MouseDownUp(dv, p)
         Raise(dv, "OnKeyPress", New KeyPressEventArgs("L"c))
         Assert.Equal(rows + 1, CType(f.DayViewDemoDB, DataSet).Tables("Appointments").Rows.Count)
         Dim a = dv.Appointments(dv.Appointments.Count - 1)
@@ -100,11 +71,11 @@ Public Class P016Tests
         Dim dv = f.DbiDayView1
         Dim a = dv.Appointments(0)
         Dim start = a.Start
-        Dim p = PointOf(dv, 0)
-        Mouse(dv, "OnMouseDown", p)
-        Mouse(dv, "OnMouseMove", New Point(p.X, p.Y + 25))
-        Mouse(dv, "OnMouseMove", New Point(p.X, p.Y + 45))
-        Mouse(dv, "OnMouseUp", New Point(p.X, p.Y + 45))
+        Dim p = PointInAppointment(dv, 0, 10)
+        Mouse(dv, "Down", p)
+        Mouse(dv, "Move", New Point(p.X, p.Y + 25))
+        Mouse(dv, "Move", New Point(p.X, p.Y + 45))
+        Mouse(dv, "Up", New Point(p.X, p.Y + 45))
         Assert.True(a.Start > start)
         Assert.Equal(a.Start, Row(a)("StartDateTime"))
         Assert.Equal(a.End, Row(a)("EndDateTime"))
@@ -116,23 +87,17 @@ Public Class P016Tests
         Dim f = OpenDrawn()
         Dim dv = f.DbiDayView1
         Dim a = dv.Appointments(0)
-        Dim sawMessage As Boolean = False
+        Dim sawMessage As Func(Of Boolean) = Nothing
         WhenOpen(Of dlgAppointmentDetail)(Sub(d)
                                                Assert.Equal(a.Text, d.TextBoxSubject.Text)
                                                d.TextBoxSubject.Text = " "
-                                               Dim closer As New Timer With {.Interval = 500}
-                                               AddHandler closer.Tick, Sub()
-                                                                           For Each frm As Form In Application.OpenForms
-                                                                               If Not (TypeOf frm Is dlgAppointmentDetail OrElse TypeOf frm Is FormMain) Then sawMessage = True : closer.Stop() : frm.Close() : Exit For
-                                                                           Next
-                                                                       End Sub
-                                               closer.Start()
+                                               sawMessage = CloseNextWindowSoon(interval:=500)
                                                d.buttonSave.PerformClick()   ' no subject: message, dialog stays
                                                d.TextBoxSubject.Text = "Renamed"
                                                d.buttonSave.PerformClick()
                                            End Sub)
-        Mouse(dv, "OnMouseDoubleClick", PointOf(dv, 0), MouseButtons.Left, 2)
-        Assert.True(sawMessage)
+        Mouse(dv, "DoubleClick", PointInAppointment(dv, 0, 10), MouseButtons.Left, 2)
+        Assert.True(sawMessage())
         Assert.Equal("Renamed", a.Text)
         Assert.Equal("Renamed", Row(a)("AppointmentText"))
         Assert.False(a.ReadOnly)
@@ -145,8 +110,8 @@ Public Class P016Tests
         Dim f = OpenDrawn()
         Dim dv = f.DbiDayView1
         ' New, after a time selection
-        Dim p = EmptyPoint(dv)
-        Mouse(dv, "OnMouseDown", p, MouseButtons.Right)
+        Dim p = EmptyCellPoint(dv)
+        Mouse(dv, "Down", p, MouseButtons.Right)
         WhenOpen(Of dlgAppointmentDetail)(Sub(d)
                                                d.TextBoxSubject.Text = "From menu"
                                                d.buttonSave.PerformClick()
@@ -158,7 +123,7 @@ Public Class P016Tests
         Assert.Equal("From menu", Row(added)("AppointmentText"))
         ' Edit, after a right click on an appointment
         Dim a = dv.Appointments(1)
-        Mouse(dv, "OnMouseDown", PointOf(dv, 1), MouseButtons.Right)
+        Mouse(dv, "Down", PointInAppointment(dv, 1, 10), MouseButtons.Right)
         Assert.Equal(1, dv.SelectedAppointment)
         WhenOpen(Of dlgAppointmentDetail)(Sub(d)
                                                d.TextBoxSubject.Text = "Edited"
@@ -168,7 +133,7 @@ Public Class P016Tests
         Assert.Equal("Edited", a.Text)
         ' Delete
         Dim count = dv.Appointments.Count
-        Mouse(dv, "OnMouseDown", PointOf(dv, 1), MouseButtons.Right)
+        Mouse(dv, "Down", PointInAppointment(dv, 1, 10), MouseButtons.Right)
         Dim r = Row(a)
         f.DeleteToolStripMenuItem.PerformClick()
         Assert.Equal(count - 1, dv.Appointments.Count)

@@ -1,20 +1,7 @@
-Imports System.Reflection
 Imports Dbi.WinControl.DayView
 Imports dbiDayViewGrouping
 
 Public Class P022Tests
-
-    Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
-    End Function
-
-    ' Runs the control's own mouse or key handler, as a user action does.
-    Private Shared Sub Raise(c As Control, name As String, arg As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {arg})
-    End Sub
 
     Private Shared Function ColPoint(dv As dbiDayView, col As Integer) As Point
         For x As Integer = dv.TimeWidth To dv.Width - 1 Step 4
@@ -26,7 +13,7 @@ Public Class P022Tests
 
     <Fact>
     Public Sub AppointmentTypeLocationGivesLocationColumnsFlagsAndTitle()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.ComboBoxAppointmentType.SelectedItem = enumAppointmentType.Location
         Dim dv = f.DbiDayView1
         Assert.Equal(enumAppointmentType.Location, dv.AppointmentType)
@@ -40,7 +27,7 @@ Public Class P022Tests
 
     <Fact>
     Public Sub GroupTypeContactNestsContactsUnderLocations()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         f.ComboBoxAppointmentType.SelectedItem = enumAppointmentType.Location
         f.ComboBoxGroupType.SelectedItem = enumGroupType.Contact
         Dim dv = f.DbiDayView1
@@ -56,7 +43,7 @@ Public Class P022Tests
 
     <Fact>
     Public Sub GroupWithDateShowsOnlyTheStartDate()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         f.ComboBoxAppointmentType.SelectedItem = enumAppointmentType.Contact
         f.CheckBoxGroupWithDate.Checked = True
@@ -78,11 +65,10 @@ Public Class P022Tests
 
     <Fact>
     Public Sub TypedNewAppointmentGetsTheFirstContactLocationAndTask()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Dim p = ColPoint(dv, 0)
-        Raise(dv, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
-        Raise(dv, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
+        MouseDownUp(dv, p)
         Raise(dv, "OnKeyPress", New KeyPressEventArgs("N"c))
         Assert.Equal(10, dv.Appointments.Count)
         Dim a = dv.Appointments(9)

@@ -1,35 +1,12 @@
-Imports System.Reflection
 Imports Dbi.WinControl.DayView
 Imports dbiDayViewUserDrawn
 
 Public Class P024Tests
 
-    Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
-    End Function
-
-    Private Shared Sub Raise(c As Control, name As String, arg As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {arg})
-    End Sub
-
+    ' A whole click: press, release and the click itself.
     Private Shared Sub Click(dv As dbiDayView, p As Point, Optional b As MouseButtons = MouseButtons.Left)
-        Raise(dv, "OnMouseDown", New MouseEventArgs(b, 1, p.X, p.Y, 0))
-        Raise(dv, "OnMouseUp", New MouseEventArgs(b, 1, p.X, p.Y, 0))
-        Raise(dv, "OnMouseClick", New MouseEventArgs(b, 1, p.X, p.Y, 0))
+        MouseDownUp(dv, p, b) : Mouse(dv, "Click", p, b)
     End Sub
-
-    ' A point inside appointment i, away from its edges.
-    Private Shared Function PointOf(dv As dbiDayView, i As Integer) As Point
-        For y As Integer = 0 To dv.Height - 1 Step 2
-            For x As Integer = 0 To dv.Width - 1 Step 4
-                If dv.AppointmentAt(x, y) = i AndAlso dv.AppointmentAt(x, y + 8) = i Then Return New Point(x + 4, y + 8)
-            Next
-        Next
-        Throw New Exception("appointment not shown")
-    End Function
 
     Private Shared Function Style(dv As dbiDayView, i As Integer) As String
         Return CType(dv.Appointments(i).Tag, FormMain.ObjStickyNote).AppType
@@ -37,7 +14,7 @@ Public Class P024Tests
 
     <Fact>
     Public Sub NotesAndPaperAreUserDrawnAndHeadersArePies()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Assert.Equal(10, dv.Appointments.Count)
         Assert.Equal("paper", Style(dv, 0))
@@ -62,15 +39,15 @@ Public Class P024Tests
 
     <Fact>
     Public Sub StyleRadiosFollowAndRestyleTheSelectedAppointment()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
-        Click(dv, PointOf(dv, 1))
+        Click(dv, PointInAppointment(dv, 1))
         Assert.Equal(1, dv.SelectedAppointment)
         Assert.True(f.RadioButtonYellow.Checked)
         f.RadioButtonBlue.Checked = True
         Assert.Equal("blue", Style(dv, 1))
         ' a right click selects too, and the radios follow
-        Click(dv, PointOf(dv, 0), MouseButtons.Right)
+        Click(dv, PointInAppointment(dv, 0), MouseButtons.Right)
         Assert.Equal(0, dv.SelectedAppointment)
         Assert.True(f.RadioButtonPaper.Checked)
         Assert.Equal("blue", Style(dv, 1))
@@ -79,9 +56,9 @@ Public Class P024Tests
 
     <Fact>
     Public Sub ReadOnlyKeepsTheSelectedAppointmentUserDrawn()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
-        Click(dv, PointOf(dv, 1))
+        Click(dv, PointInAppointment(dv, 1))
         Dim selectedOwnDrawn As Boolean? = Nothing
         AddHandler dv.UserDrawnAppointment, Sub(s, e) If e.Selected Then selectedOwnDrawn = Not e.PaintAppointment
         dv.Refresh()
@@ -95,15 +72,10 @@ Public Class P024Tests
 
     <Fact>
     Public Sub NewAppointmentGetsTheDefaultStyle()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         f.CheckBoxAppReadOnly.Checked = True
-        Dim p As Point
-        For y As Integer = dv.Height - 40 To 0 Step -4
-            p = New Point(dv.TimeWidth + 10, y)
-            If dv.AppointmentAt(p) < 0 Then Exit For
-        Next
-        Click(dv, p)
+        Click(dv, EmptyCellPoint(dv))
         Raise(dv, "OnKeyPress", New KeyPressEventArgs("A"c))
         Assert.Equal(11, dv.Appointments.Count)
         Assert.Equal("default", Style(dv, 10))

@@ -1,21 +1,13 @@
-Imports System.Reflection
 Imports Dbi.WinControl.DayView
 Imports dbiDayViewHitTest
 
 Public Class P028Tests
 
-    Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
-    End Function
-
     ' Puts the pointer on the point and raises the control's own mouse move.
     Private Shared Sub Hover(dv As dbiDayView, p As Point)
         Cursor.Position = dv.PointToScreen(p)
         Application.DoEvents()
-        GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dv, {New MouseEventArgs(MouseButtons.None, 0, p.X, p.Y, 0)})
+        Mouse(dv, "Move", p, MouseButtons.None, 0)
     End Sub
 
     ' A point in the column at the given time of day.
@@ -29,21 +21,12 @@ Public Class P028Tests
         Throw New Exception("time not shown")
     End Function
 
-    Private Shared Function PointOf(dv As dbiDayView, i As Integer) As Point
-        For y As Integer = 0 To dv.Height - 1 Step 2
-            For x As Integer = 0 To dv.Width - 1 Step 4
-                If dv.AppointmentAt(x, y) = i AndAlso dv.AppointmentAt(x, y + 6) = i Then Return New Point(x + 4, y + 6)
-            Next
-        Next
-        Throw New Exception("appointment not shown")
-    End Function
-
     <Fact>
     Public Sub HitTestLabelsAndDetailsFollowTheMouseOverAnAppointment()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Dim a = dv.Appointments(0)
-        Hover(dv, PointOf(dv, 0))
+        Hover(dv, PointInAppointment(dv, 0, 6))
         Assert.Equal("AppointmentIndexAt: 0", f.LabelAppointmentIndexAt.Text)
         Assert.Equal("DayViewItemAt: Appointment", f.LabelDayViewItemAt.Text)
         Assert.Equal("ContactIndexAt :" & dv.Contacts.IndexOf(dv.Contacts.FindByEntryID(a.ContactID)), f.LabelContactIndexAt.Text)
@@ -65,7 +48,7 @@ Public Class P028Tests
 
     <Fact>
     Public Sub CustomAreaListShowsTheAreasUnderThePointer()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         ' today 3:00-4:00 in the first contact's column: custom1 (that contact) and custom3 (all)
         Hover(dv, At(dv, 0, Today.AddHours(3)))
@@ -81,24 +64,24 @@ Public Class P028Tests
 
     <Fact>
     Public Sub DetailRadiosShowContactLocationAndTaskDetails()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Dim p = At(dv, 0, Today.AddHours(20))
         f.RadioButtonContact.Checked = True
         Hover(dv, p)
         Assert.Equal({"Title: Manager", "Name: Frank Stein", "Phone: 555-555-5678"}, f.ListBox2.Items.Cast(Of String).ToArray())
         f.RadioButtonLocation.Checked = True
-        Hover(dv, PointOf(dv, 0))
+        Hover(dv, PointInAppointment(dv, 0, 6))
         Assert.Contains("City: ", String.Join("|", f.ListBox2.Items.Cast(Of String)))
         f.RadioButtonTask.Checked = True
-        Hover(dv, PointOf(dv, 0))
+        Hover(dv, PointInAppointment(dv, 0, 6))
         Assert.Contains("Owner: ", String.Join("|", f.ListBox2.Items.Cast(Of String)))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub ViewRadiosRegroupTheColumns()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         f.RadioButtonLocByCon.Checked = True
         Assert.Equal(enumAppointmentType.Location, dv.AppointmentType)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Dbi.PIM
 Imports Dbi.WinControl.DayView
 Imports dbiDayViewDragDrop
@@ -6,8 +5,8 @@ Imports dbiDayViewDragDrop
 Public Class P045Tests
 
     Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh() : f.DbiDayView2.Refresh()
+        Dim f = Helpers.OpenDrawn(Of FormMain)()
+        f.DbiDayView2.Refresh()
         Application.DoEvents()
         Return f
     End Function
@@ -16,9 +15,8 @@ Public Class P045Tests
     Private Shared Sub Drop(c As Control, item As dbiAppointmentItem, p As Point)
         Dim s = c.PointToScreen(p)
         Dim e As New DragEventArgs(New DataObject(item), 0, s.X, s.Y, DragDropEffects.All, DragDropEffects.All)
-        Dim t = GetType(Control)
-        t.GetMethod("OnDragOver", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-        If e.Effect <> DragDropEffects.None Then t.GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        Raise(c, "OnDragOver", e)
+        If e.Effect <> DragDropEffects.None Then Raise(c, "OnDragDrop", e)
     End Sub
 
     ' An empty cell of the first column at the given hour.

@@ -1,27 +1,7 @@
-Imports System.Reflection
 Imports Dbi.WinControl.DayView
 Imports dbiDayViewDataEntry
 
 Public Class P046Tests
-
-    Private Shared Function OpenDrawn() As FormMain
-        Dim f = Open(Of FormMain)()
-        f.DbiDayView1.Refresh()
-        Application.DoEvents()
-        Return f
-    End Function
-
-    Private Shared Sub Raise(c As Control, name As String, arg As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {arg})
-    End Sub
-
-    Private Shared Sub Mouse(dv As Control, name As String, p As Point, Optional b As MouseButtons = MouseButtons.Left)
-        Raise(dv, name, New MouseEventArgs(b, 1, p.X, p.Y, 0))
-    End Sub
-
-    Private Shared Sub Click(dv As Control, p As Point, Optional b As MouseButtons = MouseButtons.Left)
-        Mouse(dv, "OnMouseDown", p, b) : Mouse(dv, "OnMouseUp", p, b)
-    End Sub
 
     ' A point at the left edge of the location column (0-based) in the row starting at that minute.
     Private Shared Function SlotAt(dv As dbiDayView, col As Integer, minute As Integer) As Point
@@ -33,15 +13,6 @@ Public Class P046Tests
             Next
         Next
         Throw New Exception("slot not shown")
-    End Function
-
-    Private Shared Function PointOf(dv As dbiDayView, i As Integer) As Point
-        For y As Integer = 0 To dv.Height - 1
-            For x As Integer = 0 To dv.Width - 1 Step 4
-                If dv.AppointmentAt(x, y) = i AndAlso dv.AppointmentAt(x, y + 8) = i Then Return New Point(x + 4, y + 8)
-            Next
-        Next
-        Throw New Exception("appointment not shown")
     End Function
 
     Private Shared Function WaitForEditor(dv As dbiDayView) As TextBox
@@ -57,30 +28,30 @@ Public Class P046Tests
 
     <Fact>
     Public Sub BookingsAreInTheirCoursesAndSelectionIsOneSlot()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Assert.Equal(3, dv.Appointments.Count)
-        Assert.Same(dv.Locations(1), dv.LocationObjectAt(PointOf(dv, 2)))
+        Assert.Same(dv.Locations(1), dv.LocationObjectAt(PointInAppointment(dv, 2)))
         Dim times As New List(Of Integer)
         AddHandler dv.AfterTimeSelect, Sub(s, e) times.Add(e.End - e.Start)
         Dim p = SlotAt(dv, 2, 360 + 7 * 30)
-        Mouse(dv, "OnMouseDown", p)
-        Mouse(dv, "OnMouseMove", New Point(p.X, p.Y + 60)) ' three slots: refused, stays one
-        Mouse(dv, "OnMouseUp", New Point(p.X, p.Y + 60))
+        Mouse(dv, "Down", p)
+        Mouse(dv, "Move", New Point(p.X, p.Y + 60)) ' three slots: refused, stays one
+        Mouse(dv, "Up", New Point(p.X, p.Y + 60))
         Assert.Equal({7}, times.ToArray())
         f.Close()
     End Sub
 
     <Fact>
     Public Sub TypedBookingIsAddedAndRefusedOnConflict()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
-        Click(dv, SlotAt(dv, 2, 360 + 7 * 30))
+        MouseDownUp(dv, SlotAt(dv, 2, 360 + 7 * 30))
         Raise(dv, "OnKeyPress", New KeyPressEventArgs("A"c))
         Assert.Equal(4, dv.Appointments.Count)
         Assert.Equal("3", dv.Appointments(3).LocationID)
         ' the slot beside John Smith's 8:14 booking at The Oaks overlaps it
-        Click(dv, SlotAt(dv, 1, 493))
+        MouseDownUp(dv, SlotAt(dv, 1, 493))
         Raise(dv, "OnKeyPress", New KeyPressEventArgs("B"c))
         Assert.Equal(4, dv.Appointments.Count)
         f.Close()
@@ -88,20 +59,20 @@ Public Class P046Tests
 
     <Fact>
     Public Sub ChangesAreRefusedWhenTooLongOrConflicting()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         Dim john = dv.Appointments(1)
         Dim s = john.Start, e = john.End
         ' moving John Smith onto Cathy Jones
-        Dim p = PointOf(dv, 1)
-        Mouse(dv, "OnMouseDown", p)
-        Mouse(dv, "OnMouseMove", New Point(p.X, p.Y + 20))
-        Mouse(dv, "OnMouseMove", New Point(p.X, p.Y + 40))
-        Mouse(dv, "OnMouseUp", New Point(p.X, p.Y + 40))
+        Dim p = PointInAppointment(dv, 1)
+        Mouse(dv, "Down", p)
+        Mouse(dv, "Move", New Point(p.X, p.Y + 20))
+        Mouse(dv, "Move", New Point(p.X, p.Y + 40))
+        Mouse(dv, "Up", New Point(p.X, p.Y + 40))
         Assert.Equal(s, john.Start)
         ' an edited text that keeps one slot is accepted
         Dim cathy = dv.Appointments(2)
-        Click(dv, PointOf(dv, 2))
+        MouseDownUp(dv, PointInAppointment(dv, 2))
         Dim ed = WaitForEditor(dv)
         Assert.NotNull(ed)
         ed.Text = "Cathy Jones: 3"
@@ -109,7 +80,7 @@ Public Class P046Tests
         Assert.Equal("Cathy Jones: 3", cathy.Text)
         ' a booking longer than one slot refuses any change
         cathy.End = cathy.Start.AddMinutes(20)
-        Click(dv, PointOf(dv, 2))
+        MouseDownUp(dv, PointInAppointment(dv, 2))
         ed = WaitForEditor(dv)
         ed.Text = "Cathy Jones: 4"
         Raise(ed, "OnKeyDown", New KeyEventArgs(Keys.Enter))
@@ -119,30 +90,30 @@ Public Class P046Tests
 
     <Fact>
     Public Sub ClickToEditOrClickAgain()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
-        Click(dv, PointOf(dv, 0))
+        MouseDownUp(dv, PointInAppointment(dv, 0))
         Assert.NotNull(WaitForEditor(dv))
         Raise(dv.Controls.OfType(Of TextBox).First(Function(t) t.Visible), "OnKeyDown", New KeyEventArgs(Keys.Escape))
         f.CheckBoxEditAppointmentOnClick.Checked = False
         Assert.True(f.LabelDeleteInstructions.Visible)
-        Click(dv, PointOf(dv, 1))
+        MouseDownUp(dv, PointInAppointment(dv, 1))
         Assert.Null(WaitForEditor(dv))
         Assert.True(dv.Appointments(1).ReadOnly)
-        Click(dv, PointOf(dv, 1))
+        MouseDownUp(dv, PointInAppointment(dv, 1))
         Assert.NotNull(WaitForEditor(dv))
         f.Close()
     End Sub
 
     <Fact>
     Public Sub ContextMenuCutCopyPasteNewDeleteAndDeleteKey()
-        Dim f = OpenDrawn()
+        Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1
         f.CheckBoxEditAppointmentOnClick.Checked = False
         ' copy David Kingston and paste into The Pines at 9:30
-        Click(dv, PointOf(dv, 0), MouseButtons.Right)
+        MouseDownUp(dv, PointInAppointment(dv, 0), MouseButtons.Right)
         f.CopyAppointmentMenuItem.PerformClick()
-        Click(dv, SlotAt(dv, 2, 360 + 7 * 30), MouseButtons.Right)
+        MouseDownUp(dv, SlotAt(dv, 2, 360 + 7 * 30), MouseButtons.Right)
         Assert.True(f.PasteAppointmentMenuItem.Enabled)
         f.PasteAppointmentMenuItem.PerformClick()
         Assert.Equal(4, dv.Appointments.Count)
@@ -155,22 +126,22 @@ Public Class P046Tests
         Assert.True(shown())
         Assert.Equal(4, dv.Appointments.Count)
         ' new
-        Click(dv, SlotAt(dv, 0, 360 + 7 * 25), MouseButtons.Right)
+        MouseDownUp(dv, SlotAt(dv, 0, 360 + 7 * 25), MouseButtons.Right)
         f.NewAppointmentMenuItem.PerformClick()
         Assert.Equal("Enter Name and # of Players", dv.Appointments(4).Text)
         Assert.Equal("1", dv.Appointments(4).LocationID)
         ' cut and delete
         Dim john = dv.Appointments(1)
-        Click(dv, PointOf(dv, 1), MouseButtons.Right)
+        MouseDownUp(dv, PointInAppointment(dv, 1), MouseButtons.Right)
         f.CutAppointmentMenuItem.PerformClick()
         Assert.DoesNotContain(john, dv.Appointments)
-        Click(dv, PointOf(dv, 1), MouseButtons.Right)
+        MouseDownUp(dv, PointInAppointment(dv, 1), MouseButtons.Right)
         Dim victim = dv.SelectedAppointmentItem
         f.DeleteAppointmentMenuItem.PerformClick()
         Assert.DoesNotContain(victim, dv.Appointments)
         ' the Delete key
         Dim count = dv.Appointments.Count
-        Click(dv, PointOf(dv, 0))
+        MouseDownUp(dv, PointInAppointment(dv, 0))
         Raise(dv, "OnKeyDown", New KeyEventArgs(Keys.Delete))
         Assert.Equal(count - 1, dv.Appointments.Count)
         f.ButtonExit.PerformClick()
