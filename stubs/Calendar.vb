@@ -195,6 +195,19 @@ Namespace Dbi.WinControl.Calendar
 
         Public Event FirstDraw As EventHandler
 
+        ''' <summary>The colour presets both controls' ControlStyle sets: 0 Standard, 1 Office2003, 2 Office2007; any other changes nothing.</summary>
+        Protected Sub ApplyStylePreset(ByVal style As Integer)
+            Select Case style
+                Case 1
+                    TitleBackColor = Color.FromArgb(158, 190, 245) : HeaderBackColor = Color.FromArgb(221, 236, 254) : SelectedBackColor = Color.FromArgb(255, 213, 140) : TodayBackColor = Color.FromArgb(251, 200, 79)
+                Case 2
+                    TitleBackColor = Color.FromArgb(191, 219, 255) : HeaderBackColor = Color.FromArgb(227, 239, 255) : SelectedBackColor = Color.FromArgb(255, 231, 162) : TodayBackColor = Color.FromArgb(255, 189, 105)
+                Case 0
+                    TitleBackColor = SystemColors.ControlLight : HeaderBackColor = SystemColors.Control : SelectedBackColor = Color.LightSteelBlue : TodayBackColor = Color.Orange
+            End Select
+            Invalidate()
+        End Sub
+
         Protected MustOverride Function CreateDates() As Collection(Of Date)
         Protected MustOverride Sub BuildLayout(ByVal L As Layout, ByVal area As Rectangle)
         Protected MustOverride Sub RaiseAppointmentClick(ByVal item As dbiAppointmentItem, ByVal dbl As Boolean)
@@ -924,15 +937,7 @@ Namespace Dbi.WinControl.Calendar
             End Get
             Set(ByVal value As enumControlStyle)
                 _style = value
-                Select Case value
-                    Case enumControlStyle.Office2003
-                        TitleBackColor = Color.FromArgb(158, 190, 245) : HeaderBackColor = Color.FromArgb(221, 236, 254) : SelectedBackColor = Color.FromArgb(255, 213, 140) : TodayBackColor = Color.FromArgb(251, 200, 79)
-                    Case enumControlStyle.Office2007
-                        TitleBackColor = Color.FromArgb(191, 219, 255) : HeaderBackColor = Color.FromArgb(227, 239, 255) : SelectedBackColor = Color.FromArgb(255, 231, 162) : TodayBackColor = Color.FromArgb(255, 189, 105)
-                    Case enumControlStyle.Standard
-                        TitleBackColor = SystemColors.ControlLight : HeaderBackColor = SystemColors.Control : SelectedBackColor = Color.LightSteelBlue : TodayBackColor = Color.Orange
-                End Select
-                Invalidate()
+                ApplyStylePreset(CInt(value))
             End Set
         End Property
 

@@ -188,15 +188,7 @@ Namespace Dbi.WinControl.Month
             End Get
             Set(ByVal value As enumControlStyle)
                 _style = value
-                Select Case value
-                    Case enumControlStyle.Office2003
-                        TitleBackColor = Color.FromArgb(158, 190, 245) : HeaderBackColor = Color.FromArgb(221, 236, 254) : SelectedBackColor = Color.FromArgb(255, 213, 140) : TodayBackColor = Color.FromArgb(251, 200, 79)
-                    Case enumControlStyle.Office2007
-                        TitleBackColor = Color.FromArgb(191, 219, 255) : HeaderBackColor = Color.FromArgb(227, 239, 255) : SelectedBackColor = Color.FromArgb(255, 231, 162) : TodayBackColor = Color.FromArgb(255, 189, 105)
-                    Case enumControlStyle.Standard
-                        TitleBackColor = SystemColors.ControlLight : HeaderBackColor = SystemColors.Control : SelectedBackColor = Color.LightSteelBlue : TodayBackColor = Color.Orange
-                End Select
-                Invalidate()
+                ApplyStylePreset(CInt(value))
             End Set
         End Property
 
