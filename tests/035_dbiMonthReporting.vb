@@ -35,7 +35,7 @@ Public Class P035Tests
     <Fact>
     Public Shared Sub CreateImageWritesEachTypeAndSize()
         Dim f = Open(Of FormMain)()
-        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "p009img")
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "p035img")
         IO.Directory.CreateDirectory(dir)
         Dim old As String = Environment.CurrentDirectory
         Environment.CurrentDirectory = dir
