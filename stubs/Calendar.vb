@@ -302,7 +302,15 @@ Namespace Dbi.WinControl.Calendar
             Invalidate()
         End Sub
 
-        Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Sunday
+        Private _firstDay As DayOfWeek = DayOfWeek.Sunday
+        Public Property FirstDayOfWeek As DayOfWeek
+            Get
+                Return _firstDay
+            End Get
+            Set(ByVal value As DayOfWeek)
+                _firstDay = value : Invalidate()
+            End Set
+        End Property
         Public Property AppointmentDialog As Boolean = True
         Public Property ImageList As ImageList
         Public Property ImageAlign As ContentAlignment = ContentAlignment.TopLeft
@@ -358,6 +366,9 @@ Namespace Dbi.WinControl.Calendar
         End Function
         Protected Overridable Function WeekFont() As Font
             Return Font
+        End Function
+        Protected Overridable Function WeekFore() As Color
+            Return HeaderForeColor
         End Function
 
         ' ---- helpers for the derived layouts ----
@@ -481,7 +492,7 @@ Namespace Dbi.WinControl.Calendar
                 If live Then RaiseUserDrawnWeek(g, w.Rect, w.D1, text, pb, pt)
                 If pb Then StandInPaint.FillBack(g, w.Rect, WeekBack(), Color.Empty, "")
                 If pt Then
-                    Using b As New SolidBrush(HeaderForeColor), sf As StringFormat = StandInPaint.Format(ContentAlignment.TopLeft)
+                    Using b As New SolidBrush(WeekFore()), sf As StringFormat = StandInPaint.Format(ContentAlignment.TopLeft)
                         g.DrawString(text, WeekFont(), b, w.Rect, sf)
                     End Using
                 End If
@@ -681,7 +692,7 @@ Namespace Dbi.WinControl.Calendar
                 bounds = New Rectangle(bounds.X, top, bounds.Width, bounds.Bottom - fh - 4 - top)
             End If
             Dim ws As Date = WeekStart(first)
-            Dim rows As Integer = CInt(Math.Ceiling((last - ws).TotalDays + 1) / 7)
+            Dim rows As Integer = CInt(Math.Ceiling(((last - ws).TotalDays + 1) / 7))
             Dim L As New Layout()
             Dim a0 As Date = first, a1 As Date = last
             LayoutGrid(L, bounds, ws, rows, 7, False, 0, Nothing, Function(d) d >= a0 AndAlso d <= a1, False, False)
@@ -699,6 +710,7 @@ Namespace Dbi.WinControl.Calendar
             AddHandler doc.PrintPage,
                 Sub(s As Object, e As PrintPageEventArgs)
                     pageNo += 1
+                    StandInPaint.PrintUnits(s, e.Graphics)
                     ' six weeks a page
                     Dim pageEnd As Date = WeekStart(pageStart).AddDays(41)
                     If pageEnd > r(1) Then pageEnd = r(1)
@@ -748,7 +760,7 @@ Namespace Dbi.WinControl.Calendar
             End Using
         End Sub
 
-        ''' <summary>Writes the calendar as an image file: 0,0 as shown; -1,-1 every printable date; else the size given.</summary>
+        ''' <summary>Writes the calendar as an image file: 0,0 as shown; -1,-1 every printable date; else the top-left of it as shown, the size given.</summary>
         Public Sub CreateImage(ByVal fileName As String, ByVal width As Integer, ByVal height As Integer)
             Dim w As Integer = width, h As Integer = height
             Dim all As Boolean = width < 0 OrElse height < 0
@@ -763,9 +775,9 @@ Namespace Dbi.WinControl.Calendar
                 If all Then
                     PaintRange(g, New Rectangle(0, 0, w, h), r(0), r(1), False, 1)
                 Else
-                    Dim L As New Layout()
-                    BuildLayout(L, New Rectangle(0, 0, w, h))
-                    PaintLayout(g, L, New Rectangle(0, 0, w, h), False)
+                    Dim L As New Layout(), shown As New Rectangle(0, 0, Math.Max(1, Me.Width), Math.Max(1, Me.Height))
+                    BuildLayout(L, shown)
+                    PaintLayout(g, L, shown, False)
                 End If
                 bmp.Save(fileName, ImageFormatOf())
             End Using
@@ -976,6 +988,9 @@ Namespace Dbi.WinControl.Calendar
         End Function
         Protected Overrides Function WeekFont() As Font
             Return If(WeekSummaryFont, Font)
+        End Function
+        Protected Overrides Function WeekFore() As Color
+            Return WeekSummaryForeColor
         End Function
         Protected Overrides Function DayFormatTextAlign() As ContentAlignment
             Return TextPosition

@@ -863,6 +863,8 @@ Namespace Dbi.WinControl.[Date]
         ''' <summary>The user clicks a day (with Shift or Ctrl held as given).</summary>
         Public Sub ClickDate(ByVal d As DateTime, Optional ByVal modifiers As Keys = Keys.None)
             d = d.Date
+            Dim df As Object = DayFormatOf(d)
+            If df IsNot Nothing AndAlso False.Equals(Member(df, "Enabled")) Then Return ' a disabled format's dates are not selected
             RaiseEvent DateClick(Me, New DateRangeEventArgs(d, d))
             Select Case SelectedMode
                 Case Dbi.enumSelectedMode.None, Dbi.enumSelectedMode.NoSelection
@@ -1204,14 +1206,14 @@ Namespace Dbi.WinControl.[Date]
             Next
         End Sub
 
-        ''' <summary>The enabled day format covering the date (the last one added wins), or Nothing.</summary>
+        ''' <summary>The day format covering the date (the last one added wins), or Nothing.</summary>
         Public Function DayFormatOf(ByVal d As DateTime) As Object
             For i As Integer = _dayFormats.Count - 1 To 0 Step -1
                 Dim f As Object = _dayFormats(i)
                 Dim a As DateTime = CDate(Member(f, "Start", "StartDate", "DateStart")).Date
                 Dim b As Object = Member(f, "End", "EndDate", "DateEnd")
                 Dim z As DateTime = If(b Is Nothing, a, CDate(b).Date)
-                If d.Date >= a AndAlso d.Date <= z AndAlso Not False.Equals(Member(f, "Enabled")) Then Return f
+                If d.Date >= a AndAlso d.Date <= z Then Return f
             Next
             Return Nothing
         End Function

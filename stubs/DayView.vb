@@ -1906,7 +1906,9 @@ Namespace Dbi.WinControl.DayView
         Private Function AreaMatches(ar As dbiCustomArea, c As ColInfo, minute As Integer) As Boolean
             Dim day As Date = If(c.HasDate, c.Day, _date.Date)
             Dim t As Date = day.AddMinutes(minute)
-            If Not (t >= ar.Start AndAlso t < ar.End) Then Return False
+            ' the grid works in whole minutes: an area's start and end count to the minute
+            Dim areaStart As New Date(ar.Start.Ticks - ar.Start.Ticks Mod TimeSpan.TicksPerMinute), areaEnd As New Date(ar.End.Ticks - ar.End.Ticks Mod TimeSpan.TicksPerMinute)
+            If Not (t >= areaStart AndAlso t < areaEnd) Then Return False
             If c.Contact IsNot Nothing AndAlso Not String.IsNullOrEmpty(ar.ContactID) AndAlso Not SameID(ar.ContactID, c.Contact.EntryID) Then Return False
             If c.Location IsNot Nothing AndAlso Not String.IsNullOrEmpty(ar.LocationID) AndAlso Not SameID(ar.LocationID, c.Location.EntryID) Then Return False
             If c.Task IsNot Nothing AndAlso Not String.IsNullOrEmpty(ar.TaskID) AndAlso Not SameID(ar.TaskID, c.Task.EntryID) Then Return False
@@ -2700,6 +2702,7 @@ Namespace Dbi.WinControl.DayView
 
         Private Sub PrintPageHandler(sender As Object, e As PrintPageEventArgs)
             Dim g = e.Graphics
+            Dbi.StandInPaint.PrintUnits(sender, g)
             Dim mb As Rectangle = e.MarginBounds
             Dim pf As Font = PrintFont
             Using tf As New Font(TitleFont.FontFamily, TitleFont.Size + 2, FontStyle.Bold)
@@ -2742,11 +2745,14 @@ Namespace Dbi.WinControl.DayView
 
         Public Sub PrintPreview(settings As PrinterSettings)
             If settings IsNot Nothing Then PrintDocument.PrinterSettings = settings
+            Dim controller As PrintController = PrintDocument.PrintController
             Using dlg As New PrintPreviewDialog()
                 dlg.Document = PrintDocument
                 dlg.Width = 900 : dlg.Height = 700
                 dlg.ShowDialog(Me)
             End Using
+            ' the preview leaves its own controller on the document; the next Print goes to the printer
+            PrintDocument.PrintController = controller
         End Sub
 
         ''' <summary>Writes the view as a picture: (0,0) as drawn, (-1,-1) all columns and times, else the given size.</summary>

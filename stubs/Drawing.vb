@@ -86,6 +86,16 @@ Namespace Dbi
             Return New Rectangle(x, y, w, h)
         End Function
 
+        ''' <summary>Readies a printed page's graphics: on a printer's surface libgdiplus places text in points whatever the page
+        ''' unit, so the page is drawn in points scaled to the hundredths of an inch its bounds are in, and text and lines
+        ''' land together. A preview's page is left as it is.</summary>
+        Public Sub PrintUnits(ByVal sender As Object, ByVal g As Graphics)
+            Dim doc = TryCast(sender, System.Drawing.Printing.PrintDocument)
+            If doc IsNot Nothing AndAlso doc.PrintController IsNot Nothing AndAlso doc.PrintController.IsPreview Then Return
+            g.PageUnit = GraphicsUnit.Point
+            g.ScaleTransform(0.72!, 0.72!)
+        End Sub
+
         ''' <summary>A StringFormat for the alignment.</summary>
         Public Function Format(ByVal a As ContentAlignment) As StringFormat
             Dim sf As New StringFormat()

@@ -963,12 +963,13 @@ Namespace Dbi.WinControl.List
             Return True
         End Function
 
-        ''' <summary>Closes the editor: RemoveUserControls while EditNode still points at the cell, writes the text back
-        ''' (or restores the old text), then raises AfterCellEdit with the key that ended it.</summary>
+        ''' <summary>Closes the editor: RemoveUserControls while EditNode still points at the cell (on a cancel, with EditNode
+        ''' cleared), writes the text back (or restores the old text), then raises AfterCellEdit with the key that ended it.</summary>
         Friend Sub EndEdit(ByVal commit As Boolean, ByVal key As Keys)
             If _editNode Is Nothing Then Return
             Dim node = _editNode, col = _editColumn, idx = _editIndex, kind = _editKind
             Dim hadFocus As Boolean = _textBox.Focused OrElse _comboBox.Focused
+            If Not commit Then _editNode = Nothing
             RaiseEvent RemoveUserControls(Me, New RemoveUserControlsEventArgs With {.NodeItem = node, .ColumnIndex = idx})
             If commit Then
                 If kind = 1 Then node.SetCellText(idx, _textBox.Text)
@@ -1155,6 +1156,7 @@ Namespace Dbi.WinControl.List
 
         Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
             Dim g = e.Graphics
+            PrintUnits(sender, g)
             Dim m = e.MarginBounds
             Dim useList As Boolean = PrintPageControl
             Dim y As Integer = m.Top

@@ -194,7 +194,15 @@ Namespace Dbi.WinControl.Month
 
         Public Property ArrowIndicatorStyle As enumArrowIndicator = enumArrowIndicator.Standard
         Public Property ImageType As enumImageType = enumImageType.Bmp
-        Public Property TextAlign As ContentAlignment = ContentAlignment.MiddleCenter
+        Private _textAlign As ContentAlignment = ContentAlignment.MiddleCenter
+        Public Property TextAlign As ContentAlignment
+            Get
+                Return _textAlign
+            End Get
+            Set(ByVal value As ContentAlignment)
+                _textAlign = value : Invalidate()
+            End Set
+        End Property
         Public Property DateAlign As ContentAlignment = ContentAlignment.TopRight
         Public Property DateBorder As Dbi.enumBorderType = Dbi.enumBorderType.Single
         Public Property DateBorderColor As Color = Color.Gray

@@ -42,13 +42,19 @@ Public Class P004Tests
         f.RadioButtonFull.Checked = True
         f.NumericUpDownPrintColumns.Value = 1
         f.CheckBoxUseDefaultPrinter.Checked = True
-        Dim pages As Integer = 0
-        f.DbiDayView1.PrintDocument.PrintController = New PreviewPrintController()
-        AddHandler f.DbiDayView1.PrintDocument.PrintPage, Sub(s, e) pages += 1
-        f.ButtonPrint.PerformClick()
-        Assert.Equal(3, pages)
+        Dim pages = PrintedPdfPages(Sub() f.ButtonPrint.PerformClick()).Where(Function(t) t.Trim() <> "").Select(Function(t) Squash(t)).ToList()
+        Assert.Equal(3, pages.Count)
         Assert.Equal("dbiDayView Reporting Demo", f.DbiDayView1.PrintTitle)
         Assert.StartsWith("Scope: Full - From ", f.DbiDayView1.PrintSubTitle)
+        For i As Integer = 0 To 2
+            Dim day As Date = f.DbiDayView1.Date.Date.AddDays(i)
+            For Each t In {f.DbiDayView1.PrintTitle, f.DbiDayView1.PrintSubTitle, day.ToString("d MMM yyyy"), "600am", "500pm"}
+                Assert.Contains(Squash(t), pages(i))
+            Next
+            For Each a As Dbi.PIM.dbiAppointmentItem In f.DbiDayView1.Appointments
+                If a.Start.Date = day Then Assert.Contains(Squash(a.Text.Substring(0, 3)), pages(i))
+            Next
+        Next
         Assert.Equal(CInt(f.DateTimePickerTimeStart.Value.TimeOfDay.TotalMinutes), f.DbiDayView1.PrintTimeStart)
         f.Close()
     End Sub
@@ -72,6 +78,9 @@ Public Class P004Tests
         Assert.True(sawPreview)
         Assert.Equal(1, pages)
         Assert.Equal("Scope: Visible - One Page Only", f.DbiDayView1.PrintSubTitle)
+        ' after the preview, Print through the print dialog still reaches the printer
+        AcceptNextDialog(f)
+        Assert.NotEmpty(PrintedPdfPages(Sub() f.ButtonPrint.PerformClick()))
         f.Close()
     End Sub
 

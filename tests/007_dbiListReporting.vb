@@ -122,6 +122,29 @@ Public Class P007Tests
     End Sub
 
     <Fact>
+    Public Sub PrintedPdf_HoldsTitleHeadersRowsAndFooter()
+        Dim f = OpenForm()
+        Dim l = Lst(f)
+        Ctl(f, "ButtonNotesOptions").PerformClick()
+        f.CheckBoxPrintPreview.Checked = False
+        For Each report In {f.RadioButtonAutomobileInventory, f.RadioButtonWeeklySalesDetail}
+            report.Checked = True
+            Dim printed As String = Squash(String.Join("", PrintedPdfPages(Sub() f.ButtonPrintReport.PerformClick())))
+            Dim expected As New List(Of String) From {l.TitleText, "Page 1"}
+            expected.AddRange(l.Columns.Cast(Of dbiColumnItem).Select(Function(c) c.Text))
+            For Each n As dbiNodeItem In l.Items
+                For i As Integer = 0 To If(n.Header, 0, l.Columns.Count - 2)
+                    expected.Add(n.GetCellText(i).Split(" "c)(0))
+                Next
+            Next
+            For Each t In expected
+                Assert.Contains(Squash(t), printed)
+            Next
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub PrintPreview_ShowsThePages()
         Dim f = OpenForm()
         Dim l = Lst(f)

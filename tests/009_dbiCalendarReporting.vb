@@ -38,6 +38,14 @@ Public Class P009Tests
     End Sub
 
     <Fact>
+    Public Shared Sub PrintedPdfHoldsEveryPageOfTheRange()
+        Dim f = Open(Of FormMain)()
+        f.CheckBoxUseDefaultPrinter.Checked = True
+        AssertPrintedRange(f.DbiCalendar1, Sub() f.ButtonPrint.PerformClick())
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Shared Sub CreateImageWritesEachTypeAndSize()
         Dim f = Open(Of FormMain)()
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "p009img")
@@ -58,8 +66,21 @@ Public Class P009Tests
             Assert.False(f.NumericUpDownImageWidth.Enabled)
             f.ComboBoxImageType.SelectedItem = enumImageType.BMP
             ClickOpening(f.ButtonCreateImage)
+            Dim shown As Bitmap
             Using img = Image.FromFile(IO.Path.Combine(dir, "dbiCalendarImage.Bmp"))
                 Assert.Equal(f.DbiCalendar1.Size, img.Size)
+                shown = New Bitmap(img)
+            End Using
+            ' a fixed size is the calendar as shown, cut to its top-left width x height
+            f.RadioButtonFixedSizeImage.Checked = True
+            f.NumericUpDownImageWidth.Value = 100 : f.NumericUpDownImageHeight.Value = 100
+            ClickOpening(f.ButtonCreateImage)
+            Using img As New Bitmap(IO.Path.Combine(dir, "dbiCalendarImage.Bmp"))
+                For y As Integer = 0 To 99 Step 3
+                    For x As Integer = 0 To 99 Step 3
+                        Assert.Equal(shown.GetPixel(x, y), img.GetPixel(x, y))
+                    Next
+                Next
             End Using
             f.RadioButtonFullSizeImage.Checked = True
             f.ComboBoxImageType.SelectedItem = enumImageType.JPG

@@ -48,7 +48,7 @@ Public Class P015Tests
         Assert.False(f.CheckBoxSelectWeek.Enabled)
         f.CheckBoxWeekSummary.Checked = True
         Assert.Equal(enumWeekNumberAlignment.Left, c.WeekNumbersAlign)
-        f.ComboBoxFirstDayOfWeek.SelectedItem = DayOfWeek.Monday
+        Assert.True(Repaints(c, Sub() f.ComboBoxFirstDayOfWeek.SelectedItem = DayOfWeek.Monday))
         Assert.Equal(DayOfWeek.Monday, c.FirstDayOfWeek)
         f.ComboBoxAppointmentDetail.SelectedItem = AppointmentDetail.Full
         Assert.Equal(AppointmentDetail.Full, c.AppointmentDetail)

@@ -88,6 +88,28 @@ Public Class P018Tests
     End Sub
 
     <Fact>
+    Public Sub DateAndTime_EscapeKeepsTheSavedDateAndTime()
+        Dim c As dbiList = Nothing, d As dbiList = Nothing
+        Dim f = OpenForm(c, d)
+        Dim n = d.Items(0)
+        Dim was = CDate(DirectCast(n.Tag, DataRow)("ContactDateTime"))
+        ClickCell(d, n, 1, True)
+        Dim dp As DateTimePicker = Ctl(f, "datePicker")
+        dp.Value = New Date(2021, 2, 3)
+        Raise(dp, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+        ClickCell(d, n, 2, True)
+        Dim tp As DateTimePicker = Ctl(f, "timePicker")
+        tp.Value = New Date(2000, 1, 1, 16, 45, 0)
+        Raise(tp, "OnKeyDown", New KeyEventArgs(Keys.Escape))
+        Assert.False(dp.Visible OrElse tp.Visible)
+        Assert.Equal(was, CDate(DirectCast(n.Tag, DataRow)("ContactDateTime")))
+        f.Close()
+        Dim saved = IO.File.ReadAllText(DataFile)
+        Assert.DoesNotContain("2021-02-03", saved)
+        Assert.DoesNotContain("T16:45:00", saved)
+    End Sub
+
+    <Fact>
     Public Sub FollowUpCheck_AndNotesForm()
         Dim c As dbiList = Nothing, d As dbiList = Nothing
         Dim f = OpenForm(c, d)

@@ -62,6 +62,23 @@ Public Class P030Tests
     End Sub
 
     <Fact>
+    Public Sub CustomAreasColourFromTheirStartMinute()
+        Dim f = OpenDrawn(Of FormMain)()
+        Dim dv = f.DbiDayView1
+        Dim day = dv.Date.Date
+        ' the sample area, from 14:00 and the seconds of the moment the form loaded
+        Assert.Equal(f.PanelCustomAreaColorFrom.BackColor.ToArgb(), CellColor(dv, 0, day.AddHours(14)).ToArgb())
+        f.PanelCustomAreaColorFrom.BackColor = Color.Orange
+        f.ComboBoxCustomAreaFillType.SelectedIndex = 0
+        f.DateTimePickerCustomAreaFromTime.Value = day.AddHours(12).AddSeconds(37)
+        f.DateTimePickerCustomAreaToTime.Value = day.AddHours(13).AddSeconds(37)
+        f.ButtonAddCustomArea.PerformClick()
+        Assert.Equal(Color.Orange.ToArgb(), CellColor(dv, 0, day.AddHours(12)).ToArgb())
+        Assert.NotEqual(Color.Orange.ToArgb(), CellColor(dv, 0, day.AddHours(13)).ToArgb())
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub AddCustomAreaForAContactAndMessageOnWrongTimes()
         Dim f = OpenDrawn(Of FormMain)()
         Dim dv = f.DbiDayView1

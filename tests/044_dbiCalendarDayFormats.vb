@@ -72,6 +72,33 @@ Public Class P044Tests
     End Sub
 
     <Fact>
+    Public Sub WeekSummaryTextShowsInItsForeColour()
+        Dim f = Open(Of FormMain)()
+        Dim c = f.DbiCalendar1
+        For Each weekSummary In {f.RadioButtonWeekHeaderOn, f.RadioButtonWeekHeaderUserDrawn}
+            f.RadioButtonWeekHeaderOff.Checked = True
+            Dim before As Integer = NavyPixels(c)
+            weekSummary.Checked = True
+            Assert.True(NavyPixels(c) > before + 20)
+        Next
+        f.Close()
+    End Sub
+
+    ''' <summary>The pixels of the calendar's painting near Navy, the designer's WeekSummaryForeColor.</summary>
+    Private Shared Function NavyPixels(ByVal c As Control) As Integer
+        Using b = Snapshot(c)
+            Dim n As Integer = 0
+            For y As Integer = 0 To b.Height - 1
+                For x As Integer = 0 To b.Width - 1
+                    Dim p = b.GetPixel(x, y)
+                    If p.R < 60 AndAlso p.G < 60 AndAlso p.B > 90 AndAlso p.B < 170 Then n += 1
+                Next
+            Next
+            Return n
+        End Using
+    End Function
+
+    <Fact>
     Public Sub CloseButtonClosesTheForm()
         Dim f = Open(Of FormMain)()
         f.ButtonExit.PerformClick()

@@ -121,11 +121,16 @@ Public Class P048Tests
     End Sub
 
     <Fact>
-    Public Sub DisabledDayFormatIsNotApplied()
+    Public Sub DisabledDayFormatIsPaintedAndItsDatesAreNotSelected()
         Dim f = Open(Of FormMain)()
         Dim second = Day1.AddMonths(1).AddDays(7).AddMonths(5).AddDays(7)
-        Assert.Null(f.DbiDate1.DayFormatOf(second.AddDays(1)))
-        Assert.NotNull(f.DbiDate1.DayFormatOf(Day1.AddMonths(1).AddDays(8)))
+        Assert.False(CBool(f.DbiDate1.DayFormatOf(second.AddDays(1)).Enabled))
+        f.DbiDate1.ClickDate(Day1.AddDays(3))
+        f.DbiDate1.ClickDate(second.AddDays(1))
+        Assert.Equal({Day1.AddDays(3)}, f.DbiDate1.SelectedDates.ToArray())
+        Assert.Equal(Day1.AddDays(3), f.DbiDate1.Date)
+        f.DbiDate1.ClickDate(Day1.AddMonths(1).AddDays(8))
+        Assert.Equal({Day1.AddMonths(1).AddDays(8)}, f.DbiDate1.SelectedDates.ToArray())
         f.Close()
     End Sub
 

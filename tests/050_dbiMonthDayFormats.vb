@@ -55,7 +55,7 @@ Public Class P050Tests
     Public Sub AlignmentViewAndWeekSummaryOptions()
         Dim f = Open(Of FormMain)()
         Dim c = f.DbiMonth1
-        f.ComboBoxTextAlignment.SelectedItem = ContentAlignment.BottomRight
+        Assert.True(Repaints(c, Sub() f.ComboBoxTextAlignment.SelectedItem = ContentAlignment.BottomRight))
         Assert.Equal(ContentAlignment.BottomRight, c.TextAlign)
         f.ComboBoxImageAlignment.SelectedItem = ContentAlignment.MiddleCenter
         Assert.Equal(ContentAlignment.MiddleCenter, c.ImageAlign)

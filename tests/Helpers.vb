@@ -141,6 +141,80 @@ Public Module Helpers
         End While
     End Sub
 
+    ''' <summary>Runs act, which prints on the default printer (cups-pdf, as test.sh sets it up), and returns the text of each
+    ''' page of the PDF that arrives, as pdftotext reads it.</summary>
+    Public Function PrintedPdfPages(ByVal act As Action) As String()
+        Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim sw = Diagnostics.Stopwatch.StartNew()
+        While Run("lpstat", "-o") <> "" AndAlso sw.ElapsedMilliseconds < 30000 ' earlier jobs land first
+            Wait(300)
+        End While
+        IO.Directory.CreateDirectory(dir)
+        Dim before As New List(Of String)(IO.Directory.GetFiles(dir, "*.pdf"))
+        act()
+        sw.Restart()
+        Dim pdf As String = Nothing, size As Long = -1
+        While sw.ElapsedMilliseconds < 30000
+            Wait(500)
+            If pdf Is Nothing Then pdf = IO.Directory.GetFiles(dir, "*.pdf").FirstOrDefault(Function(n) Not before.Contains(n)) : Continue While
+            If New IO.FileInfo(pdf).Length = size AndAlso Run("lpstat", "-o") = "" Then Return Run("pdftotext", """" & pdf & """ -").Split(ChrW(12))
+            size = New IO.FileInfo(pdf).Length
+        End While
+        Throw New Exception("no PDF arrived in " & dir)
+    End Function
+
+    Private Function Run(ByVal program As String, ByVal args As String) As String
+        Using p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return text.Trim()
+        End Using
+    End Function
+
+    ''' <summary>The text without its white space, as pdftotext's line breaks fall.</summary>
+    Public Function Squash(ByVal text As String) As String
+        Return String.Concat(text.Where(Function(c) Not Char.IsWhiteSpace(c)))
+    End Function
+
+    ''' <summary>Prints the calendar's print range through print, on the default printer, and checks each page of the PDF:
+    ''' the titles, weekday names and footer, the day numbers of its six weeks, and the first appointment's text.</summary>
+    Public Sub AssertPrintedRange(ByVal c As Dbi.WinControl.Calendar.CalendarGridBase, ByVal print As Action)
+        Dim pages = PrintedPdfPages(print).Where(Function(t) t.Trim() <> "").ToList()
+        Dim first As Date = c.PrintDateStart, n As Integer = 0
+        While first <= c.PrintDateEnd
+            Dim last As Date = first.AddDays(41 - (CInt(first.DayOfWeek) - CInt(c.FirstDayOfWeek) + 7) Mod 7)
+            If last > c.PrintDateEnd Then last = c.PrintDateEnd
+            Dim text As String = Squash(pages(n))
+            n += 1
+            Dim expected As New List(Of String) From {c.PrintPageTitleText, c.PrintPageSubTitleText, "Page " & n}
+            For i As Integer = 0 To 6
+                expected.Add(first.AddDays(i).ToString("ddd"))
+            Next
+            For d As Integer = 0 To CInt((last - first).TotalDays)
+                Dim day As Date = first.AddDays(d)
+                expected.Add(If(day.Day = 1, day.ToString("MMM d"), day.Day.ToString()))
+            Next
+            If n = 1 Then expected.Add(c.Appointments.Cast(Of Dbi.PIM.dbiAppointmentItem).OrderBy(Function(a) a.Start).First(Function(a) a.Start >= first).Text.Substring(0, 3))
+            For Each t In expected
+                Assert.Contains(Squash(t), text)
+            Next
+            first = last.AddDays(1)
+        End While
+        Assert.Equal(n, pages.Count)
+    End Sub
+
+    ''' <summary>Whether the control paints itself again, on its own, after act.</summary>
+    Public Function Repaints(ByVal c As Control, ByVal act As Action) As Boolean
+        Wait(100)
+        Dim painted As Boolean = False
+        Dim h As PaintEventHandler = Sub(s, e) painted = True
+        AddHandler c.Paint, h
+        act()
+        Wait(100)
+        RemoveHandler c.Paint, h
+        Return painted
+    End Function
+
     ''' <summary>Raises the timer's Tick, as its interval passing would, the given number of times.</summary>
     Public Sub Tick(ByVal t As Timer, Optional ByVal times As Integer = 1)
         For i = 1 To times
