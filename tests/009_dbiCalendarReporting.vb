@@ -75,13 +75,7 @@ Public Class P009Tests
             f.RadioButtonFixedSizeImage.Checked = True
             f.NumericUpDownImageWidth.Value = 100 : f.NumericUpDownImageHeight.Value = 100
             ClickOpening(f.ButtonCreateImage)
-            Using img As New Bitmap(IO.Path.Combine(dir, "dbiCalendarImage.Bmp"))
-                For y As Integer = 0 To 99 Step 3
-                    For x As Integer = 0 To 99 Step 3
-                        Assert.Equal(shown.GetPixel(x, y), img.GetPixel(x, y))
-                    Next
-                Next
-            End Using
+            AssertTopLeftOf(shown, IO.Path.Combine(dir, "dbiCalendarImage.Bmp"))
             f.RadioButtonFullSizeImage.Checked = True
             f.ComboBoxImageType.SelectedItem = enumImageType.JPG
             ClickOpening(f.ButtonCreateImage)

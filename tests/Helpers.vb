@@ -144,7 +144,7 @@ Public Module Helpers
     ''' <summary>Runs act, which prints on the default printer (cups-pdf, as test.sh sets it up), and returns the text of each
     ''' page of the PDF that arrives, as pdftotext reads it.</summary>
     Public Function PrintedPdfPages(ByVal act As Action) As String()
-        Dim dir As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim dir As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim sw = Diagnostics.Stopwatch.StartNew()
         While Run("lpstat", "-o") <> "" AndAlso sw.ElapsedMilliseconds < 30000 ' earlier jobs land first
             Wait(300)
@@ -214,6 +214,17 @@ Public Module Helpers
         RemoveHandler c.Paint, h
         Return painted
     End Function
+
+    ''' <summary>Checks that the image in the file is the top-left of shown, as large as the file's image.</summary>
+    Public Sub AssertTopLeftOf(ByVal shown As Bitmap, ByVal file As String)
+        Using img As New Bitmap(file)
+            For y As Integer = 0 To img.Height - 1 Step 3
+                For x As Integer = 0 To img.Width - 1 Step 3
+                    Assert.Equal(shown.GetPixel(x, y), img.GetPixel(x, y))
+                Next
+            Next
+        End Using
+    End Sub
 
     ''' <summary>Raises the timer's Tick, as its interval passing would, the given number of times.</summary>
     Public Sub Tick(ByVal t As Timer, Optional ByVal times As Integer = 1)
