@@ -32,6 +32,10 @@ Public Class P002Tests
         Assert.Equal(84, f.TabPage1.Left)
         Assert.Equal(0, f.DbiTabs1.HitTest(New Point(40, 75)))
         Assert.Equal(1, f.DbiTabs1.HitTest(New Point(40, 225)))
+        ' Right after Top gives the same vertical tabs
+        f.optTop.Checked = True
+        f.optRight.Checked = True
+        Assert.Equal(84, f.DbiTabs1.TabWidth)
         f.Close()
     End Sub
 

@@ -64,9 +64,9 @@ Public Class Form1
         If optRight.Checked = True Then
             DbiTabs1.TabPosition = enumTabPosition.tpRight
             DbiTabs1.TextAngle = enumTextAngle.taAuto
-            ' TabWidth is not assigned here, so it keeps its previous value: 150 after Top or
-            ' Bottom, 84 after Left.
+            ' As with Left, vertical tabs are 84 wide and 150 tall.
             DbiTabs1.TabHeight = 150
+            DbiTabs1.TabWidth = 84
             DbiTabs1.ImagePosition = ContentAlignment.TopCenter
         End If
     End Sub
@@ -441,6 +441,8 @@ Public Class Form1
 
         ' Finally, draw the text.
         e.Graphics.DrawString(s, fnt, fore, New Point(e.Rect.X + x, e.Rect.Y + y))
+        pen.Dispose()
+        fnt.Dispose()
 
     End Sub
 
