@@ -8,6 +8,7 @@ Public Class P004Tests
     Public Sub FirstDrawLoadsTheSampleSchedule()
         Dim f = OpenDrawn(Of FormMain)()
         Assert.Equal(9, f.DbiDayView1.Appointments.Count)
+        Assert.True(f.DbiDayView1.Appointments.Cast(Of Dbi.PIM.dbiAppointmentItem).All(Function(a) a.End > a.Start))
         Assert.Equal(3, f.DbiDayView1.Contacts.Count)
         Assert.Equal(Today, f.DbiDayView1.Date.Date)
         Assert.Equal(CDec(f.DbiDayView1.DisplayColumns), f.NumericUpDownPrintColumns.Value)

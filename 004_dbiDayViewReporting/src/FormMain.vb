@@ -367,7 +367,7 @@ Public Class FormMain
                 Case 1
                     a1 = New Dbi.PIM.dbiAppointmentItem(dStart.AddHours(3), dStart.AddHours(8), "Acme Co. Integration")
                 Case 2
-                    a1 = New Dbi.PIM.dbiAppointmentItem(dStart.AddHours(5), dStart.AddHours(3), "Year End Forecast")
+                    a1 = New Dbi.PIM.dbiAppointmentItem(dStart.AddHours(3), dStart.AddHours(5), "Year End Forecast")
                 Case Else
                     a1 = New Dbi.PIM.dbiAppointmentItem(dStart, dEnd, "3rd Quarter Projections")
             End Select
