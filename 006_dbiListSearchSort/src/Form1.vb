@@ -32,11 +32,12 @@ Public Class Form1
 
         ' Set the initial values for the search and sort: 
         DbiListSearchSort.Focus()
-        ' Starts the list sorted by the date column; selecting Item(0) next requires at least one
-        ' row to have been loaded.
+        ' Starts the list sorted by the date column, with its first row selected when there is one.
         DbiListSearchSort.Sort(2)
-        DbiListSearchSort.Items.Item(0).Selected = True
-        DbiListSearchSort.ScrollToNode(DbiListSearchSort.Items.Item(0))
+        If DbiListSearchSort.Items.Count > 0 Then
+            DbiListSearchSort.Items.Item(0).Selected = True
+            DbiListSearchSort.ScrollToNode(DbiListSearchSort.Items.Item(0))
+        End If
         DbiListSearchSort.Select()
 
     End Sub
@@ -52,6 +53,7 @@ Public Class Form1
         Dim nodeStart As Dbi.WinControl.dbiNodeItem = FindItem(0, TextBoxSearchText.Text)
         If nodeStart Is Nothing Then
             Beep()
+            If DbiListSearchSort.Items.Count = 0 Then Exit Sub
             nodeStart = DbiListSearchSort.Items.Item(DbiListSearchSort.Items.Count - 1)
         End If
 
@@ -74,6 +76,7 @@ Public Class Form1
         Dim nodeStart As Dbi.WinControl.dbiNodeItem = FindItem(1, NumericUpDownSearchNumber.Value)
         If nodeStart Is Nothing Then
             Beep()
+            If DbiListSearchSort.Items.Count = 0 Then Exit Sub
             nodeStart = DbiListSearchSort.Items.Item(DbiListSearchSort.Items.Count - 1)
         End If
 
@@ -95,6 +98,7 @@ Public Class Form1
         Dim nodeStart As Dbi.WinControl.dbiNodeItem = FindItem(2, DateTimePickerSearchDate.Value)
         If nodeStart Is Nothing Then
             Beep()
+            If DbiListSearchSort.Items.Count = 0 Then Exit Sub
             nodeStart = DbiListSearchSort.Items.Item(DbiListSearchSort.Items.Count - 1)
         End If
 
