@@ -41,6 +41,7 @@ Public Class P007Tests
         Assert.Equal({"Ford", "Ford Total: 3", "Honda", "Honda Total: 2", "Toyota", "Toyota Total: 3", "Total cars in inventory: 8"}, Headers(l).ToArray())
         Dim mustang = l.Items.Cast(Of dbiNodeItem).First(Function(n) n.GetCellText(0) = "Mustang")
         Assert.Equal("F1001.jpg", mustang.Tag)
+        Assert.Equal(23150.ToString("#,##0"), mustang.GetCellText(3))
         Assert.True(mustang.HeightOffset > 0)
         Assert.StartsWith("Automobile inventory", f.TextBoxNotes.Text)
         Assert.Equal(134D, f.NumericUpDownPMLeft.Value)
@@ -68,6 +69,9 @@ Public Class P007Tests
     Public Sub PhotoColumnClick_OpensTheCarPhoto()
         Dim f = OpenForm()
         Dim l = Lst(f)
+        ' the make header above the car has no photo to open
+        Dim header = l.GetCellRect(l.Items(0), 6)
+        Raise(l, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, header.X + 5, header.Y + 5, 0))
         Dim car = l.Items(1)
         Dim r = l.GetCellRect(car, 6)
         Dim opened As String = Nothing

@@ -52,7 +52,7 @@ Public Class Form1
     Private Sub DbiListReports_NodeClick(ByVal sender As Object, ByVal e As Dbi.WinControl.NodeClickEventArgs) Handles DbiListReports.NodeClick
         ' Columns are zero-based, so 6 is the seventh column, the image-typed "Image" column added
         ' in the designer.
-        If e.Column = 6 Then    'user selected column 6 which is the image column
+        If e.Column = 6 AndAlso e.Item.Tag IsNot Nothing Then    'user selected column 6 which is the image column
             Dim proc As New Process
             ' Tag holds StockID & ".jpg", set in LoadListAutoInventory, so the path becomes
             ' StartupPath\dbiListReporting\<StockID>.jpg. Starting a file name opens it with its
@@ -185,7 +185,7 @@ Public Class Form1
             ' Cells are separated by semicolons, one per column. The trailing "0" fills the image
             ' column; the list's ImageList holds one image, at index 0.
             newNode.Text = row("Model") + ";" + row("Year") + ";" + row("Color") + ";" + _
-                String.Format(row("Mileage").ToString, "0,000") + ";" + _
+                String.Format("{0:#,##0}", row("Mileage")) + ";" + _
             String.Format("{0:C}", row("Retail")) + ";" + row("StockID") + ";0"
             ' NodeClick reads this Tag to locate the car's photo.
             newNode.Tag = row("StockID") + ".jpg"
