@@ -719,7 +719,7 @@ Public Class FormMain
             Select Case cnt
                 Case 0 : Appointment1 = New Dbi.PIM.dbiAppointmentItem(apptStart, apptEnd, "3rd Quarter Projections")
                 Case 1 : Appointment1 = New Dbi.PIM.dbiAppointmentItem(apptStart.AddHours(3), apptStart.AddHours(8), "Acme Co. Integration")
-                Case 2 : Appointment1 = New Dbi.PIM.dbiAppointmentItem(apptStart.AddHours(5), apptStart.AddHours(3), "Year End Forecast")
+                Case 2 : Appointment1 = New Dbi.PIM.dbiAppointmentItem(apptStart.AddHours(3), apptStart.AddHours(5), "Year End Forecast")
                 Case Else : Appointment1 = New Dbi.PIM.dbiAppointmentItem(apptStart, apptEnd, "3rd Quarter Projections")
             End Select
             Appointment1.ContactID = "SMITH1"
