@@ -431,7 +431,7 @@ Public Class FormMain
                 Case 1
                     subAppointment = New dbiAppointmentItem(startDate1.AddHours(3), startDate1.AddHours(8), "Acme Co. Integration")
                 Case 2
-                    subAppointment = New dbiAppointmentItem(startDate1.AddHours(5), startDate1.AddHours(3), "Year End Forecast")
+                    subAppointment = New dbiAppointmentItem(startDate1.AddHours(3), startDate1.AddHours(5), "Year End Forecast")
                 Case Else
                     subAppointment = New dbiAppointmentItem(startDate1, endDate1, "3rd Quarter Projections")
             End Select
