@@ -163,6 +163,8 @@ Public Class FormMain
         ' down, one line per vbCrLf.
         myImage.DrawString(getCarrier(node2Tip.Text), headerFnt, Brushes.Gold, 125, 22)
         myImage.DrawString(node2Tip.Tag.ToString, bodyFnt, Brushes.Orange, 140, 36)
+        headerFnt.Dispose()
+        myImage.Dispose()
 
         myTip.BodyImage = myBMP
         myTip.ImageOnly = True
