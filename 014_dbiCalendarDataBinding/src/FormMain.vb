@@ -186,6 +186,7 @@ Public Class FormMain
 
         End If
 
+        appointmentDialog.Dispose()
         appointmentDialog = Nothing
 
     End Sub
@@ -340,6 +341,7 @@ Public Class FormMain
 
         ' The last update date is read from the System table of the database (xml file).  One would add code 
         ' to populate the database with a current date upon the first successful save and then update that date with each save.
+        If calendarDemoDB.System.Rows.Count = 0 Then Exit Sub
         dateLastUpdate = CDate(calendarDemoDB.System.Rows(0).Item("DataBaseDate"))
         ' DateDiff with DateInterval.Month counts calendar month boundaries crossed, not elapsed
         ' days. For example, last update 20 Jan and today 5 Mar gives 2, and 31 Jan to 1 Feb gives
@@ -496,6 +498,7 @@ Public Class FormMain
         ' Show the dialog.
         appointmentDialog.ShowDialog()
 
+        appointmentDialog.Dispose()
         appointmentDialog = Nothing
 
     End Sub
