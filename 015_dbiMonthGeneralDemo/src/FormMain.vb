@@ -545,7 +545,7 @@ Public Class FormMain
                 Case 1
                     blackAppointment = New dbiAppointmentItem(apptStart.AddHours(3), apptStart.AddHours(8), "Acme Co. Integration")
                 Case 2
-                    blackAppointment = New dbiAppointmentItem(apptStart.AddHours(5), apptStart.AddHours(3), "Year End Forecast")
+                    blackAppointment = New dbiAppointmentItem(apptStart.AddHours(3), apptStart.AddHours(5), "Year End Forecast")
                 Case Else
                     blackAppointment = New dbiAppointmentItem(apptStart, apptEnd, "3rd Quarter Projections")
             End Select
