@@ -47,8 +47,8 @@ Public Class FormMain
         'Load the DayViewDemoDB dataset with the xml file containing the appointments and
         'enable databinding using the dbiDayView.
         xmlFilePath = Application.StartupPath & "\" & "dbiDayViewDataBindingDB.xml"
-        ' When the file is missing the dataset stays empty. MakeAppointmentsCurrent still reads
-        ' System.Rows(0), so the file must supply at least one System row.
+        ' When the file is missing the dataset stays empty. MakeAppointmentsCurrent leaves the
+        ' dates alone when there is no System row.
         If File.Exists(xmlFilePath) Then
             ' Must run before MakeAppointmentsCurrent and the Load routines, since they all read
             ' the tables filled here.
@@ -164,9 +164,9 @@ Public Class FormMain
         row("StartDateTime") = e.Appointment.Start
         row("EndDateTime") = e.Appointment.End
         row("AllDayEvent") = e.Appointment.AllDayEvent
-        ' New rows always start with ContactID and LocationID set to 0, whatever the item holds.
-        row("ContactID") = 0
-        row("LocationID") = 0
+        ' ContactID and LocationID come from the item, and are 0 when it holds none.
+        row("ContactID") = CInt(Val(e.Appointment.ContactID))
+        row("LocationID") = CInt(Val(e.Appointment.LocationID))
         row("AppointmentText") = e.Appointment.Text
         ' The row is added to the table before it is stored in Tag. Handlers that later read the
         ' Tag therefore always find a row that belongs to the table.
@@ -183,8 +183,7 @@ Public Class FormMain
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub DbiDayView1_AppointmentRightClick(ByVal sender As Object, ByVal e As Dbi.WinControl.DayView.AppointmentRightClickEventArgs) Handles DbiDayView1.AppointmentRightClick
-        ' ReadOnly is set for the time the menu is up. The Edit path restores it through
-        ' EditAppointment.
+        ' ReadOnly is set for the time the menu is up. The menu's Closed handler restores it.
         e.Appointment.ReadOnly = True
         DbiDayView1.SelectTime(-1, -1, -1)
         selectedTimeStart = -1
@@ -264,7 +263,8 @@ Public Class FormMain
             'and the dbiappointmentItem's tag is set to point the the new datarow - see event handler
             DbiDayView1.Appointments.Add(newAppointment)
         End If
-        ' Only drops the local reference. The dialog is not disposed here.
+        ' The dialog is disposed and the local reference dropped.
+        appointmentDialog.Dispose()
         appointmentDialog = Nothing
         'Initialize private variables
         DbiDayView1.SelectTime(-1, -1, -1)
@@ -344,6 +344,15 @@ Public Class FormMain
                     e.Cancel = True
                 End If
             End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' When the context menu closes, unlock the appointment that was right-clicked
+    ''' </summary>
+    Private Sub appointmentContextMenuStrip_Closed(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles appointmentContextMenuStrip.Closed
+        If TypeOf appointmentContextMenuStrip.Tag Is dbiAppointmentItem Then
+            CType(appointmentContextMenuStrip.Tag, dbiAppointmentItem).ReadOnly = False
         End If
     End Sub
 
@@ -460,6 +469,7 @@ Public Class FormMain
         tsPeriod = Nothing
         'Check if the current date is 6 days greater than the start of the database, if it is
         'then need to move all dates by the number of weeks the system data is beyond the Database date
+        If DayViewDemoDB.System.Rows.Count = 0 Then Exit Sub
         dtDatabasedate = CDate(DayViewDemoDB.System.Rows(0).Item("DataBaseDate"))
         tsPeriod = Date.Today.Date - dtDatabasedate.Date
         ' Up to six days apart, nothing moves. Example: 16 days apart gives 16 - (16 Mod 7) = 14,
@@ -559,8 +569,8 @@ Public Class FormMain
             Dim filter As String
             'Build filter string
             filter = "StartDateTime >= '" & dtDate2LoadStart.ToShortDateString & "' "
-            ' The end bound uses only the date part of dtDate2LoadEnd.
-            filter += "AND StartDateTime <= '" & dtDate2LoadEnd.Date.ToShortDateString & "'"
+            ' The end bound is the midnight after the date part of dtDate2LoadEnd.
+            filter += "AND StartDateTime < '" & dtDate2LoadEnd.Date.AddDays(1).ToShortDateString & "'"
             appointmentSource = DayViewDemoDB.Appointments.Select(filter)
             For Each row As DataRow In appointmentSource
                 'THINGS TO REMEMBER: the AppointmentItem.Tag property points to the 
@@ -606,6 +616,7 @@ Public Class FormMain
         appointmentDialog.ComboBoxLocations.DisplayMember = "Title"
         'Show dialog and if user clicks OK, update dbiDayView appointment and repository
         appointmentDialog.ShowDialog()
+        appointmentDialog.Dispose()
         appointmentDialog = Nothing
         'Initialize private variables
         DbiDayView1.SelectedAppointment = -1
