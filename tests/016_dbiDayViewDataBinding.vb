@@ -87,9 +87,14 @@ Public Class P016Tests
         Dim f = OpenDrawn()
         Dim dv = f.DbiDayView1
         Dim a = dv.Appointments(0)
-        Dim sawMessage As Func(Of Boolean) = Nothing
+        Dim sawMessage As Func(Of Boolean) = Nothing, endRefused As Func(Of Boolean) = Nothing
+        Dim ends = a.End
         WhenOpen(Of dlgAppointmentDetail)(Sub(d)
                                                Assert.Equal(a.Text, d.TextBoxSubject.Text)
+                                               d.DateTimePickerEndDate.Value = a.Start.Date.AddDays(-1)
+                                               endRefused = CloseNextWindowSoon(interval:=500)
+                                               d.buttonSave.PerformClick()   ' ends the day before it starts: message, dialog stays
+                                               d.DateTimePickerEndDate.Value = ends.Date
                                                d.TextBoxSubject.Text = " "
                                                sawMessage = CloseNextWindowSoon(interval:=500)
                                                d.buttonSave.PerformClick()   ' no subject: message, dialog stays
@@ -97,7 +102,9 @@ Public Class P016Tests
                                                d.buttonSave.PerformClick()
                                            End Sub)
         Mouse(dv, "DoubleClick", PointInAppointment(dv, 0, 10), MouseButtons.Left, 2)
+        Assert.True(endRefused())
         Assert.True(sawMessage())
+        Assert.Equal(ends, a.End)
         Assert.Equal("Renamed", a.Text)
         Assert.Equal("Renamed", Row(a)("AppointmentText"))
         Assert.False(a.ReadOnly)

@@ -146,9 +146,8 @@ Public Class dlgAppointmentDetail
     Private Function validateData() As String
         Dim sReturnString As String
         sReturnString = ""
-        ' Only the two time pickers' full values are compared, including whatever date part each
-        ' holds. The date pickers take no part in this check.
-        If Me.DateTimePickerEndTime.Value <= Me.DateTimePickerStartTime.Value Then
+        ' Each chosen date plus the clock part of its time picker is compared, as it is saved.
+        If Me.DateTimePickerEndDate.Value.Date.AddMinutes(Me.DateTimePickerEndTime.Value.TimeOfDay.TotalMinutes) <= Me.DateTimePickerStartDate.Value.Date.AddMinutes(Me.DateTimePickerStartTime.Value.TimeOfDay.TotalMinutes) Then
             sReturnString = "End Time must be after Start Time!  "
         End If
         ' Trim makes a whitespace-only subject fail. Both messages are appended so that the user
