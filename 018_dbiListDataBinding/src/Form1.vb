@@ -72,7 +72,7 @@ Public Class Form1
             nodeCompany.Tag = drCompany("ID").ToString  'THIS IS CompanyID
             dbiListContacts.Items.Add(nodeCompany)
             Dim strFilter As String = "CompanyID = '" & drCompany("ID").ToString & "'"
-            Dim drContacts As DataRow() = dataBindingDB.Contacts.Select(strFilter)
+            Dim drContacts As DataRow() = sortedContacts.Select(strFilter, "LastName ASC, FirstName ASC")
             For Each drContact As DataRow In drContacts
                 Dim nodeContact As New Wincontrol.dbiNodeItem(drContact("LastName").ToString() + ", " + drContact("FirstName").ToString)
                 ' ContactID becomes the filter value in dbiListDetails_NodeClick and the ContactID
@@ -83,13 +83,15 @@ Public Class Form1
         Next drCompany
         ' Requires the first company to have at least one contact, because Items(0).Items(0) is
         ' indexed directly.
-        dbiListContacts.Items(0).Expand()
-        dbiListContacts.Items(0).Items(0).Selected = True
-        ' The click handler is invoked directly with a constructed event, so the first contact's
-        ' details are shown at startup.
-        Dim ee As New WinControl.NodeClickEventArgs
-        ee.NodeItem = dbiListContacts.Items(0).Items(0)
-        dbiListContacts_NodeClick(dbiListContacts, ee)
+        If dbiListContacts.Items.Count > 0 Then
+            dbiListContacts.Items(0).Expand()
+            dbiListContacts.Items(0).Items(0).Selected = True
+            ' The click handler is invoked directly with a constructed event, so the first contact's
+            ' details are shown at startup.
+            Dim ee As New WinControl.NodeClickEventArgs
+            ee.NodeItem = dbiListContacts.Items(0).Items(0)
+            dbiListContacts_NodeClick(dbiListContacts, ee)
+        End If
     End Sub
 
     Private Sub dbiListDetails_FirstDraw(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dbiListDetails.FirstDraw
@@ -250,7 +252,7 @@ Public Class Form1
             Case "Subject"
                 nRow("Subject") = e.Text
             Case "Date/Time"
-                nRow("ContactDateTime") = String.Format("D", e.Text)
+                WriteDateTimeBack(dbiListDetails.Columns.IndexOf(e.ColumnItem), nRow)
             Case "Type"
                 nRow("Type") = e.Text
         End Select
