@@ -60,6 +60,11 @@ Public Class P022Tests
         Assert.DoesNotContain("Budget Review", shown)
         f.CheckBoxGroupWithDate.Checked = False
         Assert.Contains(" to " & dv.DateEnd.ToLongDateString, dv.TitleText)
+        ' a group type that is already chosen stays, and so does the date grouping
+        f.ComboBoxGroupType.SelectedItem = enumGroupType.Location
+        f.CheckBoxGroupWithDate.Checked = True
+        Assert.True(dv.GroupWithDate)
+        Assert.Equal(enumGroupType.Location, dv.GroupType)
         f.Close()
     End Sub
 

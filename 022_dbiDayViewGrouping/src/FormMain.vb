@@ -203,10 +203,10 @@ Public Class FormMain
         '**********************************************************************************************
 
         DbiDayView1.GroupWithDate = CheckBoxGroupWithDate.Checked
-        If DbiDayView1.GroupWithDate = True Then
-            ' Setting Text on this drop-down list switches the group-type combo to its None entry,
+        If DbiDayView1.GroupWithDate = True AndAlso DbiDayView1.GroupType = enumGroupType.None Then
+            ' Setting Text on this drop-down list switches the group-type combo to its Contact entry,
             ' which brings its own SelectedIndexChanged handler into play.
-            ComboBoxGroupType.Text = "None"
+            ComboBoxGroupType.Text = "Contact"
         End If
 
         Call setTitleText()
@@ -353,7 +353,7 @@ Public Class FormMain
                 Case 1
                     appointment1 = New Dbi.PIM.dbiAppointmentItem(startDate.AddHours(3), startDate.AddHours(8), "Acme Co. Integration")
                 Case 2
-                    appointment1 = New Dbi.PIM.dbiAppointmentItem(startDate.AddHours(5), startDate.AddHours(3), "Year End Forecast")
+                    appointment1 = New Dbi.PIM.dbiAppointmentItem(startDate.AddHours(3), startDate.AddHours(5), "Year End Forecast")
                 Case Else
                     appointment1 = New Dbi.PIM.dbiAppointmentItem(startDate, endDate, "3rd Quarter Projections")
             End Select
