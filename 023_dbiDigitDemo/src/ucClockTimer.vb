@@ -26,9 +26,10 @@ Public Class ucClockTimer
 
     Private Sub TimerClock_Tick(sender As Object, e As EventArgs) Handles TimerClock.Tick
         ' Get the time from the system and assign to the clock dbiDigit control
-        DbiDigitClock.Text = DateAndTime.Now.TimeOfDay.Hours.ToString("00") + ":" _
-            + DateAndTime.Now.TimeOfDay.Minutes.ToString("00") + ":" _
-            + DateAndTime.Now.TimeOfDay.Seconds.ToString("00")
+        Dim timeOfDay As TimeSpan = DateAndTime.Now.TimeOfDay
+        DbiDigitClock.Text = timeOfDay.Hours.ToString("00") + ":" _
+            + timeOfDay.Minutes.ToString("00") + ":" _
+            + timeOfDay.Seconds.ToString("00")
     End Sub
 
     ''' <summary>
