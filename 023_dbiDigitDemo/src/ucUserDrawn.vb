@@ -37,6 +37,7 @@ Public Class ucUserDrawn
                 YOffset = -5
             End If
             e.Graphics.DrawString(e.Character.ToString, MyFont, Brushes.White, New Point(e.Rect.X + XOffset, e.Rect.Y + YOffset))
+            MyFont.Dispose()
         End If
     End Sub
 
@@ -50,6 +51,7 @@ Public Class ucUserDrawn
             Dim BluePen As Pen = New Pen(Color.Blue, 4)
             e.PaintLineSegment = False
             e.Graphics.DrawLine(BluePen, e.StartPoint, e.EndPoint)
+            BluePen.Dispose()
         End If
     End Sub
 
@@ -103,6 +105,7 @@ Public Class ucUserDrawn
         ' For a start of 10:15:00 and a current time of 11:17:05, the text becomes 01:02:05. Whole
         ' days are dropped because only Hours, Minutes and Seconds are shown.
         elapsedTime = Now.TimeOfDay.Subtract(startTime)
+        If elapsedTime < TimeSpan.Zero Then elapsedTime = elapsedTime.Add(TimeSpan.FromDays(1))
         Me.DbiDigitUserDrawn.Text = Format(elapsedTime.Hours, "00") & ":" & Format(elapsedTime.Minutes, "00") & ":" & Format(elapsedTime.Seconds, "00")
     End Sub
 End Class
