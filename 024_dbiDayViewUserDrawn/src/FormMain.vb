@@ -83,9 +83,9 @@ Public Class FormMain
     End Class
 
     ''' <summary>
-    ''' True only while AfterAppointmentSelect syncs the radio buttons to the selected appointment.
-    ''' This stops the CheckedChanged events it triggers from calling SetColors and replacing that
-    ''' appointment's note.
+    ''' True only while AfterAppointmentSelect or AfterAppointmentAdd sets the radio buttons in code.
+    ''' This stops the CheckedChanged events they trigger from calling SetColors and replacing the
+    ''' selected appointment's note.
     ''' </summary>
     Private wasSelected As Boolean
 
@@ -220,7 +220,9 @@ Public Class FormMain
             e.Appointment.ReadOnly = CheckBoxAppReadOnly.Checked
 
             'Mark that radiobuttondefault is checked.
+            wasSelected = True
             Me.RadioButtonDefault.Checked = True
+            wasSelected = False
             ' SetColors discards the note built above and stores a new note with the default style
             ' in its place.
             Me.SetColors(e.Appointment, "default")
@@ -311,6 +313,7 @@ Public Class FormMain
                         myDrw.AddArc(e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * CellWidth), 10, 5, 0, -180)
                         e.Graphics.FillPath(Brushes.White, myDrw)
                         e.Graphics.DrawPath(Pens.Black, myDrw)
+                        myDrw.Dispose()
                     End If
 
                     ' Each row is CellWidth pixels tall. For example, a 120-pixel rectangle with 4
@@ -380,12 +383,17 @@ Public Class FormMain
                         ' header band, using the note's own brush.
                         e.Graphics.DrawString(e.Appointment.Text, newFont, curSticky.TextBrush, _
                                                New Rectangle(e.Rect.X + BorderWidth, e.Rect.Y + bodyGradientWidth, e.Rect.Width, e.Rect.Height - bodyGradientWidth))
+                        newFont.Dispose()
+                        bodyGradientBrush.Dispose()
+                        headerGradientBrush.Dispose()
 
                         '####################################################################
                     End If
                 End If
             End If
         End If
+        bodyTextPen.Dispose()
+        bodySolidBrush.Dispose()
     End Sub
     ''' <summary>
     ''' When the headers box is checked, this replaces a day header with a pie chart of that day's
@@ -428,7 +436,9 @@ Public Class FormMain
                     e.PaintText = False
                     ' Paints a fixed vertical gradient, because the control's own background was
                     ' switched off just above.
-                    e.Graphics.FillRectangle(New LinearGradientBrush(e.Rect, Color.FromArgb(226, 235, 245), Color.FromArgb(196, 213, 235), LinearGradientMode.Vertical), e.Rect)
+                    Using headerBrush As LinearGradientBrush = New LinearGradientBrush(e.Rect, Color.FromArgb(226, 235, 245), Color.FromArgb(196, 213, 235), LinearGradientMode.Vertical)
+                        e.Graphics.FillRectangle(headerBrush, e.Rect)
+                    End Using
                     'Body Text
                     Dim Orientation As Long = 1
                     Dim strFormat As StringFormat = StringFormat.GenericTypographic
