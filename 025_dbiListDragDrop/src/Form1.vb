@@ -210,7 +210,7 @@ Public Class Form1
                 parentName = "Movie"
             End If
             '
-            Dim tagType As String = Me.DbiList1.Tag.GetType.ToString
+            Dim tagType As String = If(Me.DbiList1.Tag Is Nothing, "", Me.DbiList1.Tag.GetType.ToString)
             ' The runtime type of the Tag stored by DbiList1_DragDrop decides the branch: a
             ' dbiList means a move started by DragOut, a dbiNodeItem means an icon drop, and any
             ' other type falls through to the reset.
@@ -476,7 +476,7 @@ Public Class Form1
                 parentName = "Movie"
             End If
             '
-            Dim tagType As String = Me.DbiList2.Tag.GetType.ToString
+            Dim tagType As String = If(Me.DbiList2.Tag Is Nothing, "", Me.DbiList2.Tag.GetType.ToString)
             ' The branch depends on the Tag set by DbiList2_DragDrop; a Tag of any other type
             ' leaves the list unchanged.
             If (tagType = "Dbi.WinControl.List.dbiList") Then
