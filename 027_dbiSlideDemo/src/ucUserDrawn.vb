@@ -48,6 +48,7 @@ Public Class ucUserDrawn
                 iStart = 1 ' is 2 digits...start earlier...a little hack
             End If
             e.Graphics.DrawString(e.Text, f, Brushes.White, New Point(e.Rect.X + iStart, e.Rect.Y + 4))
+            f.Dispose()
 
         End If
 
