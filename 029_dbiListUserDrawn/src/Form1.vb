@@ -155,7 +155,9 @@ Partial Public Class Form1
                 ' The fill width is the cell width times the percent: a 100-pixel cell holding
                 ' "47.5%" gives 47.5, rounded to 48 pixels when stored in the Integer width.
                 rcPercent = New Rectangle(e.Rect.X, e.Rect.Y + e.Rect.Height / 4, e.Rect.Width * (Convert.ToDecimal(e.NodeItem.GetCellText(e.ColumnIndex).Replace("%", "")) / 100), e.Rect.Height / 2)
-                e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(90, 184, 227)), rcPercent)
+                Using brFill As New SolidBrush(Color.FromArgb(90, 184, 227))
+                    e.Graphics.FillRectangle(brFill, rcPercent)
+                End Using
                 ' Draw the text (centered).
                 Dim sfText As SizeF = e.Graphics.MeasureString(e.NodeItem.GetCellText(e.ColumnIndex), dbiList1.Font)
                 ' The text starts half its measured width left of the cell's centre, a third
@@ -166,11 +168,17 @@ Partial Public Class Form1
                 If rcText.X < e.Rect.X Then
                     rcText.X = e.Rect.X
                 End If
-                e.Graphics.DrawString(e.NodeItem.GetCellText(e.ColumnIndex), dbiList1.Font, brText, rcText, New StringFormat(StringFormatFlags.NoWrap))
+                Using sfNoWrap As New StringFormat(StringFormatFlags.NoWrap)
+                    e.Graphics.DrawString(e.NodeItem.GetCellText(e.ColumnIndex), dbiList1.Font, brText, rcText, sfNoWrap)
+                End Using
                 Dim pen As Pen = New Pen(dbiList1.TitleBackColor)
                 ' The outline spans the full cell width, so the fill inside it reads as the
                 ' complete share against 100%.
-                e.Graphics.DrawRectangle(New Pen(brText), rc)
+                Using penFrame As New Pen(brText)
+                    e.Graphics.DrawRectangle(penFrame, rc)
+                End Using
+                pen.Dispose()
+                brText.Dispose()
             End If
         End If
     End Sub
@@ -228,6 +236,7 @@ Partial Public Class Form1
                                      New Rectangle(e.Rect.X + 5, e.Rect.Y + 1, bm.Width, bm.Height),
                                      0, 0, bm.Width, bm.Height, GraphicsUnit.Pixel, iaCatalog)
                 bm.Dispose()
+                m_Stream.Dispose()
             End If
             ' Draw the text.
             e.PaintTitle = False
@@ -259,6 +268,10 @@ Partial Public Class Form1
             e.Graphics.DrawString(strTextB, fontBlue, brGrey, ptB)
             e.Graphics.DrawString(strTextI, fontBlue, brGrey, ptI)
             e.Graphics.DrawString(strLogistics, fontBlack, brWhite, ptLocation)
+            fontBlue.Dispose()
+            fontBlack.Dispose()
+            brGrey.Dispose()
+            brWhite.Dispose()
 
             '////////////////DRAW THE TRUCK IMAGE //////////////////////
 
@@ -287,6 +300,7 @@ Partial Public Class Form1
 
                 e.Graphics.DrawImage(bm, drRect, 0, 0, bm.Width, bm.Height, GraphicsUnit.Pixel, iaCatalog)
                 bm.Dispose()
+                m_Stream.Dispose()
             End If
         End If
     End Sub
@@ -458,6 +472,7 @@ Partial Public Class Form1
             bm.MakeTransparent(Color.Blue)
             graphics.DrawImageUnscaled(bm, 40, rcLine.Y + 5)
             bm.Dispose()
+            m_Stream.Dispose()
         End If
         ' The hit rectangle is recorded even when the bitmap resource is missing, so the 23 by
         ' 15 area still toggles the bit.
@@ -475,6 +490,7 @@ Partial Public Class Form1
             bm.MakeTransparent(Color.Blue)
             graphics.DrawImageUnscaled(bm, 64, rcLine.Y + 5)
             bm.Dispose()
+            m_Stream.Dispose()
         End If
         ' The W button sits directly after the M button (40 + 23 = 63), and its state comes
         ' from bit 2 of Data.
