@@ -162,7 +162,7 @@ Public Class FormMain
         cellArea.Start = DateTimePickerCustomAreaFromTime.Value.AddHours(2)
         cellArea.[End] = cellArea.Start.AddHours(2)
         cellArea.BackColor = PanelCustomAreaColorFrom.BackColor
-        cellArea.BackColorTo = PanelAllDayBackColorTo.BackColor
+        cellArea.BackColorTo = PanelCustomAreaColorTo.BackColor
         cellArea.FillType = enumFillType.Solid
         DbiDayView1.CustomAreas.Add(cellArea)
 
