@@ -375,7 +375,7 @@ Public Class FormMain
                 Case 1
                     appt1 = New Dbi.PIM.dbiAppointmentItem(myDate1.AddHours(3), myDate1.AddHours(8), "Acme Co. Integration")
                 Case 2
-                    appt1 = New Dbi.PIM.dbiAppointmentItem(myDate1.AddHours(5), myDate1.AddHours(3), "Year End Forecast")
+                    appt1 = New Dbi.PIM.dbiAppointmentItem(myDate1.AddHours(3), myDate1.AddHours(5), "Year End Forecast")
                 Case Else
                     appt1 = New Dbi.PIM.dbiAppointmentItem(myDate1, myDate2, "3rd Quarter Projections")
             End Select
