@@ -82,6 +82,10 @@ Public Class P032Tests
         Assert.Equal(13, f.DbiDropDateGetTime.Date.Hour)
         Assert.Equal(0, f.DbiDropDateGetTime.Date.Minute)
         Assert.Equal("01:00 PM", f.DbiDropDateGetTime.Text)
+        ' the same hour can be picked again
+        f.DbiDropDateGetTime.PerformDrop()
+        f.ListBoxHoursInDay.SelectedIndex = 13
+        Assert.False(f.ListBoxHoursInDay.Visible)
         f.Close()
     End Sub
 

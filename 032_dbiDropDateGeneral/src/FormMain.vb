@@ -100,7 +100,9 @@ Public Class FormMain
         ' Writes the picked hour text, such as "01:00 pm", into the field as typed text. The
         ' field's own mask then parses it, so how it reads under MilitaryTime or without am/pm is
         ' up to the control.
+        If ListBoxHoursInDay.SelectedIndex < 0 Then Exit Sub
         DbiDropDateGetTime.Text = ListBoxHoursInDay.Items.Item(ListBoxHoursInDay.SelectedIndex).ToString
+        ListBoxHoursInDay.SelectedIndex = -1
         ListBoxHoursInDay.Visible = False
         ' Hides the list and gives focus back to the time field so editing can go on there.
         DbiDropDateGetTime.Select()
