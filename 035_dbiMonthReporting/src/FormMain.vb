@@ -491,7 +491,7 @@ Partial Public Class FormMain
                     ' Day 8, from 11:30 to 16:30.
                     dbiAppointmentItem0 = New Dbi.PIM.dbiAppointmentItem(tempStartTime.AddHours(3), tempStartTime.AddHours(8), "Acme Co. Integration")
                 Case 2
-                    dbiAppointmentItem0 = New Dbi.PIM.dbiAppointmentItem(tempStartTime.AddHours(5), tempStartTime.AddHours(3), "Year End Forecast")
+                    dbiAppointmentItem0 = New Dbi.PIM.dbiAppointmentItem(tempStartTime.AddHours(3), tempStartTime.AddHours(5), "Year End Forecast")
                 Case Else
                     dbiAppointmentItem0 = New Dbi.PIM.dbiAppointmentItem(tempStartTime, tempEndTime, "3rd Quarter Projections")
 
