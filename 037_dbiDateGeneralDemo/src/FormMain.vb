@@ -2,7 +2,8 @@ Imports System.Globalization
 
 ''' <summary>
 ''' Each handler below copies one setting from its input control into DbiDate1 as soon as the user
-''' changes it. The colour panels and ButtonFont keep the current choice and seed the dialogs.
+''' changes it. The colour panels keep the current choice and seed the colour dialogs; ButtonFont
+''' previews the chosen font, and the font dialog is seeded from DbiDate1.
 ''' DbiDate1's own properties are the only other state.
 ''' </summary>
 Public Class FormMain
@@ -233,16 +234,14 @@ Public Class FormMain
     '*************************************************************************************
     Private Sub ButtonFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFont.Click
 
-        'Set initial font to value in button
-        Me.FontDialog1.Font = Me.ButtonFont.Font
+        'Set initial font to value in control
+        Me.FontDialog1.Font = Me.DbiDate1.Font
 
-        ' The dialog is seeded from ButtonFont, not DbiDate1. The first time it opens on Calibri
-        ' 11.25, while the control starts at Calibri 12.
+        ' The dialog is seeded from DbiDate1, so it opens on the control's current font.
         If Me.FontDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The control receives the chosen font only when the user presses OK.
             Me.DbiDate1.Font = Me.FontDialog1.Font
-            ' The button takes the same font so its caption previews the choice and seeds the
-            ' dialog next time.
+            ' The button takes the same font so its caption previews the choice.
             Me.ButtonFont.Font = Me.FontDialog1.Font
         End If
 
