@@ -11,9 +11,14 @@ Public Class P041Tests
         f.ButtonStartProcess.PerformClick()
         Assert.Equal("Stop Process", f.ButtonStartProcess.Text)
         Assert.True(f.TimerSimulateProcess.Enabled)
+        Tick(f.TimerSimulateProcess, 4)
         f.ButtonStartProcess.PerformClick()
         Assert.Equal("Start Process", f.ButtonStartProcess.Text)
         Assert.False(f.TimerSimulateProcess.Enabled)
+        ' A new start begins the progress meter again with stage 1
+        f.ButtonStartProcess.PerformClick()
+        Assert.Equal(0, f.DbiMeter1.Value)
+        f.ButtonStartProcess.PerformClick()
         f.Close()
     End Sub
 
@@ -45,7 +50,7 @@ Public Class P041Tests
         ' 105 is held past Maximum, so the form sees it and starts over
         Tick(f.TimerSimulateProcess)
         Assert.Equal(0, f.DbiMeter1.Value)
-        Assert.Equal("Process Stage 1", f.DbiMeter1.Text)
+        Assert.Equal("Process Complete!", f.DbiMeter1.Text)
         f.ButtonStartProcess.PerformClick()
         f.Close()
     End Sub

@@ -51,8 +51,10 @@ Public Class Form1
         If ButtonStartProcess.Text = "Start Process" Then
             'this should start it!
             ButtonStartProcess.Text = "Stop Process"
-            ' Only the stage is reset here; the meter values stay where the last stop left them.
+            ' The stage and the progress meter are reset here; the thermometer stays where the last
+            ' stop left it.
             processStage = 1
+            DbiMeter1.Value = DbiMeter1.Minimum
             ' Ticks every 1000 ms, as set in the designer.
             TimerSimulateProcess.Enabled = True
         Else
@@ -98,6 +100,7 @@ Public Class Form1
             ' sequence restarts at 1.
             DbiMeter1.Value = DbiMeter1.Minimum
             processStage = 1
+            Exit Sub
         End If
 
         'show the current stage and move to the next stage at its value
