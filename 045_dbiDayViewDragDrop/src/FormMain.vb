@@ -195,6 +195,8 @@ Public Class FormMain
             e.Appointment.Tag = DbiDayView1
             ' DoDragDrop returns only when the drag ends, after the target's drop handler has run.
             DoDragDrop(e.Appointment, DragDropEffects.All)
+            dragCursor.Dispose()
+            small_icon.Dispose()
         End If
 
     End Sub
@@ -339,6 +341,8 @@ Public Class FormMain
             ' must remove it from.
             e.Appointment.Tag = DbiDayView2
             DoDragDrop(e.Appointment, DragDropEffects.All)
+            dragCursor.Dispose()
+            small_icon.Dispose()
         End If
 
     End Sub
@@ -425,6 +429,8 @@ Public Class FormMain
         dragged.Tag = PictureBoxTask
         ' If the drag ends outside a view, nothing keeps this item.
         DoDragDrop(dragged, DragDropEffects.All)
+        dragCursor.Dispose()
+        small_icon.Dispose()
     End Sub
     '-----------------------------------------------------------------------------------------
 
@@ -447,6 +453,8 @@ Public Class FormMain
         ' The PictureBox Tag makes the drop handlers choose Image1 1 for this item.
         dragged.Tag = PictureBoxMeeting
         DoDragDrop(dragged, DragDropEffects.All)
+        dragCursor.Dispose()
+        small_icon.Dispose()
     End Sub
     '-----------------------------------------------------------------------------------------
 
@@ -470,6 +478,8 @@ Public Class FormMain
         ' The PictureBox Tag makes the drop handlers choose Image1 2 for this item.
         dragged.Tag = PictureBoxPersonal
         DoDragDrop(dragged, DragDropEffects.All)
+        dragCursor.Dispose()
+        small_icon.Dispose()
     End Sub
     '-----------------------------------------------------------------------------------------
 
