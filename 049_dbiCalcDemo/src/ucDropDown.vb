@@ -56,7 +56,7 @@ Public Class ucDropDown
 
     Private Sub DbiCalcDropDown_FEquals(ByVal sender As Object, ByVal e As System.EventArgs) Handles DbiCalcDropDown.FEquals
         'honor "="
-        Me.TextBoxValue.Text = Me.DbiCalcDropDown.Value.ToString
+        Me.TextBoxValue.Text = Me.DbiCalcDropDown.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
         ' The calculator stays visible; only the instructions label is hidden.
         Me.LabelCalcInstructions.Visible = False
     End Sub
@@ -65,7 +65,7 @@ Public Class ucDropDown
         'use a form function for function 1
         Me.DbiCalcDropDown.Value = _myHost.SquareNumber(Me.DbiCalcDropDown.Value)
         ' For example, a value of 3 becomes 9 here and in the box.
-        Me.TextBoxValue.Text = Me.DbiCalcDropDown.Value.ToString
+        Me.TextBoxValue.Text = Me.DbiCalcDropDown.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
         Me.DbiCalcDropDown.Visible = False
         Me.LabelCalcInstructions.Visible = False
     End Sub
@@ -73,7 +73,7 @@ Public Class ucDropDown
     Private Sub DbiCalcDropDown_Function2(ByVal sender As Object, ByVal e As System.EventArgs) Handles DbiCalcDropDown.Function2
         'use a form function for function 2
         Me.DbiCalcDropDown.Value = _myHost.CubeNumber(Me.DbiCalcDropDown.Value)
-        Me.TextBoxValue.Text = Me.DbiCalcDropDown.Value.ToString
+        Me.TextBoxValue.Text = Me.DbiCalcDropDown.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
         Me.DbiCalcDropDown.Visible = False
         Me.LabelCalcInstructions.Visible = False
     End Sub
