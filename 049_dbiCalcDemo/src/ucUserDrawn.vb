@@ -113,6 +113,7 @@ Public Class ucUserDrawn
             ' Placement comes from the fixed offsets, not from measuring the string, so changing
             ' DrawFont's size means retuning every offset.
             e.Graphics.DrawString(ButtonTextBuffer, DrawFont, Brushes.White, New Point(e.Rect.X + xOffset, e.Rect.Y + yOffset))
+            DrawFont.Dispose()
         End If
     End Sub
 
@@ -137,6 +138,8 @@ Public Class ucUserDrawn
 
             'Draw Display Area Text
             e.Graphics.DrawString(e.Text, DrawFont, Brushes.White, New Point(e.Rect.Width + e.Rect.X, CInt(e.Rect.Height / 2)), drawFormat)
+            drawFormat.Dispose()
+            DrawFont.Dispose()
 
         End If
     End Sub
