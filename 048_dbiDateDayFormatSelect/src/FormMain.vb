@@ -87,7 +87,9 @@ Public Class FormMain
     If RadioButtonWeekHeaderUserDrawn.Checked Then
       e.PaintText = False
       If (e.Date.Day Mod 2) = 0 Then
-        e.Graphics.DrawImage(ImageListWeekSummaryIcons.Images(0), e.Rectangle.X + 7, e.Rectangle.Y, 16, 16)
+        Using icon As Image = ImageListWeekSummaryIcons.Images(0)
+          e.Graphics.DrawImage(icon, e.Rectangle.X + 7, e.Rectangle.Y, 16, 16)
+        End Using
       End If
     Else
       '// Take defaults

@@ -60,7 +60,9 @@ Public Class FormMain
             ' clear of the icon; Jul 13 gets plain "Jul 13-Jul 19".
             If e.Date.Day Mod 2 = 0 Then
                 e.Text = "    " & e.Date.ToString("MMM dd") & "-" & e.Date.AddDays(6).ToString("MMM dd")
-                e.Graphics.DrawImage(ImageListWeekSummaryIcons.Images(0), e.Rectangle.X, e.Rectangle.Y, 16, 16)
+                Using icon As Image = ImageListWeekSummaryIcons.Images(0)
+                    e.Graphics.DrawImage(icon, e.Rectangle.X, e.Rectangle.Y, 16, 16)
+                End Using
             Else
                 e.Text = e.Date.ToString("MMM dd") & "-" & e.Date.AddDays(6).ToString("MMM dd")
             End If
