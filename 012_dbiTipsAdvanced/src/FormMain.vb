@@ -152,7 +152,7 @@ Public Class FormMain
         Dim myTip As New dbiTipsObject
 
         'Make a custom screen tip from a bmp of a truck and fill it with information from the list
-        Dim myBMP As New Bitmap(CInt(402), CInt(120))
+        Dim myBMP As New Bitmap(402, 120)
 
         Dim myImage As Graphics = Graphics.FromImage(myBMP)
         myImage.DrawImage(My.Resources.truck_template, 0, 0, 402, 118)
