@@ -267,58 +267,58 @@ Public Class FormMain
                     e.Graphics.DrawLine(Pens.Red, e.Rect.X + BorderWidth, e.Rect.Y, e.Rect.X + BorderWidth, e.Rect.Y + e.Rect.Height)
 
 
-                    ' totalAppts counts ruled rows, one per TimeIncrement slot the appointment
+                    ' totalRows counts ruled rows, one per TimeIncrement slot the appointment
                     ' covers; an all-day event gets a single row.
-                    Dim totalAppts As Long
-                    Dim CellWidth As Long
+                    Dim totalRows As Long
+                    Dim RowHeight As Long
 
                     If e.Appointment.AllDayEvent Then
-                        totalAppts = 1
+                        totalRows = 1
                     Else
                         ' Assigning the Double quotient to a Long rounds it (to even on a .5 tie),
                         ' and the check below adds one whenever rounding went down, which yields
                         ' the ceiling. For example, 75 minutes / 30 = 2.5 rounds to 2, and since
                         ' 2.5 > 2 the result is 3 rows; 120 minutes gives exactly 4.
-                        totalAppts = DateDiff(DateInterval.Minute, e.Appointment.Start, e.Appointment.End) / Me.DbiDayView1.TimeIncrement
+                        totalRows = DateDiff(DateInterval.Minute, e.Appointment.Start, e.Appointment.End) / Me.DbiDayView1.TimeIncrement
                         Dim tmpPartialCell As Double = DateDiff(DateInterval.Minute, e.Appointment.Start, e.Appointment.End) / Me.DbiDayView1.TimeIncrement
-                        If tmpPartialCell > totalAppts Then
-                            totalAppts += 1
+                        If tmpPartialCell > totalRows Then
+                            totalRows += 1
                         End If
                     End If
                     ' A white binder hole goes on every second row from row 0, 15 pixels below the
                     ' row top. With an odd count, the last row gets a half-circle arc instead: 4
                     ' rows give holes on rows 0 and 2, while 3 rows give a hole on row 0 and an
                     ' arc on row 2.
-                    If totalAppts Mod 2 = 0 Then
-                        CellWidth = e.Rect.Height / totalAppts
-                        For i As Integer = 0 To totalAppts - 1
+                    If totalRows Mod 2 = 0 Then
+                        RowHeight = e.Rect.Height / totalRows
+                        For i As Integer = 0 To totalRows - 1
                             If i Mod 2 = 0 Then
-                                e.Graphics.FillEllipse(Brushes.White, e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * CellWidth), 10, 10)
-                                e.Graphics.DrawEllipse(Pens.Black, e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * CellWidth), 10, 10)
+                                e.Graphics.FillEllipse(Brushes.White, e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * RowHeight), 10, 10)
+                                e.Graphics.DrawEllipse(Pens.Black, e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * RowHeight), 10, 10)
                             End If
                         Next
                     Else
                         Dim i As Integer
-                        CellWidth = e.Rect.Height / totalAppts
+                        RowHeight = e.Rect.Height / totalRows
 
-                        For i = 0 To totalAppts - 2
+                        For i = 0 To totalRows - 2
                             If i Mod 2 = 0 Then
-                                e.Graphics.FillEllipse(Brushes.White, e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * CellWidth), 10, 10)
-                                e.Graphics.DrawEllipse(Pens.Black, e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * CellWidth), 10, 10)
+                                e.Graphics.FillEllipse(Brushes.White, e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * RowHeight), 10, 10)
+                                e.Graphics.DrawEllipse(Pens.Black, e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * RowHeight), 10, 10)
                             End If
                         Next
-                        i = totalAppts - 1
+                        i = totalRows - 1
                         Dim myDrw As System.Drawing.Drawing2D.GraphicsPath
                         myDrw = New Drawing2D.GraphicsPath
-                        myDrw.AddArc(e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * CellWidth), 10, 5, 0, -180)
+                        myDrw.AddArc(e.Rect.X + BorderWidth + 2, e.Rect.Y + 15 + (i * RowHeight), 10, 5, 0, -180)
                         e.Graphics.FillPath(Brushes.White, myDrw)
                         e.Graphics.DrawPath(Pens.Black, myDrw)
                         myDrw.Dispose()
                     End If
 
-                    ' Each row is CellWidth pixels tall. For example, a 120-pixel rectangle with 4
+                    ' Each row is RowHeight pixels tall. For example, a 120-pixel rectangle with 4
                     ' rows gets 30-pixel rows and ruled lines at 30, 60, 90 and 120.
-                    CellWidth = e.Rect.Height / totalAppts
+                    RowHeight = e.Rect.Height / totalRows
                     Dim txt As String = e.Appointment.Text
                     Dim txtlen As Long = 1
                     ' A single row of text is limited to the width minus 20 and one and a half
@@ -331,11 +331,11 @@ Public Class FormMain
                     ' much of the remaining text fits the layout, returned through txtlen. It then
                     ' draws that slice just above the line and advances cTotal, so the next row
                     ' continues where this one stopped.
-                    For i As Long = 1 To totalAppts
-                        e.Graphics.DrawLine(Pens.Black, CSng(e.Rect.X + BorderWidth + 15), CSng(e.Rect.Y + (i * CellWidth)), CSng(e.Rect.X + BorderWidth + 15 + e.Rect.Width - 15), CSng(e.Rect.Y + (i * CellWidth)))
+                    For i As Long = 1 To totalRows
+                        e.Graphics.DrawLine(Pens.Black, CSng(e.Rect.X + BorderWidth + 15), CSng(e.Rect.Y + (i * RowHeight)), CSng(e.Rect.X + BorderWidth + 15 + e.Rect.Width - 15), CSng(e.Rect.Y + (i * RowHeight)))
                         'txtlen
                         e.Graphics.MeasureString(Trim(txt.Substring(cTotal)), Me.DbiDayView1.Font, layout, format, txtlen, Nothing)
-                        e.Graphics.DrawString(Trim(txt.Substring(cTotal, txtlen)), Me.DbiDayView1.Font, Brushes.Black, New RectangleF(e.Rect.X + BorderWidth + 15, CSng(e.Rect.Y + (i * CellWidth)) - (Me.DbiDayView1.Font.Size * 1.5), e.Rect.Width, layout.Height))
+                        e.Graphics.DrawString(Trim(txt.Substring(cTotal, txtlen)), Me.DbiDayView1.Font, Brushes.Black, New RectangleF(e.Rect.X + BorderWidth + 15, CSng(e.Rect.Y + (i * RowHeight)) - (Me.DbiDayView1.Font.Size * 1.5), e.Rect.Width, layout.Height))
                         cTotal += txtlen
                     Next
 
